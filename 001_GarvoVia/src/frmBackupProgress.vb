@@ -1,0 +1,3 @@
+Public Class frmBackupProgress
+
+End Class

@@ -1,0 +1,261 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmDamageStock
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDamageStock))
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.btnAddNew = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnDelete = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnPrint = New System.Windows.Forms.ToolStripSplitButton()
+        Me.PrintAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PrintSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnClose = New System.Windows.Forms.ToolStripButton()
+        Me.dgrdItems = New System.Windows.Forms.DataGridView()
+        Me.AdjustmentIdDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AdjustmentDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EnteredByDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DamageStockBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PharmacyDataSet1 = New GarvoVia.PharmacyDataSet1()
+        Me.DamageStockTableAdapter = New GarvoVia.PharmacyDataSet1TableAdapters.DamageStockTableAdapter()
+        Me.ToolStrip1.SuspendLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DamageStockBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PharmacyDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnAddNew, Me.ToolStripSeparator1, Me.btnDelete, Me.ToolStripSeparator6, Me.btnPrint, Me.ToolStripSeparator3, Me.btnClose})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(1024, 37)
+        Me.ToolStrip1.TabIndex = 16
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'btnAddNew
+        '
+        Me.btnAddNew.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAddNew.Image = CType(resources.GetObject("btnAddNew.Image"), System.Drawing.Image)
+        Me.btnAddNew.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnAddNew.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnAddNew.Name = "btnAddNew"
+        Me.btnAddNew.Size = New System.Drawing.Size(124, 34)
+        Me.btnAddNew.Text = "&Add New"
+        Me.btnAddNew.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnDelete.Image = CType(resources.GetObject("btnDelete.Image"), System.Drawing.Image)
+        Me.btnDelete.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnDelete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(124, 34)
+        Me.btnDelete.Text = "&Delete"
+        Me.btnDelete.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStripSeparator6
+        '
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnPrint
+        '
+        Me.btnPrint.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintAllToolStripMenuItem, Me.ToolStripSeparator7, Me.PrintSelectedToolStripMenuItem})
+        Me.btnPrint.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Image = My.Resources.Resources.Button
+        Me.btnPrint.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnPrint.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(136, 34)
+        Me.btnPrint.Text = "&Print"
+        Me.btnPrint.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'PrintAllToolStripMenuItem
+        '
+        Me.PrintAllToolStripMenuItem.Name = "PrintAllToolStripMenuItem"
+        Me.PrintAllToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.PrintAllToolStripMenuItem.Text = "Print All"
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(161, 6)
+        '
+        'PrintSelectedToolStripMenuItem
+        '
+        Me.PrintSelectedToolStripMenuItem.Name = "PrintSelectedToolStripMenuItem"
+        Me.PrintSelectedToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.PrintSelectedToolStripMenuItem.Text = "Print Selected"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnClose
+        '
+        Me.btnClose.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
+        Me.btnClose.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(124, 34)
+        Me.btnClose.Text = "Close"
+        Me.btnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'dgrdItems
+        '
+        Me.dgrdItems.AllowUserToAddRows = False
+        Me.dgrdItems.AllowUserToDeleteRows = False
+        Me.dgrdItems.AutoGenerateColumns = False
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle4.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgrdItems.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AdjustmentIdDataGridViewTextBoxColumn, Me.AdjustmentDateDataGridViewTextBoxColumn, Me.DescriptionDataGridViewTextBoxColumn, Me.EnteredByDataGridViewTextBoxColumn})
+        Me.dgrdItems.DataSource = Me.DamageStockBindingSource
+        DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle5.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle5.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle5.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle5.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle5.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgrdItems.DefaultCellStyle = DataGridViewCellStyle5
+        Me.dgrdItems.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgrdItems.Location = New System.Drawing.Point(0, 37)
+        Me.dgrdItems.Name = "dgrdItems"
+        Me.dgrdItems.ReadOnly = True
+        DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle6.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle6.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle6.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle6.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle6.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle6.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgrdItems.RowHeadersDefaultCellStyle = DataGridViewCellStyle6
+        Me.dgrdItems.Size = New System.Drawing.Size(1024, 545)
+        Me.dgrdItems.TabIndex = 17
+        '
+        'AdjustmentIdDataGridViewTextBoxColumn
+        '
+        Me.AdjustmentIdDataGridViewTextBoxColumn.DataPropertyName = "AdjustmentId"
+        Me.AdjustmentIdDataGridViewTextBoxColumn.HeaderText = "AdjustmentId"
+        Me.AdjustmentIdDataGridViewTextBoxColumn.Name = "AdjustmentIdDataGridViewTextBoxColumn"
+        Me.AdjustmentIdDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AdjustmentDateDataGridViewTextBoxColumn
+        '
+        Me.AdjustmentDateDataGridViewTextBoxColumn.DataPropertyName = "AdjustmentDate"
+        Me.AdjustmentDateDataGridViewTextBoxColumn.HeaderText = "AdjustmentDate"
+        Me.AdjustmentDateDataGridViewTextBoxColumn.Name = "AdjustmentDateDataGridViewTextBoxColumn"
+        Me.AdjustmentDateDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'DescriptionDataGridViewTextBoxColumn
+        '
+        Me.DescriptionDataGridViewTextBoxColumn.DataPropertyName = "Description"
+        Me.DescriptionDataGridViewTextBoxColumn.HeaderText = "Description"
+        Me.DescriptionDataGridViewTextBoxColumn.Name = "DescriptionDataGridViewTextBoxColumn"
+        Me.DescriptionDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'EnteredByDataGridViewTextBoxColumn
+        '
+        Me.EnteredByDataGridViewTextBoxColumn.DataPropertyName = "EnteredBy"
+        Me.EnteredByDataGridViewTextBoxColumn.HeaderText = "EnteredBy"
+        Me.EnteredByDataGridViewTextBoxColumn.Name = "EnteredByDataGridViewTextBoxColumn"
+        Me.EnteredByDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'DamageStockBindingSource
+        '
+        Me.DamageStockBindingSource.DataMember = "DamageStock"
+        Me.DamageStockBindingSource.DataSource = Me.PharmacyDataSet1
+        '
+        'PharmacyDataSet1
+        '
+        Me.PharmacyDataSet1.DataSetName = "PharmacyDataSet1"
+        Me.PharmacyDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DamageStockTableAdapter
+        '
+        Me.DamageStockTableAdapter.ClearBeforeFill = True
+        '
+        'frmDamageStock
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1024, 582)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.dgrdItems)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Name = "frmDamageStock"
+        Me.Text = "Damage Stock"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DamageStockBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PharmacyDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnAddNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnPrint As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents PrintAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
+    Friend WithEvents PharmacyDataSet1 As GarvoVia.PharmacyDataSet1
+    Friend WithEvents DamageStockBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DamageStockTableAdapter As GarvoVia.PharmacyDataSet1TableAdapters.DamageStockTableAdapter
+    Friend WithEvents AdjustmentIdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AdjustmentDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EnteredByDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

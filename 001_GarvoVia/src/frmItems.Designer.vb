@@ -1,0 +1,424 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmItems
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmItems))
+        Me.dgrdItems = New System.Windows.Forms.DataGridView
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
+        Me.txtItemNo = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel
+        Me.txtName = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel3 = New System.Windows.Forms.ToolStripLabel
+        Me.txtBatchNo = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
+        Me.btnShowAll = New System.Windows.Forms.ToolStripButton
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.btnAddNew = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.btnDelete = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
+        Me.btnPrint = New System.Windows.Forms.ToolStripSplitButton
+        Me.PrintAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
+        Me.PrintSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.btnClose = New System.Windows.Forms.ToolStripButton
+        Me.ItemsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PharmacyDataSet = New GarvoVia.PharmacyDataSet
+        Me.ItemsTableAdapter = New GarvoVia.PharmacyDataSetTableAdapters.ItemsTableAdapter
+        Me.ItemNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ItemTypesDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ManufactruerNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.MedicineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.BatchNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CostPriceDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.SellPriceDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.QtyAvailableDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.StockValueDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AdditionalNotesDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ExpiryDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ToolStrip2.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        CType(Me.ItemsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PharmacyDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dgrdItems
+        '
+        Me.dgrdItems.AllowUserToAddRows = False
+        Me.dgrdItems.AllowUserToDeleteRows = False
+        Me.dgrdItems.AutoGenerateColumns = False
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgrdItems.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNoDataGridViewTextBoxColumn, Me.ItemTypesDataGridViewTextBoxColumn, Me.ManufactruerNameDataGridViewTextBoxColumn, Me.MedicineNameDataGridViewTextBoxColumn, Me.BatchNoDataGridViewTextBoxColumn, Me.CostPriceDataGridViewTextBoxColumn, Me.SellPriceDataGridViewTextBoxColumn, Me.QtyAvailableDataGridViewTextBoxColumn, Me.StockValueDataGridViewTextBoxColumn, Me.AdditionalNotesDataGridViewTextBoxColumn, Me.ExpiryDateDataGridViewTextBoxColumn})
+        Me.dgrdItems.DataSource = Me.ItemsBindingSource
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgrdItems.DefaultCellStyle = DataGridViewCellStyle2
+        Me.dgrdItems.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgrdItems.Location = New System.Drawing.Point(0, 74)
+        Me.dgrdItems.Name = "dgrdItems"
+        Me.dgrdItems.ReadOnly = True
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgrdItems.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
+        Me.dgrdItems.Size = New System.Drawing.Size(1024, 508)
+        Me.dgrdItems.TabIndex = 15
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.BackColor = System.Drawing.Color.White
+        Me.ToolStrip2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.txtItemNo, Me.ToolStripSeparator2, Me.ToolStripLabel2, Me.txtName, Me.ToolStripSeparator4, Me.ToolStripLabel3, Me.txtBatchNo, Me.ToolStripSeparator5, Me.btnShowAll})
+        Me.ToolStrip2.Location = New System.Drawing.Point(0, 37)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Size = New System.Drawing.Size(1024, 37)
+        Me.ToolStrip2.TabIndex = 14
+        Me.ToolStrip2.Text = "ToolStrip2"
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(57, 34)
+        Me.ToolStripLabel1.Text = "Item No."
+        '
+        'txtItemNo
+        '
+        Me.txtItemNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemNo.Name = "txtItemNo"
+        Me.txtItemNo.Size = New System.Drawing.Size(100, 37)
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 37)
+        '
+        'ToolStripLabel2
+        '
+        Me.ToolStripLabel2.Name = "ToolStripLabel2"
+        Me.ToolStripLabel2.Size = New System.Drawing.Size(45, 34)
+        Me.ToolStripLabel2.Text = "Name:"
+        '
+        'txtName
+        '
+        Me.txtName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtName.Name = "txtName"
+        Me.txtName.Size = New System.Drawing.Size(100, 37)
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 37)
+        '
+        'ToolStripLabel3
+        '
+        Me.ToolStripLabel3.Name = "ToolStripLabel3"
+        Me.ToolStripLabel3.Size = New System.Drawing.Size(62, 34)
+        Me.ToolStripLabel3.Text = "Batch No."
+        '
+        'txtBatchNo
+        '
+        Me.txtBatchNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtBatchNo.Name = "txtBatchNo"
+        Me.txtBatchNo.Size = New System.Drawing.Size(100, 37)
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnShowAll
+        '
+        Me.btnShowAll.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnShowAll.Image = CType(resources.GetObject("btnShowAll.Image"), System.Drawing.Image)
+        Me.btnShowAll.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnShowAll.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnShowAll.Name = "btnShowAll"
+        Me.btnShowAll.Size = New System.Drawing.Size(124, 34)
+        Me.btnShowAll.Text = "&Show All"
+        Me.btnShowAll.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.BackColor = System.Drawing.Color.White
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnAddNew, Me.ToolStripSeparator1, Me.btnDelete, Me.ToolStripSeparator6, Me.btnPrint, Me.ToolStripSeparator3, Me.btnClose})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(1024, 37)
+        Me.ToolStrip1.TabIndex = 13
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'btnAddNew
+        '
+        Me.btnAddNew.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAddNew.Image = CType(resources.GetObject("btnAddNew.Image"), System.Drawing.Image)
+        Me.btnAddNew.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnAddNew.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnAddNew.Name = "btnAddNew"
+        Me.btnAddNew.Size = New System.Drawing.Size(124, 34)
+        Me.btnAddNew.Text = "&Add New"
+        Me.btnAddNew.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnDelete.Image = CType(resources.GetObject("btnDelete.Image"), System.Drawing.Image)
+        Me.btnDelete.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnDelete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(124, 34)
+        Me.btnDelete.Text = "&Delete"
+        Me.btnDelete.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStripSeparator6
+        '
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnPrint
+        '
+        Me.btnPrint.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintAllToolStripMenuItem, Me.ToolStripSeparator7, Me.PrintSelectedToolStripMenuItem})
+        Me.btnPrint.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Image = My.Resources.Resources.Button
+        Me.btnPrint.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnPrint.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(136, 34)
+        Me.btnPrint.Text = "&Print"
+        Me.btnPrint.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'PrintAllToolStripMenuItem
+        '
+        Me.PrintAllToolStripMenuItem.Name = "PrintAllToolStripMenuItem"
+        Me.PrintAllToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.PrintAllToolStripMenuItem.Text = "Print All"
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(161, 6)
+        '
+        'PrintSelectedToolStripMenuItem
+        '
+        Me.PrintSelectedToolStripMenuItem.Name = "PrintSelectedToolStripMenuItem"
+        Me.PrintSelectedToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.PrintSelectedToolStripMenuItem.Text = "Print Selected"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnClose
+        '
+        Me.btnClose.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
+        Me.btnClose.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(124, 34)
+        Me.btnClose.Text = "Close"
+        Me.btnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ItemsBindingSource
+        '
+        Me.ItemsBindingSource.DataMember = "Items"
+        Me.ItemsBindingSource.DataSource = Me.PharmacyDataSet
+        '
+        'PharmacyDataSet
+        '
+        Me.PharmacyDataSet.DataSetName = "PharmacyDataSet"
+        Me.PharmacyDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ItemsTableAdapter
+        '
+        Me.ItemsTableAdapter.ClearBeforeFill = True
+        '
+        'ItemNoDataGridViewTextBoxColumn
+        '
+        Me.ItemNoDataGridViewTextBoxColumn.DataPropertyName = "ItemNo"
+        Me.ItemNoDataGridViewTextBoxColumn.HeaderText = "ItemNo"
+        Me.ItemNoDataGridViewTextBoxColumn.Name = "ItemNoDataGridViewTextBoxColumn"
+        Me.ItemNoDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'ItemTypesDataGridViewTextBoxColumn
+        '
+        Me.ItemTypesDataGridViewTextBoxColumn.DataPropertyName = "ItemTypes"
+        Me.ItemTypesDataGridViewTextBoxColumn.HeaderText = "ItemTypes"
+        Me.ItemTypesDataGridViewTextBoxColumn.Name = "ItemTypesDataGridViewTextBoxColumn"
+        Me.ItemTypesDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'ManufactruerNameDataGridViewTextBoxColumn
+        '
+        Me.ManufactruerNameDataGridViewTextBoxColumn.DataPropertyName = "ManufactruerName"
+        Me.ManufactruerNameDataGridViewTextBoxColumn.HeaderText = "ManufactruerName"
+        Me.ManufactruerNameDataGridViewTextBoxColumn.Name = "ManufactruerNameDataGridViewTextBoxColumn"
+        Me.ManufactruerNameDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'MedicineNameDataGridViewTextBoxColumn
+        '
+        Me.MedicineNameDataGridViewTextBoxColumn.DataPropertyName = "MedicineName"
+        Me.MedicineNameDataGridViewTextBoxColumn.HeaderText = "MedicineName"
+        Me.MedicineNameDataGridViewTextBoxColumn.Name = "MedicineNameDataGridViewTextBoxColumn"
+        Me.MedicineNameDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'BatchNoDataGridViewTextBoxColumn
+        '
+        Me.BatchNoDataGridViewTextBoxColumn.DataPropertyName = "BatchNo"
+        Me.BatchNoDataGridViewTextBoxColumn.HeaderText = "BatchNo"
+        Me.BatchNoDataGridViewTextBoxColumn.Name = "BatchNoDataGridViewTextBoxColumn"
+        Me.BatchNoDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'CostPriceDataGridViewTextBoxColumn
+        '
+        Me.CostPriceDataGridViewTextBoxColumn.DataPropertyName = "CostPrice"
+        Me.CostPriceDataGridViewTextBoxColumn.HeaderText = "CostPrice"
+        Me.CostPriceDataGridViewTextBoxColumn.Name = "CostPriceDataGridViewTextBoxColumn"
+        Me.CostPriceDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'SellPriceDataGridViewTextBoxColumn
+        '
+        Me.SellPriceDataGridViewTextBoxColumn.DataPropertyName = "SellPrice"
+        Me.SellPriceDataGridViewTextBoxColumn.HeaderText = "SellPrice"
+        Me.SellPriceDataGridViewTextBoxColumn.Name = "SellPriceDataGridViewTextBoxColumn"
+        Me.SellPriceDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'QtyAvailableDataGridViewTextBoxColumn
+        '
+        Me.QtyAvailableDataGridViewTextBoxColumn.DataPropertyName = "QtyAvailable"
+        Me.QtyAvailableDataGridViewTextBoxColumn.HeaderText = "QtyAvailable"
+        Me.QtyAvailableDataGridViewTextBoxColumn.Name = "QtyAvailableDataGridViewTextBoxColumn"
+        Me.QtyAvailableDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'StockValueDataGridViewTextBoxColumn
+        '
+        Me.StockValueDataGridViewTextBoxColumn.DataPropertyName = "StockValue"
+        Me.StockValueDataGridViewTextBoxColumn.HeaderText = "StockValue"
+        Me.StockValueDataGridViewTextBoxColumn.Name = "StockValueDataGridViewTextBoxColumn"
+        Me.StockValueDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AdditionalNotesDataGridViewTextBoxColumn
+        '
+        Me.AdditionalNotesDataGridViewTextBoxColumn.DataPropertyName = "AdditionalNotes"
+        Me.AdditionalNotesDataGridViewTextBoxColumn.HeaderText = "AdditionalNotes"
+        Me.AdditionalNotesDataGridViewTextBoxColumn.Name = "AdditionalNotesDataGridViewTextBoxColumn"
+        Me.AdditionalNotesDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'ExpiryDateDataGridViewTextBoxColumn
+        '
+        Me.ExpiryDateDataGridViewTextBoxColumn.DataPropertyName = "ExpiryDate"
+        Me.ExpiryDateDataGridViewTextBoxColumn.HeaderText = "ExpiryDate"
+        Me.ExpiryDateDataGridViewTextBoxColumn.Name = "ExpiryDateDataGridViewTextBoxColumn"
+        Me.ExpiryDateDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'frmItems
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1024, 582)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.dgrdItems)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Name = "frmItems"
+        Me.Text = "Items"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        CType(Me.ItemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PharmacyDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemNo As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtName As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnShowAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnAddNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PharmacyDataSet As GarvoVia.PharmacyDataSet
+    Friend WithEvents ItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ItemsTableAdapter As GarvoVia.PharmacyDataSetTableAdapters.ItemsTableAdapter
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtBatchNo As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnPrint As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents PrintAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemTypesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ManufactruerNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MedicineNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BatchNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CostPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SellPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QtyAvailableDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StockValueDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AdditionalNotesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ExpiryDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,71 @@
+Imports System.Data.OleDb
+Public Class frmManufacturer
+    Dim conn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+    Dim str As String
+    Dim Flag As Boolean
+    Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
+        Try
+            ' The connection is a shared field and may still be open from an earlier click;
+            ' opening it again would throw.
+            If conn.State = ConnectionState.Closed Then
+                conn.Open()
+            End If
+            str = "select * from Manufacturer"
+            Dim cmd As New OleDbDataAdapter(str, conn)
+            Dim dt As New DataTable
+            cmd.Fill(dt)
+            If dt.Rows.Count = 0 Then
+                ' An empty table has no highest id, so numbering starts at 10001.
+                frmManufacturerAdd.txtCustomerNo.Text = "10001"
+                frmManufacturerAdd.ShowDialog()
+
+            Else
+                str = "select * from Manufacturer ORDER BY ManufacturerId DESC"
+                Dim cmd1 As New OleDbDataAdapter(str, conn)
+                Dim dt1 As New DataTable
+                cmd1.Fill(dt1)
+                ' The DESC order puts the highest ManufacturerId in row 0, column 0, so the new id
+                ' is one past it; 10050 gives 10051.
+                frmManufacturerAdd.txtCustomerNo.Text = Val(dt1.Rows(0).Item(0) + 1)
+                frmManufacturerAdd.ShowDialog()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
+        End Try
+
+    End Sub
+
+    Private Sub frmManufacturer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)
+
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub dgrdItems_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrdItems.CellContentClick
+
+    End Sub
+
+    Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
+        Try
+            Dim abc As Integer
+
+            ' With no rows, CurrentRow is Nothing and the Catch ends the handler without a
+            ' message.
+            abc = dgrdItems.CurrentRow.Index
+            ' Columns 0, 1 and 2 are id, name and city, in the order the grid defines them.
+            frmManufacturerEdit.txtCustomerNo.Text = dgrdItems.Item(0, abc).Value
+            frmManufacturerEdit.txtName.Text = dgrdItems.Item(1, abc).Value
+            frmManufacturerEdit.txtCity.Text = dgrdItems.Item(2, abc).Value
+            frmManufacturerEdit.ShowDialog()
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+End Class

@@ -1,0 +1,7 @@
+Imports System.Data.OleDb
+''' <summary>
+''' Module members are visible across the namespace without qualification.
+''' </summary>
+Public Module mySharedClass
+    Public Flag As Boolean
+End Module
