@@ -1,7 +1,7 @@
 Imports System.Data.oledb
 Imports System.Data.SqlClient
 Public Class frmActivate
-    Dim conn1 As New SqlConnection("Data Source=203.0.113.10;Initial Catalog=Activation;User ID=<db-user>;Password=<db-password>")
+    Dim conn1 As New SqlConnection(My.Settings.ActivationConnectionString)
     Dim conn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
     Dim str As String
     Dim Flag As Boolean

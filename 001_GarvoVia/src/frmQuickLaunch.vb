@@ -41,7 +41,7 @@ Public Class frmQuickLaunch
             Dim oleDBDa As New OleDbDataAdapter(strs, conn)
             ' OLE DB binds ? placeholders by position, not by name, so parameters must be added in
             ' the order the placeholders appear.
-            oleDBDa.SelectCommand.Parameters.AddWithValue("@UserName", frmLogin2.txtUserName.Text)
+            oleDBDa.SelectCommand.Parameters.AddWithValue("@UserName", frmLogin.txtUserName.Text)
             Dim oleDBDt As New DataTable
             oleDBDa.Fill(oleDBDt)
             ' Columns are read by position: 1 and 2 joined with a space form the name, 3 is the

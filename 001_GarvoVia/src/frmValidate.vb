@@ -7,7 +7,7 @@ Public Class frmValidate
 New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
  & "|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;" _
  & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
-    Dim conn1 As SqlConnection = New SqlConnection("Data Source=203.0.113.10;Initial Catalog=Activation;User ID=YOUR_USER_ID;Password=YOUR_PASSWORD")
+    Dim conn1 As SqlConnection = New SqlConnection(My.Settings.ActivationConnectionString)
     Private str As String
     Dim Flag As Boolean
 

@@ -4,4 +4,5 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Module mySharedClass
     Public Flag As Boolean
+    Public SL As New SoftwareLock.SoftwareLock
 End Module

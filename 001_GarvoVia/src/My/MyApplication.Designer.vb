@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.GarvoVia.frmLogin2
+            Me.MainForm = Global.GarvoVia.frmLogin
         End Sub
     End Class
 End Namespace

@@ -1,0 +1,37 @@
+''' <summary>
+''' The MDI main window: the menu opens each screen inside it, and closing it ends the program.
+''' </summary>
+Public Class frmMain
+
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        frmQuickLaunch.MdiParent = Me
+        frmQuickLaunch.Show()
+    End Sub
+
+    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        frmLogin.Close()
+    End Sub
+
+    Private Sub QuickLaunchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickLaunchToolStripMenuItem.Click
+        frmQuickLaunch.MdiParent = Me
+        frmQuickLaunch.Show()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ActivateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivateToolStripMenuItem.Click
+        frmActivate.ShowDialog()
+    End Sub
+
+    Private Sub LicenceInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicenceInfoToolStripMenuItem.Click
+        frmLicenseInfo.MdiParent = Me
+        frmLicenseInfo.Show()
+    End Sub
+
+    Private Sub ValidateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValidateToolStripMenuItem.Click
+        frmValidate.MdiParent = Me
+        frmValidate.Show()
+    End Sub
+End Class

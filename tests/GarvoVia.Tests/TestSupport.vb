@@ -1,0 +1,145 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' A fresh copy of the database for each test: |DataDirectory| points at a new folder holding
+''' Pharmacy.sql, from which the OleDb stand-in makes Pharmacy.mdb on first use.
+''' </summary>
+Public Class TestDb
+
+    Public Shared Property Folder As String
+
+    Public Shared Sub Fresh()
+        Folder = Path.Combine(Path.GetTempPath(), "GarvoVia.Tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Pharmacy.sql"), Path.Combine(Folder, "Pharmacy.sql"))
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+    End Sub
+
+    Private Shared Function Open() As SqliteConnection
+        Dim file As String = Path.Combine(Folder, "Pharmacy.mdb")
+        Dim create As Boolean = Not IO.File.Exists(file)
+        Dim conn As New SqliteConnection("Data Source=" & file & ";Version=3")
+        conn.Open()
+        If create Then
+            Using cmd As New SqliteCommand(IO.File.ReadAllText(Path.Combine(Folder, "Pharmacy.sql")), conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End If
+        Return conn
+    End Function
+
+    ''' <summary>Runs SQL with its "?" parameters bound in order.</summary>
+    Public Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using conn As SqliteConnection = Open(), cmd As New SqliteCommand(sql, conn)
+            For Each value As Object In values
+                cmd.Parameters.Add(New SqliteParameter() With {.Value = value})
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Using conn As SqliteConnection = Open(), cmd As New SqliteCommand(sql, conn)
+            For Each value As Object In values
+                cmd.Parameters.Add(New SqliteParameter() With {.Value = value})
+            Next
+            Dim table As New DataTable
+            Using reader As SqliteDataReader = cmd.ExecuteReader()
+                table.Load(reader)
+            End Using
+            Return table
+        End Using
+    End Function
+End Class
+
+''' <summary>
+''' Answers the modal dialogs a job opens: message boxes get Answer, and their text is kept in
+''' Messages; a form of a given type gets the action given for it once it shows.
+''' </summary>
+Public Class Ui
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Errors As New List(Of Exception)
+    Public Property Answer As DialogResult
+    Private ReadOnly timer As New Timer With {.Interval = 50}
+    Private ReadOnly pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+
+    Public Sub New(Optional ByVal answer As DialogResult = DialogResult.OK)
+        Me.Answer = answer
+        AddHandler timer.Tick, AddressOf Tick
+        timer.Start()
+    End Sub
+
+    ''' <summary>Runs action on the first form of type T that shows, once.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(DirectCast(f, T))))
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = Answer
+                Return
+            End If
+            Dim match = pending.FirstOrDefault(Function(p) p.Key Is f.GetType())
+            If match.Key IsNot Nothing Then
+                pending.Remove(match)
+                ' Posted, not run here, so that the timer goes on answering the dialogs it opens.
+                Dim form As Form = f
+                f.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            match.Value.Invoke(form)
+                        Catch ex As Exception
+                            Errors.Add(ex)
+                        End Try
+                    End Sub))
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the forms run their events and timers for a while.</summary>
+    Public Shared Sub Pump(Optional ByVal milliseconds As Integer = 300)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
+
+''' <summary>
+''' The base of the tests that drive forms: each test starts on a fresh database, and the forms it
+''' opened are closed after it. Dialogs answers every message box (OK unless a test says otherwise),
+''' so that no test waits on one.
+''' </summary>
+Public MustInherit Class FormsTest
+    Implements IDisposable
+
+    Protected ReadOnly Dialogs As Ui
+
+    Protected Sub New()
+        TestDb.Fresh()
+        Dialogs = New Ui()
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Dialogs.Dispose()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        Ui.Pump(50)
+        If Dialogs.Errors.Count > 0 Then Throw New AggregateException(Dialogs.Errors)
+    End Sub
+End Class
