@@ -1,0 +1,3 @@
+Public Class frmReportsViewerCustomer
+
+End Class

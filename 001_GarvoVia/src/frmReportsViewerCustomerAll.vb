@@ -1,0 +1,3 @@
+Public Class frmReportsViewerCustomerAll
+
+End Class

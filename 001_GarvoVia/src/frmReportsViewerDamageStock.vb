@@ -1,0 +1,3 @@
+Public Class frmReportsViewerDamageStock
+
+End Class

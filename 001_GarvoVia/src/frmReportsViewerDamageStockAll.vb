@@ -1,0 +1,3 @@
+Public Class frmReportsViewerDamageStockAll
+
+End Class

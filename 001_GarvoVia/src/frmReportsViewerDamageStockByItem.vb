@@ -1,0 +1,3 @@
+Public Class frmReportsViewerDamageStockByItem
+
+End Class

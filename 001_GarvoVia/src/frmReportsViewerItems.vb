@@ -1,0 +1,3 @@
+Public Class frmReportsViewerItems
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewerItemsAll
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchase
+
+End Class

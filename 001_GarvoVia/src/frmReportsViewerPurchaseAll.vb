@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseAll
+
+End Class

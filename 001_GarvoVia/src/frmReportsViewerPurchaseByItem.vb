@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseByItem
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseOrder
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseOrderAll
+
+End Class

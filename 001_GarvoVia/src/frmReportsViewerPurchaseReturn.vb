@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseReturn
+
+End Class

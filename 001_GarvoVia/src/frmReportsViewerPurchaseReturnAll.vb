@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseReturnAll
+
+End Class

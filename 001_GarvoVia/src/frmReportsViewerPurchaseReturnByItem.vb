@@ -1,0 +1,3 @@
+Public Class frmReportsViewerPurchaseReturnByItem
+
+End Class

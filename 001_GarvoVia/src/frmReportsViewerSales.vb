@@ -1,0 +1,3 @@
+Public Class frmReportsViewerSales
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewerSalesAll
+
+End Class

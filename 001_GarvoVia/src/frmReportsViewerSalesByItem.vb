@@ -1,0 +1,3 @@
+Public Class frmReportsViewerSalesByItem
+
+End Class

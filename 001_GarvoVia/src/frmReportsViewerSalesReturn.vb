@@ -1,0 +1,3 @@
+Public Class frmReportsViewerSalesReturn
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewerSalesReturnAll
+
+End Class

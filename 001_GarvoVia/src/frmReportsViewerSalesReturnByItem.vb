@@ -1,0 +1,3 @@
+Public Class frmReportsViewerSalesReturnByItem
+
+End Class

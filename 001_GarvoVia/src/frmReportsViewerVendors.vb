@@ -1,0 +1,3 @@
+Public Class frmReportsViewerVendors
+
+End Class

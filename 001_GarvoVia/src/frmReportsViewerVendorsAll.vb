@@ -1,0 +1,3 @@
+Public Class frmReportsViewerVendorsAll
+
+End Class

@@ -1,0 +1,3 @@
+Public Class rptCustomer
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptCustomerAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptDamageStockAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptDamageStockByItem
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

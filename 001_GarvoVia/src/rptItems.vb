@@ -1,0 +1,3 @@
+Public Class rptItems
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

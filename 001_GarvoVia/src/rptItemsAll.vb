@@ -1,0 +1,3 @@
+Public Class rptItemsAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

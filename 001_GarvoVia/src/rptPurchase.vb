@@ -1,0 +1,3 @@
+Public Class rptPurchase
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

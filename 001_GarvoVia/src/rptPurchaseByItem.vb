@@ -1,0 +1,3 @@
+Public Class rptPurchaseByItem
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

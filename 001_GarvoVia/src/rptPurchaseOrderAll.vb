@@ -1,0 +1,3 @@
+Public Class rptPurchaseOrderAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseReturn
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseReturnAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseReturnByItem
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

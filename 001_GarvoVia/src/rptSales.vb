@@ -1,0 +1,3 @@
+Public Class rptSales
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptSalesAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptSalesByItem
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptSalesReturnAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

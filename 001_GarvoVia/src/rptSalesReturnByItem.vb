@@ -1,0 +1,3 @@
+Public Class rptSalesReturnByItem
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

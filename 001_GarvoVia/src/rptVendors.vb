@@ -1,0 +1,3 @@
+Public Class rptVendors
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptVendorsAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class
