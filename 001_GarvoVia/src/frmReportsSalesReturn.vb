@@ -136,7 +136,7 @@ Public Class frmReportsSalesReturn
         Dim cr As rptSalesReturnByItem
         cr = New rptSalesReturnByItem
         cr.SetDataSource(ds)
-        frmReportsViewerSalesReturnByItem.CrystalReportViewer2.ReportSource = cr
+        frmReportsViewerSalesReturnByItem.CrystalReportViewer1.ReportSource = cr
         frmReportsViewerSalesReturnByItem.MdiParent = frmMain
         frmReportsViewerSalesReturnByItem.Show()
         cn.Close()
