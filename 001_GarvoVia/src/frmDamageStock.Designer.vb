@@ -44,8 +44,8 @@ Partial Class frmDamageStock
         Me.DescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.EnteredByDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DamageStockBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.PharmacyDataSet1 = New GarvoVia.PharmacyDataSet1()
-        Me.DamageStockTableAdapter = New GarvoVia.PharmacyDataSet1TableAdapters.DamageStockTableAdapter()
+        Me.PharmacyDataSet1 = New GarvoVia.PharmacyDataSet()
+        Me.DamageStockTableAdapter = New GarvoVia.PharmacyDataSetTableAdapters.DamageStockTableAdapter()
         Me.ToolStrip1.SuspendLayout()
         CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DamageStockBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -251,9 +251,9 @@ Partial Class frmDamageStock
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
     Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
-    Friend WithEvents PharmacyDataSet1 As GarvoVia.PharmacyDataSet1
+    Friend WithEvents PharmacyDataSet1 As GarvoVia.PharmacyDataSet
     Friend WithEvents DamageStockBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DamageStockTableAdapter As GarvoVia.PharmacyDataSet1TableAdapters.DamageStockTableAdapter
+    Friend WithEvents DamageStockTableAdapter As GarvoVia.PharmacyDataSetTableAdapters.DamageStockTableAdapter
     Friend WithEvents AdjustmentIdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents AdjustmentDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

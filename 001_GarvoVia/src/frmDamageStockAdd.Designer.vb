@@ -42,8 +42,8 @@ Partial Class frmDamageStockAdd
         Me.Qty = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Reason = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ItemsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.PharmacyDataSet1 = New GarvoVia.PharmacyDataSet1
-        Me.ItemsTableAdapter = New GarvoVia.PharmacyDataSet1TableAdapters.ItemsTableAdapter
+        Me.PharmacyDataSet1 = New GarvoVia.PharmacyDataSet
+        Me.ItemsTableAdapter = New GarvoVia.PharmacyDataSetTableAdapters.ItemsTableAdapter
         Me.txtItemNo = New System.Windows.Forms.TextBox
         Me.Label5 = New System.Windows.Forms.Label
         Me.txtQtyDamage = New System.Windows.Forms.TextBox
@@ -659,9 +659,9 @@ Partial Class frmDamageStockAdd
     Friend WithEvents txtEnteredBy As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
-    Friend WithEvents PharmacyDataSet1 As GarvoVia.PharmacyDataSet1
+    Friend WithEvents PharmacyDataSet1 As GarvoVia.PharmacyDataSet
     Friend WithEvents ItemsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ItemsTableAdapter As GarvoVia.PharmacyDataSet1TableAdapters.ItemsTableAdapter
+    Friend WithEvents ItemsTableAdapter As GarvoVia.PharmacyDataSetTableAdapters.ItemsTableAdapter
     Friend WithEvents ItemNo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MedicineName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Qty As System.Windows.Forms.DataGridViewTextBoxColumn
