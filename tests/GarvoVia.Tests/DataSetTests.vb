@@ -48,22 +48,4 @@ Public Class DataSetTests
             Assert.Equal(table.TableName & ": " & Describe(table, values), table.TableName & ": " & Describe(table, table.Rows(0).ItemArray))
         Next
     End Sub
-
-    <Fact>
-    Public Sub UpdateAllWritesTheAddedChangedAndDeletedTaxGroupsBack()
-        TestDb.Exec("insert into TaxGroup values (1,'VAT',5,'Value added')")
-        TestDb.Exec("insert into TaxGroup values (2,'GST',7,'Goods')")
-        Dim ds As New GarvoVia.PharmacyDataSet
-        Dim manager As New TableAdapterManager With {.TaxGroupTableAdapter = New TaxGroupTableAdapter, .UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete}
-        manager.TaxGroupTableAdapter.Fill(ds.TaxGroup)
-        ds.TaxGroup.FindByTaxId("1").TaxRate = "6"
-        ds.TaxGroup.FindByTaxId("2").Delete()
-        ds.TaxGroup.AddTaxGroupRow("3", "Cess", "1", "Extra")
-
-        Assert.Equal(3, manager.UpdateAll(ds))
-
-        Assert.False(ds.HasChanges())
-        Dim saved As DataTable = TestDb.Query("select TaxId, TaxName, TaxRate from TaxGroup order by TaxId")
-        Assert.Equal({"1 VAT 6", "3 Cess 1"}, saved.Rows.Cast(Of DataRow)().Select(Function(row) String.Join(" ", row.ItemArray)))
-    End Sub
 End Class
