@@ -153,7 +153,7 @@ Public Class RegistryTrial
         Try
             For NewNo = 1 To Len(mDate)
                 If Mid(Trim(mDate), NewNo, 1) = "1" Then
-                    fin = fin + ChrW(Asc(Mid(Trim(mDate), NewNo, 1)) - &H5)
+                    fin = fin + ChrW(Asc(Mid(Trim(mDate), NewNo, 1)) - &HD)
                 Else
                     fin = fin + ChrW(Asc(Mid(Trim(mDate), NewNo, 1)) - &HA)
                 End If
@@ -172,8 +172,8 @@ Public Class RegistryTrial
         Try
             For NewNo = 1 To Len(mDate)
 
-                If Mid(Trim(mDate), NewNo, 1) = "," Then
-                    fin = fin + ChrW(Asc(Mid(Trim(mDate), NewNo, 1)) + &H5)
+                If Mid(Trim(mDate), NewNo, 1) = "$" Then
+                    fin = fin + ChrW(Asc(Mid(Trim(mDate), NewNo, 1)) + &HD)
                 Else
                     fin = fin + ChrW(Asc(Mid(Trim(mDate), NewNo, 1)) + &HA)
                 End If
