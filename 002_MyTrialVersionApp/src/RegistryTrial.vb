@@ -101,7 +101,7 @@ Public Class RegistryTrial
             strMonth = mdtTodays.Substring(3, 2)
             If strBelvolix > strMonth Then
 
-                If (Last = mdtTodays) Or (First > mdtTodays) Then
+                If (Last = mdtTodays) Or (Date.ParseExact(First, "dd/MM/yyyy", Nothing) > Today) Then
                     Return "Sorry,Your trial period is over!!Please purchase this software."
 
                 Else
@@ -121,7 +121,7 @@ Public Class RegistryTrial
                 End If
 
             Else
-                If (Last = mdtTodays) Or (Last < mdtTodays) Or (First > mdtTodays) Then
+                If (Last = mdtTodays) Or (Date.ParseExact(Last, "dd/MM/yyyy", Nothing) < Today) Or (Date.ParseExact(First, "dd/MM/yyyy", Nothing) > Today) Then
                     Return "Sorry,Your trial period is over!!Please purchase this software."
                 Else
 
@@ -239,7 +239,7 @@ Public Class RegistryTrial
                 Return "You have change some module,you are un-authorised to use the application."
             End If
             regValueTodays = Format(Today, "dd/MM/yyyy") + ";" + Format(TimeOfDay, "hh:mm:ss tt")
-            If regValueTodays < funcDecrpt_Date(RegSystem_UsedString) Then
+            If Date.ParseExact(regValueTodays, "dd/MM/yyyy;hh:mm:ss tt", Nothing) < Date.ParseExact(funcDecrpt_Date(RegSystem_UsedString), "dd/MM/yyyy;hh:mm:ss tt", Nothing) Then
                 Return "You have change your system Date mannually,you are un-authorised to use the application."
             End If
 
