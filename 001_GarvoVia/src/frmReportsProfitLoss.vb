@@ -62,7 +62,7 @@ Public Class frmReportsProfitLoss
                 conn.Open()
             End If
 
-            str = "Select SUM(CostPrice) as 'Sum' from Items"
+            str = "Select SUM(StockValue) as 'Sum' from Items"
             Dim daStock As New OleDbDataAdapter(str, conn)
             Dim dtStock As New DataTable
             daStock.Fill(dtStock)
