@@ -24,9 +24,17 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuickLaunchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesReturnsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchasesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseReturnsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ItemsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DamageStockReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProfitAndLossReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ActivateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LicenceInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ValidateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -41,7 +49,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.LicenceToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.LicenceToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1028, 24)
@@ -62,6 +70,47 @@ Partial Class frmMain
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Text = "E&xit"
+        '
+        'ReportsToolStripMenuItem
+        '
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalesReportToolStripMenuItem, Me.SalesReturnsReportToolStripMenuItem, Me.PurchasesReportToolStripMenuItem, Me.PurchaseReturnsReportToolStripMenuItem, Me.ItemsReportToolStripMenuItem, Me.DamageStockReportToolStripMenuItem, Me.ProfitAndLossReportToolStripMenuItem})
+        Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
+        Me.ReportsToolStripMenuItem.Text = "&Reports"
+        '
+        'SalesReportToolStripMenuItem
+        '
+        Me.SalesReportToolStripMenuItem.Name = "SalesReportToolStripMenuItem"
+        Me.SalesReportToolStripMenuItem.Text = "&Sales"
+        '
+        'SalesReturnsReportToolStripMenuItem
+        '
+        Me.SalesReturnsReportToolStripMenuItem.Name = "SalesReturnsReportToolStripMenuItem"
+        Me.SalesReturnsReportToolStripMenuItem.Text = "Sales &Returns"
+        '
+        'PurchasesReportToolStripMenuItem
+        '
+        Me.PurchasesReportToolStripMenuItem.Name = "PurchasesReportToolStripMenuItem"
+        Me.PurchasesReportToolStripMenuItem.Text = "&Purchases"
+        '
+        'PurchaseReturnsReportToolStripMenuItem
+        '
+        Me.PurchaseReturnsReportToolStripMenuItem.Name = "PurchaseReturnsReportToolStripMenuItem"
+        Me.PurchaseReturnsReportToolStripMenuItem.Text = "Purchase R&eturns"
+        '
+        'ItemsReportToolStripMenuItem
+        '
+        Me.ItemsReportToolStripMenuItem.Name = "ItemsReportToolStripMenuItem"
+        Me.ItemsReportToolStripMenuItem.Text = "&Items"
+        '
+        'DamageStockReportToolStripMenuItem
+        '
+        Me.DamageStockReportToolStripMenuItem.Name = "DamageStockReportToolStripMenuItem"
+        Me.DamageStockReportToolStripMenuItem.Text = "&Damage Stock"
+        '
+        'ProfitAndLossReportToolStripMenuItem
+        '
+        Me.ProfitAndLossReportToolStripMenuItem.Name = "ProfitAndLossReportToolStripMenuItem"
+        Me.ProfitAndLossReportToolStripMenuItem.Text = "Profit and &Loss"
         '
         'LicenceToolStripMenuItem
         '
@@ -150,9 +199,17 @@ Partial Class frmMain
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuickLaunchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesReturnsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchasesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseReturnsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DamageStockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProfitAndLossReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ActivateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LicenceInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ValidateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

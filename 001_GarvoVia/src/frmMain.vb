@@ -21,6 +21,41 @@ Public Class frmMain
         Me.Close()
     End Sub
 
+    Private Sub SalesReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesReportToolStripMenuItem.Click
+        frmReportsSales.MdiParent = Me
+        frmReportsSales.Show()
+    End Sub
+
+    Private Sub SalesReturnsReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesReturnsReportToolStripMenuItem.Click
+        frmReportsSalesReturn.MdiParent = Me
+        frmReportsSalesReturn.Show()
+    End Sub
+
+    Private Sub PurchasesReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchasesReportToolStripMenuItem.Click
+        frmReportsPurchase.MdiParent = Me
+        frmReportsPurchase.Show()
+    End Sub
+
+    Private Sub PurchaseReturnsReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnsReportToolStripMenuItem.Click
+        frmReportsPurchaseReturn.MdiParent = Me
+        frmReportsPurchaseReturn.Show()
+    End Sub
+
+    Private Sub ItemsReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemsReportToolStripMenuItem.Click
+        frmReportsItem.MdiParent = Me
+        frmReportsItem.Show()
+    End Sub
+
+    Private Sub DamageStockReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockReportToolStripMenuItem.Click
+        frmReportsDamageStock.MdiParent = Me
+        frmReportsDamageStock.Show()
+    End Sub
+
+    Private Sub ProfitAndLossReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitAndLossReportToolStripMenuItem.Click
+        frmReportsProfitLoss.MdiParent = Me
+        frmReportsProfitLoss.Show()
+    End Sub
+
     Private Sub ActivateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivateToolStripMenuItem.Click
         frmActivate.ShowDialog()
     End Sub
