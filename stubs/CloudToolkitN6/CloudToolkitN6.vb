@@ -94,7 +94,19 @@ Namespace Global.CloudToolkitN6
             Public Property ClickedColors_3 As System.Drawing.Color
             Public Property ClickedColors_4 As System.Drawing.Color
             Public Property NormalColors_1 As System.Drawing.Color
+            Private normalColor2 As System.Drawing.Color
+
+            ''' <summary>Also the button's face, so that its text (often white) can be read.</summary>
             Public Property NormalColors_2 As System.Drawing.Color
+                Get
+                    Return normalColor2
+                End Get
+                Set(ByVal value As System.Drawing.Color)
+                    normalColor2 = value
+                    BackColor = value
+                End Set
+            End Property
+
             Public Property NormalColors_3 As System.Drawing.Color
             Public Property NormalColors_4 As System.Drawing.Color
         End Class
