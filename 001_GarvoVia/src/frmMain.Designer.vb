@@ -24,10 +24,12 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TransactionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuickLaunchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DamageStockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReturnsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchasesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -49,7 +51,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.LicenceToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.TransactionsToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.LicenceToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1028, 24)
@@ -70,6 +72,17 @@ Partial Class frmMain
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Text = "E&xit"
+        '
+        'TransactionsToolStripMenuItem
+        '
+        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DamageStockToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem.Name = "TransactionsToolStripMenuItem"
+        Me.TransactionsToolStripMenuItem.Text = "&Transactions"
+        '
+        'DamageStockToolStripMenuItem
+        '
+        Me.DamageStockToolStripMenuItem.Name = "DamageStockToolStripMenuItem"
+        Me.DamageStockToolStripMenuItem.Text = "&Damage Stock"
         '
         'ReportsToolStripMenuItem
         '
@@ -199,10 +212,12 @@ Partial Class frmMain
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransactionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuickLaunchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DamageStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SalesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SalesReturnsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchasesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
