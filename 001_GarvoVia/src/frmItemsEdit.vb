@@ -36,7 +36,7 @@ Public Class frmItemsEdit
     End Sub
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Try
-            txtExpiryDate.Text = Val(CDbl(txtCostPrice.Text) * CDbl(txtQtyAvailable.Text))
+            txtStockValue.Text = Val(CDbl(txtCostPrice.Text) * CDbl(txtQtyAvailable.Text))
         Catch ex As Exception
 
         End Try
