@@ -21,6 +21,11 @@ Public Class frmMain
         Me.Close()
     End Sub
 
+    Private Sub ItemsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemsToolStripMenuItem.Click
+        frmItems.MdiParent = Me
+        frmItems.Show()
+    End Sub
+
     Private Sub DamageStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockToolStripMenuItem.Click
         frmDamageStock.MdiParent = Me
         frmDamageStock.Show()
