@@ -139,6 +139,14 @@ Public MustInherit Class FormsTest
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        ' The default instances too: a dialog closed after ShowDialog is not disposed, and would
+        ' keep its connection to this test's database.
+        Dim instances As Object = MyProject.Forms
+        For Each field As FieldInfo In instances.GetType().GetFields().Where(Function(f) GetType(Form).IsAssignableFrom(f.FieldType))
+            Dim f As Form = CType(field.GetValue(instances), Form)
+            If f IsNot Nothing Then f.Dispose()
+            field.SetValue(instances, Nothing)
+        Next
         Ui.Pump(50)
         If Dialogs.Errors.Count > 0 Then Throw New AggregateException(Dialogs.Errors)
     End Sub
