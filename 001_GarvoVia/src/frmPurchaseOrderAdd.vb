@@ -124,7 +124,7 @@ Public Class frmPurchaseOrderAdd
         txtItemNo.Text = dgrdSelectItems.Item(0, index).Value
         txtMedicineName.Text = dgrdSelectItems.Item(2, index).Value
 
-        txtQtyInStock.Text = dgrdSelectItems.Item(7, index).Value
+        txtQtyInStock.Text = dgrdSelectItems.Item(6, index).Value
         dgrdSelectItems.Visible = False
     End Sub
 
