@@ -31,6 +31,8 @@ Partial Class frmMain
         Me.QuickLaunchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ItemsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchasesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseOrdersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DamageStockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReturnsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -88,9 +90,19 @@ Partial Class frmMain
         '
         'TransactionsToolStripMenuItem
         '
-        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DamageStockToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PurchasesToolStripMenuItem, Me.PurchaseOrdersToolStripMenuItem, Me.DamageStockToolStripMenuItem})
         Me.TransactionsToolStripMenuItem.Name = "TransactionsToolStripMenuItem"
         Me.TransactionsToolStripMenuItem.Text = "&Transactions"
+        '
+        'PurchasesToolStripMenuItem
+        '
+        Me.PurchasesToolStripMenuItem.Name = "PurchasesToolStripMenuItem"
+        Me.PurchasesToolStripMenuItem.Text = "&Purchases"
+        '
+        'PurchaseOrdersToolStripMenuItem
+        '
+        Me.PurchaseOrdersToolStripMenuItem.Name = "PurchaseOrdersToolStripMenuItem"
+        Me.PurchaseOrdersToolStripMenuItem.Text = "Purchase &Orders"
         '
         'DamageStockToolStripMenuItem
         '
@@ -232,6 +244,8 @@ Partial Class frmMain
     Friend WithEvents QuickLaunchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchasesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseOrdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DamageStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SalesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SalesReturnsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -26,6 +26,16 @@ Public Class frmMain
         frmItems.Show()
     End Sub
 
+    Private Sub PurchasesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchasesToolStripMenuItem.Click
+        frmPurchase.MdiParent = Me
+        frmPurchase.Show()
+    End Sub
+
+    Private Sub PurchaseOrdersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrdersToolStripMenuItem.Click
+        frmPurchaseOrder.MdiParent = Me
+        frmPurchaseOrder.Show()
+    End Sub
+
     Private Sub DamageStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockToolStripMenuItem.Click
         frmDamageStock.MdiParent = Me
         frmDamageStock.Show()
