@@ -241,8 +241,7 @@ Public Class frmVendors
             frmReportsViewerVendorsAll.CrystalReportViewer1.ReportSource = crpt
 
             frmReportsViewerVendorsAll.MdiParent = frmMain
-            ' ShowDialog blocks, so the local connection closes only after the viewer is closed.
-            frmReportsViewerVendorsAll.ShowDialog()
+            frmReportsViewerVendorsAll.Show()
 
             conn.Close()
 
