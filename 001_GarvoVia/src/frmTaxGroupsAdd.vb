@@ -1,0 +1,47 @@
+Imports System.Data.OleDb
+Public Class frmTaxGroupsAdd
+    Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+    Dim str As String
+    Sub clearAllFields()
+        On Error Resume Next
+        Dim o As Object
+        For Each o In Me.Controls
+            If TypeOf o Is TextBox Or TypeOf o Is ComboBox Then
+                o.Text = ""
+            End If
+        Next
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If MsgBox(frmQuickLaunch.lblFullName.Text + ", Are You Sure To Save The Record", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                If conn.State = ConnectionState.Closed Then
+                    conn.Open()
+                End If
+                str = "Insert into TaxGroup values(?,?,?,?)"
+                Dim cmd As New OleDbCommand(str, conn)
+                cmd.Parameters.AddWithValue("@TaxId", txtTaxId.Text)
+                cmd.Parameters.AddWithValue("@TaxName", txtName.Text)
+                cmd.Parameters.AddWithValue("@TaxRate", txtRate.Text)
+                cmd.Parameters.AddWithValue("@Description", txtAdditionalNotes.Text)
+                cmd.ExecuteNonQuery()
+                MsgBox("Records Added Successfully", MsgBoxStyle.Information, "GarvoVia")
+                frmTaxGroups.TaxGroupTableAdapter.Fill(frmTaxGroups.PharmacyDataSet.TaxGroup)
+                clearAllFields()
+                Me.Close()
+            Else
+                MsgBox("Process Was Cancelled!!", MsgBoxStyle.Exclamation, "GarvoVia")
+                clearAllFields()
+                Me.Close()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "GarvoVia")
+        End Try
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        If MsgBox("" + frmQuickLaunch.lblFullName.Text + ", Are You Sure To Close " + Me.Text + " ?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
+End Class
