@@ -29,10 +29,15 @@ Partial Class frmMain
         Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuickLaunchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StoreInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UserAccountsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ItemsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TaxGroupsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchasesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchaseOrdersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseReturnsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DamageStockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReturnsReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -63,7 +68,7 @@ Partial Class frmMain
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QuickLaunchToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QuickLaunchToolStripMenuItem, Me.StoreInfoToolStripMenuItem, Me.UserAccountsToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Text = "&File"
         '
@@ -72,6 +77,16 @@ Partial Class frmMain
         Me.QuickLaunchToolStripMenuItem.Name = "QuickLaunchToolStripMenuItem"
         Me.QuickLaunchToolStripMenuItem.Text = "&Quick Launch"
         '
+        'StoreInfoToolStripMenuItem
+        '
+        Me.StoreInfoToolStripMenuItem.Name = "StoreInfoToolStripMenuItem"
+        Me.StoreInfoToolStripMenuItem.Text = "&Store Info"
+        '
+        'UserAccountsToolStripMenuItem
+        '
+        Me.UserAccountsToolStripMenuItem.Name = "UserAccountsToolStripMenuItem"
+        Me.UserAccountsToolStripMenuItem.Text = "&User Accounts"
+        '
         'ExitToolStripMenuItem
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
@@ -79,7 +94,7 @@ Partial Class frmMain
         '
         'MastersToolStripMenuItem
         '
-        Me.MastersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ItemsToolStripMenuItem})
+        Me.MastersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ItemsToolStripMenuItem, Me.VendorsToolStripMenuItem, Me.TaxGroupsToolStripMenuItem})
         Me.MastersToolStripMenuItem.Name = "MastersToolStripMenuItem"
         Me.MastersToolStripMenuItem.Text = "&Masters"
         '
@@ -88,9 +103,19 @@ Partial Class frmMain
         Me.ItemsToolStripMenuItem.Name = "ItemsToolStripMenuItem"
         Me.ItemsToolStripMenuItem.Text = "&Items"
         '
+        'VendorsToolStripMenuItem
+        '
+        Me.VendorsToolStripMenuItem.Name = "VendorsToolStripMenuItem"
+        Me.VendorsToolStripMenuItem.Text = "&Vendors"
+        '
+        'TaxGroupsToolStripMenuItem
+        '
+        Me.TaxGroupsToolStripMenuItem.Name = "TaxGroupsToolStripMenuItem"
+        Me.TaxGroupsToolStripMenuItem.Text = "Ta&x Groups"
+        '
         'TransactionsToolStripMenuItem
         '
-        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PurchasesToolStripMenuItem, Me.PurchaseOrdersToolStripMenuItem, Me.DamageStockToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PurchasesToolStripMenuItem, Me.PurchaseOrdersToolStripMenuItem, Me.PurchaseReturnsToolStripMenuItem, Me.DamageStockToolStripMenuItem})
         Me.TransactionsToolStripMenuItem.Name = "TransactionsToolStripMenuItem"
         Me.TransactionsToolStripMenuItem.Text = "&Transactions"
         '
@@ -103,6 +128,11 @@ Partial Class frmMain
         '
         Me.PurchaseOrdersToolStripMenuItem.Name = "PurchaseOrdersToolStripMenuItem"
         Me.PurchaseOrdersToolStripMenuItem.Text = "Purchase &Orders"
+        '
+        'PurchaseReturnsToolStripMenuItem
+        '
+        Me.PurchaseReturnsToolStripMenuItem.Name = "PurchaseReturnsToolStripMenuItem"
+        Me.PurchaseReturnsToolStripMenuItem.Text = "Purchase R&eturns"
         '
         'DamageStockToolStripMenuItem
         '
@@ -242,10 +272,15 @@ Partial Class frmMain
     Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuickLaunchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StoreInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserAccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaxGroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchasesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchaseOrdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseReturnsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DamageStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SalesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SalesReturnsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

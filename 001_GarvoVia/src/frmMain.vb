@@ -17,6 +17,16 @@ Public Class frmMain
         frmQuickLaunch.Show()
     End Sub
 
+    Private Sub StoreInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StoreInfoToolStripMenuItem.Click
+        frmStoreInfo.MdiParent = Me
+        frmStoreInfo.Show()
+    End Sub
+
+    Private Sub UserAccountsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserAccountsToolStripMenuItem.Click
+        frmUserAccount.MdiParent = Me
+        frmUserAccount.Show()
+    End Sub
+
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
@@ -24,6 +34,16 @@ Public Class frmMain
     Private Sub ItemsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemsToolStripMenuItem.Click
         frmItems.MdiParent = Me
         frmItems.Show()
+    End Sub
+
+    Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsToolStripMenuItem.Click
+        frmVendors.MdiParent = Me
+        frmVendors.Show()
+    End Sub
+
+    Private Sub TaxGroupsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxGroupsToolStripMenuItem.Click
+        frmTaxGroups.MdiParent = Me
+        frmTaxGroups.Show()
     End Sub
 
     Private Sub PurchasesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchasesToolStripMenuItem.Click
@@ -34,6 +54,11 @@ Public Class frmMain
     Private Sub PurchaseOrdersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrdersToolStripMenuItem.Click
         frmPurchaseOrder.MdiParent = Me
         frmPurchaseOrder.Show()
+    End Sub
+
+    Private Sub PurchaseReturnsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnsToolStripMenuItem.Click
+        frmPurchaseReturn.MdiParent = Me
+        frmPurchaseReturn.Show()
     End Sub
 
     Private Sub DamageStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockToolStripMenuItem.Click
