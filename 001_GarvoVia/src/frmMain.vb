@@ -12,6 +12,19 @@ Public Class frmMain
         frmLogin.Close()
     End Sub
 
+    ''' <summary>
+    ''' Mono lays a ToolStripTextBox out zero pixels wide; a minimum width keeps the screens'
+    ''' search boxes on their tool bars in sight.
+    ''' </summary>
+    Private Sub frmMain_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+        If ActiveMdiChild Is Nothing Then Exit Sub
+        For Each bar As ToolStrip In ActiveMdiChild.Controls.OfType(Of ToolStrip)()
+            For Each box As ToolStripTextBox In bar.Items.OfType(Of ToolStripTextBox)()
+                box.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
+            Next
+        Next
+    End Sub
+
     Private Sub QuickLaunchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickLaunchToolStripMenuItem.Click
         frmQuickLaunch.MdiParent = Me
         frmQuickLaunch.Show()

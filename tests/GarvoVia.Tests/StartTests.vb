@@ -97,4 +97,22 @@ Public Class StartTests
         Forms.frmMain.Close()
         Assert.True(loginForm.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub TheMenuOpensEachScreenInsideTheMainWindowWithItsSearchBoxesInSight()
+        LogIn("admin", "admin")
+        Dim main = Forms.frmMain
+        ' Mono adds a maximized child's window menu to the menu bar: those items have no name.
+        Dim entries = main.MenuStrip1.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)()) _
+            .Where(Function(i) i.Name <> "" AndAlso i IsNot main.ExitToolStripMenuItem AndAlso i IsNot main.ActivateToolStripMenuItem AndAlso i IsNot main.ValidateToolStripMenuItem).ToList()
+        For Each entry In entries
+            entry.PerformClick()
+            Ui.Pump(50)
+            Assert.True(main.ActiveMdiChild IsNot Nothing AndAlso main.ActiveMdiChild.Visible, entry.Text)
+            For Each box In main.ActiveMdiChild.Controls.OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.OfType(Of ToolStripTextBox)())
+                Assert.True(box.Width > 0, entry.Text & ": " & box.Name)
+            Next
+        Next
+        Assert.Empty(Dialogs.Messages)
+    End Sub
 End Class
