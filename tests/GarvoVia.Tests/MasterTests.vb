@@ -1,0 +1,105 @@
+Imports System.Reflection
+
+''' <summary>The master screens: customers, customer types, item types and manufacturers.</summary>
+Public Class MasterTests
+    Inherits FormsTest
+
+    Public Sub New()
+        Dialogs.Answer = DialogResult.Yes
+    End Sub
+
+    ''' <summary>Raises a control's event as a user's click, double-click or key would (OnX is protected).</summary>
+    Private Shared Sub Raise(ByVal control As Control, ByVal name As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Clicks the grid's row, and double-clicks it when asked.</summary>
+    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal doubleClick As Boolean = False)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Raise(grid, "OnClick", EventArgs.Empty)
+        If doubleClick Then Raise(grid, "OnDoubleClick", EventArgs.Empty)
+        Ui.Pump(100)
+    End Sub
+
+    ''' <summary>Logs in and opens the screen inside the main window, as its menu entry does.</summary>
+    Private Shared Sub Open(ByVal screen As Form)
+        Dim login = MyProject.Forms.frmLogin
+        login.Show()
+        login.txtUserName.Text = "admin"
+        login.txtPassword.Text = "admin"
+        login.btnLogin.PerformClick()
+        screen.MdiParent = MyProject.Forms.frmMain
+        screen.Show()
+        Ui.Pump(200)
+    End Sub
+
+    Private Shared Sub Search(ByVal box As ToolStripTextBox, ByVal text As String)
+        box.Text = text
+        Raise(box.TextBox, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    Private Shared Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub CustomersAreAddedWithTheNextNumberListedSearchedEditedDeletedAndPrinted()
+        TestDb.Exec("insert into CustomerTypes values ('Retail',''), ('Wholesale','')")
+        Dim screen = MyProject.Forms.frmCustomers
+        Open(screen)
+        Dim offered As New List(Of String)
+        For Each name As String In {"Ann", "Bob"}
+            Dim n As String = name
+            Dialogs.WhenShown(Of GarvoVia.frmCustomersAdd)(
+                Sub(f)
+                    offered.Add(f.txtCustomerNo.Text)
+                    f.cmbCustomerTypes.Text = If(n = "Ann", "Retail", "Wholesale")
+                    f.txtName.Text = n
+                    f.txtAddress.Text = "Road 1"
+                    f.txtCity.Text = If(n = "Ann", "Springfield", "Shelbyville")
+                    f.txtState.Text = "State"
+                    f.txtZip.Text = "12345"
+                    f.txtCountry.Text = "Country"
+                    f.txtPhoneNo.Text = "555"
+                    f.btnSave.PerformClick()
+                End Sub)
+            screen.btnAddNew.PerformClick()
+        Next
+        Assert.Equal({"10001", "10002"}, offered)
+        Assert.Equal({"Ann", "Bob"}, Column(screen.dgrdCustomers, 2))
+        Assert.Equal("Wholesale", TestDb.Query("select CustomerTypes from Customer where CustomerNo=10002").Rows(0)(0))
+
+        Search(screen.txtItemNo, "10002")
+        Assert.Equal({"Bob"}, Column(screen.dgrdCustomers, 2))
+        Search(screen.txtSalesDate, "Ann")
+        Assert.Equal({"10001"}, Column(screen.dgrdCustomers, 0))
+        Search(screen.txtCity, "Shelbyville")
+        Assert.Equal({"Bob"}, Column(screen.dgrdCustomers, 2))
+        screen.btnShowAll.PerformClick()
+        Assert.Equal({"Ann", "Bob"}, Column(screen.dgrdCustomers, 2))
+
+        Dim shown As String = ""
+        Dialogs.WhenShown(Of GarvoVia.frmCustomersEdit)(
+            Sub(f)
+                shown = f.txtName.Text & "/" & f.cmbCustomerTypes.Text
+                f.cmbCustomerTypes.Text = "Retail"
+                f.txtName.Text = "Bobby"
+                f.btnSave.PerformClick()
+            End Sub)
+        Pick(screen.dgrdCustomers, 1, True)
+        Assert.Equal("Bob/Wholesale", shown)
+        Dim row = TestDb.Query("select CustomerTypes, CustomerName, City from Customer where CustomerNo=10002").Rows(0)
+        Assert.Equal({"Retail", "Bobby", "Shelbyville"}, row.ItemArray)
+
+        screen.PrintAllToolStripMenuItem.PerformClick()
+        Pick(screen.dgrdCustomers, 0)
+        screen.PrintSelectedToolStripMenuItem.PerformClick()
+        Ui.Pump(200)
+        Assert.Equal({"Ann", "Bobby"}, Column(MyProject.Forms.frmReportsViewerCustomerAll.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single(), 2))
+        Assert.Equal({"Ann"}, Column(MyProject.Forms.frmReportsViewerCustomer.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single(), 2))
+
+        screen.btnDelete.PerformClick()
+        Assert.Equal({"10002"}, TestDb.Query("select CustomerNo from Customer").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Contains("Store Manager, Are You Sure To Delete Ann Record?", Dialogs.Messages)
+    End Sub
+End Class
