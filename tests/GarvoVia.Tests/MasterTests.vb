@@ -102,4 +102,39 @@ Public Class MasterTests
         Assert.Equal({"10002"}, TestDb.Query("select CustomerNo from Customer").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
         Assert.Contains("Store Manager, Are You Sure To Delete Ann Record?", Dialogs.Messages)
     End Sub
+
+    <Fact>
+    Public Sub CustomerTypesAreAddedListedEditedByTheirNameAndDeleted()
+        Dim screen = MyProject.Forms.frmCustomerTypes
+        Open(screen)
+        For Each name As String In {"Retail", "Wholesale"}
+            Dim n As String = name
+            Dialogs.WhenShown(Of GarvoVia.frmCustomerTypesAdd)(
+                Sub(f)
+                    f.txtName.Text = n
+                    f.txtAdditionalNotes.Text = n & " buyers"
+                    f.btnSave.PerformClick()
+                End Sub)
+            screen.btnAddNew.PerformClick()
+        Next
+        Assert.Equal({"Retail", "Wholesale"}, Column(screen.dgrdCustomerTypes, 0))
+
+        Dim shown As String = ""
+        Dialogs.WhenShown(Of GarvoVia.frmCustomerTypesEdit)(
+            Sub(f)
+                shown = f.txtName.Text & "/" & f.txtAdditionalNotes.Text
+                f.txtName.Text = "Trade"
+                f.txtAdditionalNotes.Text = "Shops"
+                f.btnSave.PerformClick()
+            End Sub)
+        Pick(screen.dgrdCustomerTypes, 1, True)
+        Assert.Equal("Wholesale/Wholesale buyers", shown)
+        Assert.Equal({"Retail", "Trade"}, Column(screen.dgrdCustomerTypes, 0))
+        Assert.Equal("Shops", TestDb.Query("select AdditionalNotes from CustomerTypes where CustomerTypes='Trade'").Rows(0)(0))
+
+        Pick(screen.dgrdCustomerTypes, 0)
+        screen.btnDelete.PerformClick()
+        Assert.Equal({"Trade"}, Column(screen.dgrdCustomerTypes, 0))
+        Assert.Equal(1, TestDb.Query("select * from CustomerTypes").Rows.Count)
+    End Sub
 End Class
