@@ -137,4 +137,50 @@ Public Class MasterTests
         Assert.Equal({"Trade"}, Column(screen.dgrdCustomerTypes, 0))
         Assert.Equal(1, TestDb.Query("select * from CustomerTypes").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub ItemTypesAreAddedWithTheIdAfterTheHighestListedSearchedEditedAndDeleted()
+        TestDb.Exec("insert into ItemTypes values (10001,'Capsule','-')")
+        Dim screen = MyProject.Forms.frmItemTypes
+        Open(screen)
+        Dim offered As New List(Of String)
+        For Each name As String In {"Tablet", "Syrup"}
+            Dim n As String = name
+            Dialogs.WhenShown(Of GarvoVia.frmItemTypesAdd)(
+                Sub(f)
+                    offered.Add(f.txtItemTypeId.Text)
+                    f.txtName.Text = n
+                    f.txtAdditionalNotes.Text = "-"
+                    f.btnSave.PerformClick()
+                End Sub)
+            screen.btnAddNew.PerformClick()
+        Next
+        Assert.Equal({"10002", "10003"}, offered)
+        Assert.Equal({"Capsule", "Tablet", "Syrup"}, Column(screen.dgrdItemTypes, 1))
+
+        Search(screen.txtItemTypeId, "10003")
+        Assert.Equal({"Syrup"}, Column(screen.dgrdItemTypes, 1))
+        Search(screen.txtName, "Tablet")
+        Assert.Equal({"10002"}, Column(screen.dgrdItemTypes, 0))
+        screen.btnShowAll.PerformClick()
+        Assert.Equal({"Capsule", "Tablet", "Syrup"}, Column(screen.dgrdItemTypes, 1))
+
+        Dim shown As String = ""
+        Dialogs.WhenShown(Of GarvoVia.frmItemTypesEdit)(
+            Sub(f)
+                shown = f.txtItemTypeId.Text & "/" & f.txtName.Text
+                f.txtName.Text = "Liquid"
+                f.txtAdditionalNotes.Text = "Bottles"
+                f.btnSave.PerformClick()
+            End Sub)
+        Pick(screen.dgrdItemTypes, 2, True)
+        Assert.Equal("10003/Syrup", shown)
+        Assert.Equal({10003L, "Liquid", "Bottles"}, TestDb.Query("select * from ItemTypes where ItemTypesId=10003").Rows(0).ItemArray)
+
+        Pick(screen.dgrdItemTypes, 0)
+        screen.btnDelete.PerformClick()
+        screen.btnShowAll.PerformClick()
+        Assert.Equal({"Tablet", "Liquid"}, Column(screen.dgrdItemTypes, 1))
+        Assert.Equal(2, TestDb.Query("select * from ItemTypes").Rows.Count)
+    End Sub
 End Class
