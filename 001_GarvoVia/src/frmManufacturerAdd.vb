@@ -1,0 +1,35 @@
+Imports System.Data.OleDb
+Public Class frmManufacturerAdd
+    Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+    Dim str As String
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are you Sure TO Save The Records ?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+                If conn.State = ConnectionState.Closed Then conn.Open()
+                str = "insert into Manufacturer values (?,?,?)"
+                Dim cmd As New OleDbCommand(str, conn)
+                cmd.Parameters.AddWithValue("?", txtCustomerNo.Text)
+                cmd.Parameters.AddWithValue("?", txtName.Text)
+                cmd.Parameters.AddWithValue("?", txtCity.Text)
+                cmd.ExecuteNonQuery()
+                MsgBox("Records Added Successfully", MsgBoxStyle.Information, "GarvoVia")
+                frmManufacturer.ManufacturerTableAdapter.Fill(frmManufacturer.PharmacyDataSet.Manufacturer)
+                For Each c As Control In Me.Controls
+                    If TypeOf c Is TextBox Then c.Text = ""
+                Next
+                Me.Close()
+            Else
+                MsgBox("Process Was Cancelled!!", MsgBoxStyle.Exclamation, "GarvoVia")
+                Me.Close()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
+        End Try
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
+End Class
