@@ -68,4 +68,65 @@ Public Class frmManufacturer
         End Try
 
     End Sub
+
+    Private Sub dgrdItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
+        Flag = True
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            Dim abc As Integer = dgrdItems.CurrentRow.Index
+            If Flag = True Then
+                If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(1, abc).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+                    If conn.State = ConnectionState.Closed Then conn.Open()
+                    str = "Delete from Manufacturer where ManufacturerId=?"
+                    Dim cmd As New OleDbCommand(str, conn)
+                    cmd.Parameters.AddWithValue("?", dgrdItems.Item(0, abc).Value)
+                    cmd.ExecuteNonQuery()
+                    MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
+                    Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)
+                Else
+                    MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
+                End If
+            Else
+                MsgBox("Please Select A Record First", MsgBoxStyle.Critical, "No Record Selected")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the rows the query finds for the search box's text, then empties the box.
+    ''' </summary>
+    Private Sub Search(ByVal sql As String, ByVal box As ToolStripTextBox)
+        Try
+            If conn.State = ConnectionState.Closed Then conn.Open()
+            Dim da As New OleDbDataAdapter(sql, conn)
+            da.SelectCommand.Parameters.AddWithValue("?", box.Text)
+            Dim ds As New DataSet
+            da.Fill(ds, "Manufacturer")
+            dgrdItems.DataSource = ds.Tables(0)
+            box.Text = ""
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
+        If Asc(e.KeyChar) = Keys.Enter Then Search("Select * from Manufacturer where ManufacturerId=?", txtItemNo)
+    End Sub
+
+    Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
+        If Asc(e.KeyChar) = Keys.Enter Then Search("Select * from Manufacturer where ManufacturerName=?", txtName)
+    End Sub
+
+    Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
+        If Asc(e.KeyChar) = Keys.Enter Then Search("Select * from Manufacturer where ManufacturerCity=?", txtCity)
+    End Sub
+
+    Private Sub btnShowAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
+        Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)
+        dgrdItems.DataSource = ManufacturerBindingSource
+    End Sub
 End Class

@@ -183,4 +183,50 @@ Public Class MasterTests
         Assert.Equal({"Tablet", "Liquid"}, Column(screen.dgrdItemTypes, 1))
         Assert.Equal(2, TestDb.Query("select * from ItemTypes").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub ManufacturersAreAddedWithTheNextIdListedSearchedEditedAndDeleted()
+        Dim screen = MyProject.Forms.frmManufacturer
+        Open(screen)
+        Dim offered As New List(Of String)
+        For Each name As String In {"Acme", "Zenith"}
+            Dim n As String = name
+            Dialogs.WhenShown(Of GarvoVia.frmManufacturerAdd)(
+                Sub(f)
+                    offered.Add(f.txtCustomerNo.Text)
+                    f.txtName.Text = n
+                    f.txtCity.Text = n & " City"
+                    f.btnSave.PerformClick()
+                End Sub)
+            screen.btnAddNew.PerformClick()
+        Next
+        Assert.Equal({"10001", "10002"}, offered)
+        Assert.Equal({"Acme", "Zenith"}, Column(screen.dgrdItems, 1))
+
+        Search(screen.txtItemNo, "10002")
+        Assert.Equal({"Zenith"}, Column(screen.dgrdItems, 1))
+        Search(screen.txtName, "Acme")
+        Assert.Equal({"10001"}, Column(screen.dgrdItems, 0))
+        Search(screen.txtCity, "Zenith City")
+        Assert.Equal({"Zenith"}, Column(screen.dgrdItems, 1))
+        screen.btnShowAll.PerformClick()
+        Assert.Equal({"Acme", "Zenith"}, Column(screen.dgrdItems, 1))
+
+        Dim shown As String = ""
+        Dialogs.WhenShown(Of GarvoVia.frmManufacturerEdit)(
+            Sub(f)
+                shown = f.txtCustomerNo.Text & "/" & f.txtName.Text & "/" & f.txtCity.Text
+                f.txtName.Text = "Zenith Labs"
+                f.btnSave.PerformClick()
+            End Sub)
+        Pick(screen.dgrdItems, 1, True)
+        Assert.Equal("10002/Zenith/Zenith City", shown)
+        Assert.Equal({10002L, "Zenith Labs", "Zenith City"}, TestDb.Query("select * from Manufacturer where ManufacturerId=10002").Rows(0).ItemArray)
+
+        Pick(screen.dgrdItems, 0)
+        screen.btnDelete.PerformClick()
+        Assert.Contains("Store Manager, Are You Sure To Delete Acme Record?", Dialogs.Messages)
+        Assert.Equal({"Zenith Labs"}, Column(screen.dgrdItems, 1))
+        Assert.Equal(1, TestDb.Query("select * from Manufacturer").Rows.Count)
+    End Sub
 End Class
