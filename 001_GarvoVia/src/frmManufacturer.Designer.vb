@@ -267,7 +267,7 @@ Partial Class frmManufacturer
         Me.Controls.Add(Me.ToolStrip2)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Name = "frmManufacturer"
-        Me.Text = "frmManufacturer"
+        Me.Text = "Manufacturers"
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         Me.ToolStrip2.ResumeLayout(False)
