@@ -32,7 +32,11 @@ Partial Class frmMain
         Me.StoreInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UserAccountsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CustomersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CustomerTypesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ItemsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ItemTypesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ManufacturersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TaxGroupsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchasesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -94,14 +98,34 @@ Partial Class frmMain
         '
         'MastersToolStripMenuItem
         '
-        Me.MastersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ItemsToolStripMenuItem, Me.VendorsToolStripMenuItem, Me.TaxGroupsToolStripMenuItem})
+        Me.MastersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomersToolStripMenuItem, Me.CustomerTypesToolStripMenuItem, Me.ItemsToolStripMenuItem, Me.ItemTypesToolStripMenuItem, Me.ManufacturersToolStripMenuItem, Me.VendorsToolStripMenuItem, Me.TaxGroupsToolStripMenuItem})
         Me.MastersToolStripMenuItem.Name = "MastersToolStripMenuItem"
         Me.MastersToolStripMenuItem.Text = "&Masters"
+        '
+        'CustomersToolStripMenuItem
+        '
+        Me.CustomersToolStripMenuItem.Name = "CustomersToolStripMenuItem"
+        Me.CustomersToolStripMenuItem.Text = "&Customers"
+        '
+        'CustomerTypesToolStripMenuItem
+        '
+        Me.CustomerTypesToolStripMenuItem.Name = "CustomerTypesToolStripMenuItem"
+        Me.CustomerTypesToolStripMenuItem.Text = "Customer &Types"
         '
         'ItemsToolStripMenuItem
         '
         Me.ItemsToolStripMenuItem.Name = "ItemsToolStripMenuItem"
         Me.ItemsToolStripMenuItem.Text = "&Items"
+        '
+        'ItemTypesToolStripMenuItem
+        '
+        Me.ItemTypesToolStripMenuItem.Name = "ItemTypesToolStripMenuItem"
+        Me.ItemTypesToolStripMenuItem.Text = "Item T&ypes"
+        '
+        'ManufacturersToolStripMenuItem
+        '
+        Me.ManufacturersToolStripMenuItem.Name = "ManufacturersToolStripMenuItem"
+        Me.ManufacturersToolStripMenuItem.Text = "&Manufacturers"
         '
         'VendorsToolStripMenuItem
         '
@@ -275,7 +299,11 @@ Partial Class frmMain
     Friend WithEvents StoreInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UserAccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomerTypesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemTypesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManufacturersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TaxGroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchasesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

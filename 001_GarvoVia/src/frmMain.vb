@@ -44,9 +44,29 @@ Public Class frmMain
         Me.Close()
     End Sub
 
+    Private Sub CustomersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersToolStripMenuItem.Click
+        frmCustomers.MdiParent = Me
+        frmCustomers.Show()
+    End Sub
+
+    Private Sub CustomerTypesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerTypesToolStripMenuItem.Click
+        frmCustomerTypes.MdiParent = Me
+        frmCustomerTypes.Show()
+    End Sub
+
     Private Sub ItemsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemsToolStripMenuItem.Click
         frmItems.MdiParent = Me
         frmItems.Show()
+    End Sub
+
+    Private Sub ItemTypesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemTypesToolStripMenuItem.Click
+        frmItemTypes.MdiParent = Me
+        frmItemTypes.Show()
+    End Sub
+
+    Private Sub ManufacturersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManufacturersToolStripMenuItem.Click
+        frmManufacturer.MdiParent = Me
+        frmManufacturer.Show()
     End Sub
 
     Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsToolStripMenuItem.Click
