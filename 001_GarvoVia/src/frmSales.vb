@@ -213,9 +213,6 @@ Public Class frmSales
                 Dim ds As New DataSet
                 da.Fill(ds, "Sales")
                 dgrdItems.DataSource = ds.Tables(0)
-                ' Clearing the box raises TextChanged, which runs the SalesNo search again with
-                ' empty text.
-                txtItemNo.Text = ""
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
