@@ -179,7 +179,7 @@ Public Class frmSalesReturnAdd
         Catch ex As Exception
             MsgBox("No Matching Record Found!", MsgBoxStyle.Critical, "GarvoVia")
         End Try
-        ' This runs even when the sale line lookup failed. Column 6 of Items is read as the
+        ' This runs even when the sale line lookup failed. Column 7 of Items is read as the
         ' current stock level. On failure the previous level stays.
         Try
             If Asc(e.KeyChar) = 13 Then
@@ -191,7 +191,7 @@ Public Class frmSalesReturnAdd
                 da.SelectCommand.Parameters.AddWithValue("?", txtItemNo.Text)
                 Dim dt As New DataTable
                 da.Fill(dt)
-                txtStockLevel.Text = dt.Rows(0).Item(6)
+                txtStockLevel.Text = dt.Rows(0).Item(7)
             End If
         Catch ex As Exception
         End Try
@@ -238,7 +238,7 @@ Public Class frmSalesReturnAdd
             da.SelectCommand.Parameters.AddWithValue("?", txtItemNo.Text)
             Dim dt As New DataTable
             da.Fill(dt)
-            txtStockLevel.Text = dt.Rows(0).Item(6)
+            txtStockLevel.Text = dt.Rows(0).Item(7)
         Catch ex As Exception
         End Try
     End Sub
