@@ -65,9 +65,7 @@ Public Class SalesTests
                 f.txtCustomerNo.Text = "7"
                 f.txtCustomerName.Text = "Ann"
                 f.txtAddress.Text = "Road 1"
-                Dialogs.WhenShown(Of frmSalesAddSelectItem)(Sub(p) Choose(p.dgrdItems, 0, "1", "OnDoubleClick"))
-                Raise(f.txtItemNo, "OnClick")
-                f.txtSaleQty.Text = "51"
+                AddItem(f, "1", "51")
                 refused = f.txtSaleQty.Text
                 f.txtSaleQty.Text = "10"
                 f.btnAdd.PerformClick()
@@ -94,7 +92,7 @@ Public Class SalesTests
         Assert.Equal({"35", "3"}, Column(TestDb.Query("select QtyAvailable from Items order by ItemNo"), "QtyAvailable"))
         Assert.Equal({"70", "12"}, Column(TestDb.Query("select StockValue from Items order by ItemNo"), "StockValue"))
         Assert.Equal({"10001 1 10", "10001 2 2", "10002 1 5"}, TestDb.Query("select * from SalesItem").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(4)))
-        Assert.Equal({"10001 7 Ann 50 2.5 0.5 2 51", "10002 8  15 0.75 0.15 0 16"}, TestDb.Query("select * from Sales order by SalesNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r(0), r(3), r(4), r(7), r(8), r(9), r(10), r(11))))
+        Assert.Equal({"10001 Retail 7 Ann 50 2.5 0.5 2 51", "10002 Retail 8  15 0.75 0.15 0 16"}, TestDb.Query("select * from Sales order by SalesNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r(0), r(2), r(3), r(4), r(7), r(8), r(9), r(10), r(11))))
         Assert.Equal({"10001", "10002"}, Cells(sales.dgrdItems, 0))
     End Sub
 
