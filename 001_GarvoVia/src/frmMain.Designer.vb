@@ -39,6 +39,8 @@ Partial Class frmMain
         Me.ManufacturersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TaxGroupsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesReturnsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchasesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchaseOrdersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PurchaseReturnsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -139,9 +141,19 @@ Partial Class frmMain
         '
         'TransactionsToolStripMenuItem
         '
-        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PurchasesToolStripMenuItem, Me.PurchaseOrdersToolStripMenuItem, Me.PurchaseReturnsToolStripMenuItem, Me.DamageStockToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalesToolStripMenuItem, Me.SalesReturnsToolStripMenuItem, Me.PurchasesToolStripMenuItem, Me.PurchaseOrdersToolStripMenuItem, Me.PurchaseReturnsToolStripMenuItem, Me.DamageStockToolStripMenuItem})
         Me.TransactionsToolStripMenuItem.Name = "TransactionsToolStripMenuItem"
         Me.TransactionsToolStripMenuItem.Text = "&Transactions"
+        '
+        'SalesToolStripMenuItem
+        '
+        Me.SalesToolStripMenuItem.Name = "SalesToolStripMenuItem"
+        Me.SalesToolStripMenuItem.Text = "&Sales"
+        '
+        'SalesReturnsToolStripMenuItem
+        '
+        Me.SalesReturnsToolStripMenuItem.Name = "SalesReturnsToolStripMenuItem"
+        Me.SalesReturnsToolStripMenuItem.Text = "Sales &Returns"
         '
         'PurchasesToolStripMenuItem
         '
@@ -306,6 +318,8 @@ Partial Class frmMain
     Friend WithEvents ManufacturersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TaxGroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesReturnsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchasesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchaseOrdersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PurchaseReturnsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -79,6 +79,16 @@ Public Class frmMain
         frmTaxGroups.Show()
     End Sub
 
+    Private Sub SalesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesToolStripMenuItem.Click
+        frmSales.MdiParent = Me
+        frmSales.Show()
+    End Sub
+
+    Private Sub SalesReturnsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesReturnsToolStripMenuItem.Click
+        frmSalesReturn.MdiParent = Me
+        frmSalesReturn.Show()
+    End Sub
+
     Private Sub PurchasesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchasesToolStripMenuItem.Click
         frmPurchase.MdiParent = Me
         frmPurchase.Show()
