@@ -216,7 +216,7 @@ Partial Class frmQuickLaunch
         '
         'lblStockValue
         '
-        Me.lblStockValue.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblStockValue.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblStockValue.AutoSize = True
         Me.lblStockValue.Font = New System.Drawing.Font("Cambria", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStockValue.Location = New System.Drawing.Point(183, 78)
@@ -227,7 +227,7 @@ Partial Class frmQuickLaunch
         '
         'lblAdditionalTaxPayable
         '
-        Me.lblAdditionalTaxPayable.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblAdditionalTaxPayable.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblAdditionalTaxPayable.AutoSize = True
         Me.lblAdditionalTaxPayable.Font = New System.Drawing.Font("Cambria", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAdditionalTaxPayable.Location = New System.Drawing.Point(183, 157)
@@ -238,7 +238,7 @@ Partial Class frmQuickLaunch
         '
         'lblTaxPayable
         '
-        Me.lblTaxPayable.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblTaxPayable.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblTaxPayable.AutoSize = True
         Me.lblTaxPayable.Font = New System.Drawing.Font("Cambria", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTaxPayable.Location = New System.Drawing.Point(183, 130)
@@ -249,7 +249,7 @@ Partial Class frmQuickLaunch
         '
         'lblSaleValue
         '
-        Me.lblSaleValue.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblSaleValue.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblSaleValue.AutoSize = True
         Me.lblSaleValue.Font = New System.Drawing.Font("Cambria", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSaleValue.Location = New System.Drawing.Point(183, 104)
@@ -260,7 +260,7 @@ Partial Class frmQuickLaunch
         '
         'lblPurchaseValue
         '
-        Me.lblPurchaseValue.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblPurchaseValue.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblPurchaseValue.AutoSize = True
         Me.lblPurchaseValue.Font = New System.Drawing.Font("Cambria", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPurchaseValue.Location = New System.Drawing.Point(183, 52)

@@ -60,6 +60,9 @@ Public Class StartTests
         Assert.Equal("15", dashboard.lblTaxPayable.Text)
         Assert.Equal("3", dashboard.lblAdditionalTaxPayable.Text)
         Assert.Equal("40.5", dashboard.lblStockValue.Text)
+        ' Each total stands beside its caption.
+        Assert.Equal({dashboard.Label9.Top, dashboard.Label4.Top, dashboard.Label8.Top, dashboard.Label7.Top, dashboard.Label6.Top},
+                     {dashboard.lblPurchaseValue.Top, dashboard.lblStockValue.Top, dashboard.lblSaleValue.Top, dashboard.lblTaxPayable.Top, dashboard.lblAdditionalTaxPayable.Top})
     End Sub
 
     <Fact>
