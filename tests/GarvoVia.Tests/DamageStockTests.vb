@@ -1,22 +1,6 @@
-Imports System.Reflection
-
 ''' <summary>Damaged stock: record, edit, delete and print adjustments through the forms.</summary>
 Public Class DamageStockTests
     Inherits FormsTest
-
-    ''' <summary>Raises a control's Click or DoubleClick as a mouse would (helper of this file).</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal handler As String)
-        c.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Raise(grid, "OnClick")
-    End Sub
-
-    Private Shared Function Column(ByVal sql As String) As String
-        Return String.Join(",", TestDb.Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(0))))
-    End Function
 
     Private Function OpenListOfTwo() As GarvoVia.frmDamageStock
         TestDb.Exec("insert into DamageStock values (10001,'2026/01/02','Broken','admin')")
@@ -42,7 +26,7 @@ Public Class DamageStockTests
                     offered.Add(f.txtAdjustmentId.Text)
                     For row = 0 To 1
                         Raise(f.txtItemNo, "OnClick")
-                        Pick(f.dgrdSelectItems, row)
+                        ClickRow(f.dgrdSelectItems, row)
                         f.txtQtyDamage.Text = damaged(row)
                         f.btnAdd.PerformClick()
                     Next
@@ -53,11 +37,11 @@ Public Class DamageStockTests
         Next
 
         Assert.Equal({"10001", "10002"}, offered)
-        Assert.Equal("6,2", Column("select QtyAvailable from Items order by ItemNo"))
-        Assert.Equal("12,8", Column("select StockValue from Items order by ItemNo"))
-        Assert.Equal("Aspirin 3 -,Cough 2 -", Column("select MedicineName||' '||DamageQty||' '||Reason from DamageStockItem where ItemAdjustmentId=10001"))
-        Assert.Equal(Format(Now, "yyyy/MM/dd") & " Box 1", Column("select AdjustmentDate||' '||Description from DamageStock where AdjustmentId=10002"))
-        Assert.Equal({"10001", "10002"}, list.dgrdItems.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+        Assert.Equal({"6", "2"}, Rows("select QtyAvailable from Items order by ItemNo"))
+        Assert.Equal({"12", "8"}, Rows("select StockValue from Items order by ItemNo"))
+        Assert.Equal({"Aspirin 3 -", "Cough 2 -"}, Rows("select MedicineName||' '||DamageQty||' '||Reason from DamageStockItem where ItemAdjustmentId=10001"))
+        Assert.Equal({Format(Now, "yyyy/MM/dd") & " Box 1"}, Rows("select AdjustmentDate||' '||Description from DamageStock where AdjustmentId=10002"))
+        Assert.Equal({"10001", "10002"}, Column(list.dgrdItems, 0))
     End Sub
 
     <Fact>
@@ -70,11 +54,10 @@ Public Class DamageStockTests
                 f.txtDescription.Text = "Water damage"
                 f.btnSave.PerformClick()
             End Sub)
-        list.dgrdItems.CurrentCell = list.dgrdItems.Rows(1).Cells(0)
-        Raise(list.dgrdItems, "OnDoubleClick")
+        ClickRow(list.dgrdItems, 1, "OnDoubleClick")
 
         Assert.Equal("10002|2026/01/03|Expired|admin", shown)
-        Assert.Equal("Broken,Water damage", Column("select Description from DamageStock order by AdjustmentId"))
+        Assert.Equal({"Broken", "Water damage"}, Rows("select Description from DamageStock order by AdjustmentId"))
         Assert.Equal("Water damage", list.dgrdItems.Item(2, 1).Value)
     End Sub
 
@@ -82,15 +65,15 @@ Public Class DamageStockTests
     Public Sub DeleteWantsASelectedRowAndAYesThenRemovesTheAdjustmentAndItsItems()
         Dim list = OpenListOfTwo()
         list.btnDelete.PerformClick()
-        Pick(list.dgrdItems, 0)
+        ClickRow(list.dgrdItems, 0)
         Dialogs.Answer = DialogResult.No
         list.btnDelete.PerformClick()
-        Assert.Equal("10001,10002", Column("select AdjustmentId from DamageStock"))
+        Assert.Equal({"10001", "10002"}, Rows("select AdjustmentId from DamageStock"))
 
         Dialogs.Answer = DialogResult.Yes
         list.btnDelete.PerformClick()
-        Assert.Equal("10002", Column("select AdjustmentId from DamageStock"))
-        Assert.Equal("10002", Column("select ItemAdjustmentId from DamageStockItem"))
+        Assert.Equal({"10002"}, Rows("select AdjustmentId from DamageStock"))
+        Assert.Equal({"10002"}, Rows("select ItemAdjustmentId from DamageStockItem"))
         Assert.Equal({"Please Select A Record First", "Delete Procedure Was Cancelled", "The Record has Been Deleted Successfully"},
                      Dialogs.Messages.Where(Function(m) Not m.Contains("Are You Sure")))
         Assert.Single(list.dgrdItems.Rows)
@@ -101,7 +84,7 @@ Public Class DamageStockTests
         MyProject.Forms.frmQuickLaunch.lblCompanyName.Text = "My Pharmacy"
         Dim list = OpenListOfTwo()
         list.PrintAllToolStripMenuItem.PerformClick()
-        Pick(list.dgrdItems, 1)
+        ClickRow(list.dgrdItems, 1)
         list.PrintSelectedToolStripMenuItem.PerformClick()
 
         Dim tables = Function(viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) String.Join(";",

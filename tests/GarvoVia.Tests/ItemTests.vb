@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>Items: the list and its searches, add within the trial's limit, edit, delete, print.</summary>
@@ -9,24 +8,12 @@ Public Class ItemTests
         TestDb.Exec("insert into Items values (?,'Tablet','Acme',?,?,2,3,10,20,'','2027/01/01')", no, name, batch)
     End Sub
 
-    ''' <summary>Raises a control's protected On... event method, as a click on it would.</summary>
-    Private Shared Sub Raise(ByVal control As Control, ByVal method As String)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Shows the item list and, given a row, clicks that row.</summary>
     Private Shared Function ShowItems(Optional ByVal row As Integer = -1) As GarvoVia.frmItems
         Dim items = MyProject.Forms.frmItems
         items.Show()
-        If row >= 0 Then
-            items.dgrdItems.CurrentCell = items.dgrdItems.Rows(row).Cells(0)
-            Raise(items.dgrdItems, "OnClick")
-        End If
+        If row >= 0 Then ClickRow(items.dgrdItems, row)
         Return items
-    End Function
-
-    Private Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
     End Function
 
     <Fact>
@@ -52,8 +39,8 @@ Public Class ItemTests
                 End Sub)
             items.btnAddNew.PerformClick()
         Next
-        Assert.Equal({"1|Syrup|Zenith|Cough 1|B1|2.5|4|40|100|Cold|2027/03/01", "2|Syrup|Zenith|Cough 2|B2|2.5|4|80|200|Cold|2027/03/01"},
-                     TestDb.Query("select * from Items order by ItemNo").Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Equal({"1,Syrup,Zenith,Cough 1,B1,2.5,4,40,100,Cold,2027/03/01", "2,Syrup,Zenith,Cough 2,B2,2.5,4,80,200,Cold,2027/03/01"},
+                     Rows("select * from Items order by ItemNo"))
         Assert.Equal({"1", "2"}, Column(items.dgrdItems, "ItemNoDataGridViewTextBoxColumn"))
     End Sub
 
@@ -116,7 +103,7 @@ Public Class ItemTests
         items.PrintAllToolStripMenuItem.PerformClick()
         items.PrintSelectedToolStripMenuItem.PerformClick()
         Ui.Pump(200)
-        Dim printed = Function(viewer As Control) viewer.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ItemNo").Value))
+        Dim printed = Function(viewer As Control) Column(viewer.Controls.OfType(Of DataGridView)().Single(), "ItemNo")
         Assert.True(MyProject.Forms.frmReportsViewerItemsAll.Visible)
         Assert.Equal({"1", "2"}, printed(MyProject.Forms.frmReportsViewerItemsAll.CrystalReportViewer1))
         Assert.True(MyProject.Forms.frmReportsViewerItems.Visible)
@@ -130,19 +117,15 @@ Public Class ItemTests
             AddRow(no, "Item", "B")
         Next
         Dim opened As New List(Of String)
-        Dim note As Action(Of Form) = Sub(f)
-                                          opened.Add(f.Name)
-                                          f.Close()
-                                      End Sub
-        Dialogs.WhenShown(Of GarvoVia.frmItemsAdd)(note)
+        CloseWhenShown(Of GarvoVia.frmItemsAdd)(opened)
         Dim items = ShowItems()
         items.btnAddNew.PerformClick()
         Assert.Equal({"frmItemsAdd"}, opened)
 
         AddRow(5, "Item", "B")
-        Dialogs.WhenShown(Of GarvoVia.frmItemsAdd)(note)
-        Dialogs.WhenShown(Of GarvoVia.frmTrial)(note)
-        Dialogs.WhenShown(Of GarvoVia.frmActivate)(note)
+        CloseWhenShown(Of GarvoVia.frmItemsAdd)(opened)
+        CloseWhenShown(Of GarvoVia.frmTrial)(opened)
+        CloseWhenShown(Of GarvoVia.frmActivate)(opened)
         items.btnAddNew.PerformClick()
         Assert.Equal({"frmItemsAdd", "frmTrial", "frmActivate"}, opened)
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The master screens: customers, customer types, item types and manufacturers.</summary>
 Public Class MasterTests
     Inherits FormsTest
@@ -7,40 +5,6 @@ Public Class MasterTests
     Public Sub New()
         Dialogs.Answer = DialogResult.Yes
     End Sub
-
-    ''' <summary>Raises a control's event as a user's click, double-click or key would (OnX is protected).</summary>
-    Private Shared Sub Raise(ByVal control As Control, ByVal name As String, ByVal e As EventArgs)
-        control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
-    End Sub
-
-    ''' <summary>Clicks the grid's row, and double-clicks it when asked.</summary>
-    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal doubleClick As Boolean = False)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Raise(grid, "OnClick", EventArgs.Empty)
-        If doubleClick Then Raise(grid, "OnDoubleClick", EventArgs.Empty)
-        Ui.Pump(100)
-    End Sub
-
-    ''' <summary>Logs in and opens the screen inside the main window, as its menu entry does.</summary>
-    Private Shared Sub Open(ByVal screen As Form)
-        Dim login = MyProject.Forms.frmLogin
-        login.Show()
-        login.txtUserName.Text = "admin"
-        login.txtPassword.Text = "admin"
-        login.btnLogin.PerformClick()
-        screen.MdiParent = MyProject.Forms.frmMain
-        screen.Show()
-        Ui.Pump(200)
-    End Sub
-
-    Private Shared Sub Search(ByVal box As ToolStripTextBox, ByVal text As String)
-        box.Text = text
-        Raise(box.TextBox, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-    End Sub
-
-    Private Shared Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
-    End Function
 
     <Fact>
     Public Sub CustomersAreAddedWithTheNextNumberListedSearchedEditedDeletedAndPrinted()
@@ -86,20 +50,20 @@ Public Class MasterTests
                 f.txtName.Text = "Bobby"
                 f.btnSave.PerformClick()
             End Sub)
-        Pick(screen.dgrdCustomers, 1, True)
+        ClickRow(screen.dgrdCustomers, 1, "OnDoubleClick")
         Assert.Equal("Bob/Wholesale", shown)
         Dim row = TestDb.Query("select CustomerTypes, CustomerName, City from Customer where CustomerNo=10002").Rows(0)
         Assert.Equal({"Retail", "Bobby", "Shelbyville"}, row.ItemArray)
 
         screen.PrintAllToolStripMenuItem.PerformClick()
-        Pick(screen.dgrdCustomers, 0)
+        ClickRow(screen.dgrdCustomers, 0)
         screen.PrintSelectedToolStripMenuItem.PerformClick()
         Ui.Pump(200)
         Assert.Equal({"Ann", "Bobby"}, Column(MyProject.Forms.frmReportsViewerCustomerAll.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single(), 2))
         Assert.Equal({"Ann"}, Column(MyProject.Forms.frmReportsViewerCustomer.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single(), 2))
 
         screen.btnDelete.PerformClick()
-        Assert.Equal({"10002"}, TestDb.Query("select CustomerNo from Customer").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal({"10002"}, Rows("select CustomerNo from Customer"))
         Assert.Contains("Store Manager, Are You Sure To Delete Ann Record?", Dialogs.Messages)
     End Sub
 
@@ -127,12 +91,12 @@ Public Class MasterTests
                 f.txtAdditionalNotes.Text = "Shops"
                 f.btnSave.PerformClick()
             End Sub)
-        Pick(screen.dgrdCustomerTypes, 1, True)
+        ClickRow(screen.dgrdCustomerTypes, 1, "OnDoubleClick")
         Assert.Equal("Wholesale/Wholesale buyers", shown)
         Assert.Equal({"Retail", "Trade"}, Column(screen.dgrdCustomerTypes, 0))
         Assert.Equal("Shops", TestDb.Query("select AdditionalNotes from CustomerTypes where CustomerTypes='Trade'").Rows(0)(0))
 
-        Pick(screen.dgrdCustomerTypes, 0)
+        ClickRow(screen.dgrdCustomerTypes, 0)
         screen.btnDelete.PerformClick()
         Assert.Equal({"Trade"}, Column(screen.dgrdCustomerTypes, 0))
         Assert.Equal(1, TestDb.Query("select * from CustomerTypes").Rows.Count)
@@ -173,11 +137,11 @@ Public Class MasterTests
                 f.txtAdditionalNotes.Text = "Bottles"
                 f.btnSave.PerformClick()
             End Sub)
-        Pick(screen.dgrdItemTypes, 2, True)
+        ClickRow(screen.dgrdItemTypes, 2, "OnDoubleClick")
         Assert.Equal("10003/Syrup", shown)
         Assert.Equal({10003L, "Liquid", "Bottles"}, TestDb.Query("select * from ItemTypes where ItemTypesId=10003").Rows(0).ItemArray)
 
-        Pick(screen.dgrdItemTypes, 0)
+        ClickRow(screen.dgrdItemTypes, 0)
         screen.btnDelete.PerformClick()
         screen.btnShowAll.PerformClick()
         Assert.Equal({"Tablet", "Liquid"}, Column(screen.dgrdItemTypes, 1))
@@ -219,11 +183,11 @@ Public Class MasterTests
                 f.txtName.Text = "Zenith Labs"
                 f.btnSave.PerformClick()
             End Sub)
-        Pick(screen.dgrdItems, 1, True)
+        ClickRow(screen.dgrdItems, 1, "OnDoubleClick")
         Assert.Equal("10002/Zenith/Zenith City", shown)
         Assert.Equal({10002L, "Zenith Labs", "Zenith City"}, TestDb.Query("select * from Manufacturer where ManufacturerId=10002").Rows(0).ItemArray)
 
-        Pick(screen.dgrdItems, 0)
+        ClickRow(screen.dgrdItems, 0)
         screen.btnDelete.PerformClick()
         Assert.Contains("Store Manager, Are You Sure To Delete Acme Record?", Dialogs.Messages)
         Assert.Equal({"Zenith Labs"}, Column(screen.dgrdItems, 1))

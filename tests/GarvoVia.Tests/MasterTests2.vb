@@ -1,41 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>Vendors, tax groups, store info and user accounts, driven as a signed-in user would.</summary>
 Public Class MasterTests2
     Inherits FormsTest
 
     Private Shared ReadOnly F As MyProject.MyForms = MyProject.Forms
-
-    ''' <summary>Signs in as admin and opens the screen inside the main window, as the menu does.</summary>
-    Private Shared Sub Open(ByVal screen As Form)
-        F.frmLogin.Show()
-        F.frmLogin.txtUserName.Text = "admin"
-        F.frmLogin.txtPassword.Text = "admin"
-        F.frmLogin.btnLogin.PerformClick()
-        screen.MdiParent = F.frmMain
-        screen.Show()
-        Ui.Pump(200)
-    End Sub
-
-    ''' <summary>Raises a control's event (OnClick, OnDoubleClick, OnKeyPress) as the mouse or keyboard would.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
-        e = If(e, EventArgs.Empty)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
-    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal method As String = "OnClick")
-        grid.CurrentCell = grid(0, row)
-        Raise(grid, method)
-    End Sub
-
-    Private Shared Sub Search(ByVal box As ToolStripTextBox, ByVal text As String)
-        box.Text = text
-        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-    End Sub
-
-    Private Shared Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
-    End Function
 
     <Fact>
     Public Sub AddingVendorsOffersTheNextNumberAndListsThem()
@@ -128,8 +95,7 @@ Public Class MasterTests2
     ''' <summary>The vendor names a report viewer shows, after checking it heads them with the store.</summary>
     Private Shared Function Printed(ByVal viewer As Control) As String()
         Assert.StartsWith("My Pharmacy", viewer.Controls.OfType(Of Label)().First().Text)
-        Dim grid = viewer.Controls.OfType(Of DataGridView)().First(Function(g) g.Columns.Contains("VendorName"))
-        Return Column(grid, grid.Columns("VendorName").Index)
+        Return Column(viewer.Controls.OfType(Of DataGridView)().First(Function(g) g.Columns.Contains("VendorName")), "VendorName")
     End Function
 
     <Fact>
@@ -194,10 +160,7 @@ Public Class MasterTests2
         Assert.Equal("Password And Confirm Password Do Not Match!", Dialogs.Messages(0))
         Assert.Equal({"admin", "jane"}, Column(users.dgrdUserAccount, 0))
 
-        F.frmLogin.Show()
-        F.frmLogin.txtUserName.Text = "jane"
-        F.frmLogin.txtPassword.Text = "secret"
-        F.frmLogin.btnLogin.PerformClick()
+        LogIn("jane", "secret")
         Assert.Equal("Jane Doe", F.frmMain.txtName.Text)
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports GarvoVia
 
 ''' <summary>Purchase returns: the return dialog, and the list with its searches, edit, delete and prints.</summary>
@@ -13,35 +12,9 @@ Public Class PurchaseReturnTests
         TestDb.Exec("insert into PurchaseItem values (1,1,'Aspirin',10,2,20)")
         TestDb.Exec("insert into PurchaseItem values (1,2,'Cough',5,4,20)")
         TestDb.Exec("insert into PurchaseItem values (2,1,'Aspirin',10,2,20)")
-        Dim login = MyProject.Forms.frmLogin
-        login.Show()
-        login.txtUserName.Text = "admin"
-        login.txtPassword.Text = "admin"
-        login.btnLogin.PerformClick()
         Dialogs.Answer = DialogResult.Yes
-        MyProject.Forms.frmPurchaseReturn.MdiParent = MyProject.Forms.frmMain
-        MyProject.Forms.frmPurchaseReturn.Show()
+        Open(MyProject.Forms.frmPurchaseReturn)
     End Sub
-
-    ''' <summary>Raises a control's event as a user's click, double-click or key would.</summary>
-    Private Shared Sub Raise(ByVal target As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        e = If(e, EventArgs.Empty)
-        GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
-    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Item(0, row)
-        Raise(grid, "Click")
-    End Sub
-
-    Private Shared Function Shown(ByVal grid As DataGridView) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
-    End Function
-
-    ''' <summary>The rows the query gives, each as its values joined by commas.</summary>
-    Private Shared Function Rows(ByVal sql As String) As String()
-        Return TestDb.Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join(",", r.ItemArray)).ToArray()
-    End Function
 
     ''' <summary>The dialogs keep their connections open: a default instance must not outlive its test's database.</summary>
     Public Overrides Sub Dispose()
@@ -55,11 +28,11 @@ Public Class PurchaseReturnTests
         Dim totals As String() = Nothing
         Dialogs.WhenShown(Of frmPurchaseReturnAdd)(
             Sub(f)
-                Raise(f.txtSalesNo, "Click")
-                Pick(f.dgrdSelectPurchase, purchaseRow)
+                Raise(f.txtSalesNo, "OnClick")
+                ClickRow(f.dgrdSelectPurchase, purchaseRow)
                 For i As Integer = 0 To itemsAndQtys.Length - 1 Step 2
                     f.txtItemNo.Text = itemsAndQtys(i)
-                    Raise(f.txtItemNo, "KeyPress", New KeyPressEventArgs(ChrW(13)))
+                    Raise(f.txtItemNo, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                     f.txtReturnQty.Text = itemsAndQtys(i + 1)
                     f.btnAdd.PerformClick()
                 Next
@@ -79,7 +52,7 @@ Public Class PurchaseReturnTests
         Assert.Equal({"10001,1,Aspirin,3,2,6", "10001,2,Cough,1,4,4", "10002,1,Aspirin,2,2,4"}, Rows("select * from PurchaseReturnItem"))
         Assert.Equal({"10001," & Format(Now, "yyyy/MM/dd") & ",1,2026/12/01,1,Acme,Road 2, Springfield,10,0.5,0.1,10.6,-",
                       "10002," & Format(Now, "yyyy/MM/dd") & ",2,2026/12/02,1,Acme,Road 2, Springfield,4,0.2,0.04,4.24,-"}, Rows("select * from PurchaseReturn"))
-        Assert.Equal({"10001", "10002"}, Shown(MyProject.Forms.frmPurchaseReturn.dgrdItems))
+        Assert.Equal({"10001", "10002"}, Column(MyProject.Forms.frmPurchaseReturn.dgrdItems, 0))
         Assert.All(Dialogs.Messages, Sub(m) Assert.Matches("Are You Sure To Add Items For Return|Are you Sure TO Save|^Records Added Successfully$", m))
     End Sub
 
@@ -90,10 +63,10 @@ Public Class PurchaseReturnTests
         Dialogs.WhenShown(Of frmPurchaseReturnAdd)(
             Sub(f)
                 seen.Add(f.txtSalesReturnNo.Text)
-                Raise(f.txtSalesNo, "Click")
-                Pick(f.dgrdSelectPurchase, 0)
+                Raise(f.txtSalesNo, "OnClick")
+                ClickRow(f.dgrdSelectPurchase, 0)
                 seen.Add(f.txtVendorName.Text)
-                Pick(f.dgrdSelectPurchase, 1)
+                ClickRow(f.dgrdSelectPurchase, 1)
                 seen.Add(f.txtVendorName.Text)
                 f.txtItemNo.Text = "2"
                 f.btnSearch.PerformClick()
@@ -123,14 +96,12 @@ Public Class PurchaseReturnTests
     Public Sub TheListSearchesShowsAllAndSavesAReturnEditedOnDoubleClick()
         InsertTwoReturns()
         Dim list = MyProject.Forms.frmPurchaseReturn
-        list.txtItemNo.Text = "10002"
-        Raise(list.txtItemNo.TextBox, "KeyPress", New KeyPressEventArgs(ChrW(13)))
-        Assert.Equal({"10002"}, Shown(list.dgrdItems))
+        Search(list.txtItemNo, "10002")
+        Assert.Equal({"10002"}, Column(list.dgrdItems, 0))
         list.btnShowAll.PerformClick()
-        Assert.Equal({"10001", "10002"}, Shown(list.dgrdItems))
-        list.txtName.Text = "1"
-        Raise(list.txtName.TextBox, "KeyPress", New KeyPressEventArgs(ChrW(13)))
-        Assert.Equal({"10001"}, Shown(list.dgrdItems))
+        Assert.Equal({"10001", "10002"}, Column(list.dgrdItems, 0))
+        Search(list.txtName, "1")
+        Assert.Equal({"10001"}, Column(list.dgrdItems, 0))
 
         Dim vendor As String = Nothing
         Dialogs.WhenShown(Of frmPurchaseReturnEdit)(
@@ -139,7 +110,7 @@ Public Class PurchaseReturnTests
                 f.txtAdditionalNotes.Text = "Damaged"
                 f.btnSave.PerformClick()
             End Sub)
-        Raise(list.dgrdItems, "DoubleClick")
+        Raise(list.dgrdItems, "OnDoubleClick")
         Assert.Equal("Acme", vendor)
         Assert.Equal("10001,2026/12/05,1,2026/12/01,1,Acme,Road 2,6,0.3,0.06,6.36,Damaged", Rows("select * from PurchaseReturn")(0))
         Assert.Equal("Records Updated Successfully", Dialogs.Messages.Last())
@@ -151,18 +122,18 @@ Public Class PurchaseReturnTests
         Dim list = MyProject.Forms.frmPurchaseReturn
         list.btnDelete.PerformClick()
         Assert.Equal("Please Select A Record First", Dialogs.Messages.Last())
-        Pick(list.dgrdItems, 0)
+        ClickRow(list.dgrdItems, 0)
 
         list.PrintSelectedToolStripMenuItem.PerformClick()
         Dim viewer = MyProject.Forms.frmReportsViewerPurchaseReturn
         Assert.Same(MyProject.Forms.frmMain, viewer.MdiParent)
         Dim grids = viewer.CrystalReportViewer1.Controls.OfType(Of DataGridView)().ToArray()
         Assert.StartsWith("My Pharmacy", viewer.CrystalReportViewer1.Controls.OfType(Of Label)().First().Text)
-        Assert.Equal({"10001"}, Shown(grids(0)))
-        Assert.Equal({"10001"}, Shown(grids(1)))
+        Assert.Equal({"10001"}, Column(grids(0), 0))
+        Assert.Equal({"10001"}, Column(grids(1), 0))
         list.PrintAllToolStripMenuItem.PerformClick()
         Dim all = MyProject.Forms.frmReportsViewerPurchaseReturnAll.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single()
-        Assert.Equal({"10001", "10002"}, Shown(all))
+        Assert.Equal({"10001", "10002"}, Column(all, 0))
 
         Dialogs.Answer = DialogResult.No
         list.btnDelete.PerformClick()
@@ -170,7 +141,7 @@ Public Class PurchaseReturnTests
         Dialogs.Answer = DialogResult.Yes
         list.btnDelete.PerformClick()
         Assert.StartsWith("Store Manager, Are You Sure To Delete 10001 Record?", Dialogs.Messages(Dialogs.Messages.Count - 2))
-        Assert.Equal({"10002"}, Shown(list.dgrdItems))
+        Assert.Equal({"10002"}, Column(list.dgrdItems, 0))
         Assert.Equal({"10002"}, Rows("select PurchaseReturnNo from PurchaseReturn"))
         Assert.Equal({"10002"}, Rows("select PurchaseReturnItemNo from PurchaseReturnItem"))
     End Sub

@@ -16,20 +16,6 @@ Public Class PurchaseTests
         Dialogs.Answer = DialogResult.Yes
     End Sub
 
-    ''' <summary>Raises a control's event as the user's click, key or double-click would.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
-    End Sub
-
-    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer, ByVal name As String)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Raise(grid, name)
-    End Sub
-
-    Private Shared Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(index).Value)).ToArray()
-    End Function
-
     ''' <summary>The first column of each table a report viewer shows.</summary>
     Private Shared Function Shown(ByVal viewer As Form) As String
         Dim grids = viewer.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of DataGridView)())
@@ -45,22 +31,21 @@ Public Class PurchaseTests
         Dim grid As DataGridView = m("dgrdItems")
         Dim seen As New List(Of String)
         Dialogs.Messages.Clear()
-        Pick(grid, 2, "Click")
+        ClickRow(grid, 2)
         Dialogs.Answer = DialogResult.No
         m("btnDelete").PerformClick()
         Dialogs.Answer = DialogResult.Yes
         m("btnDelete").PerformClick()
         seen.Add(Dialogs.Messages(1) & ", " & Dialogs.Messages(3))
         seen.Add(String.Join(",", Column(grid, 0)))
-        For Each search In {({"txtItemNo", "10002"}), ({"txtSalesDate", "2026/12/01"})}
-            m(search(0)).Text = search(1)
-            Raise(m(search(0)), "KeyPress", New KeyPressEventArgs(ChrW(13)))
+        For Each typed In {({"txtItemNo", "10002"}), ({"txtSalesDate", "2026/12/01"})}
+            Search(m(typed(0)), typed(1))
             seen.Add(String.Join(",", Column(grid, 0)))
         Next
         m("btnShowAll").PerformClick()
         seen.Add(String.Join(",", Column(grid, 0)))
         m("PrintAllToolStripMenuItem").PerformClick()
-        Pick(grid, 1, "Click")
+        ClickRow(grid, 1)
         m("PrintSelectedToolStripMenuItem").PerformClick()
         Ui.Pump(200)
         seen.Add(Shown(viewerAll))
@@ -73,9 +58,9 @@ Public Class PurchaseTests
         Dialogs.WhenShown(Of GarvoVia.frmPurchaseAddSelectItem)(
             Sub(p)
                 p.txtItemName.Text = name
-                Pick(p.dgrdItems, 0, "DoubleClick")
+                ClickRow(p.dgrdItems, 0, "OnDoubleClick")
             End Sub)
-        Raise(f.txtItemNo, "Click")
+        Raise(f.txtItemNo, "OnClick")
         f.txtSaleQty.Text = qty
         f.btnAdd.PerformClick()
     End Sub
@@ -89,8 +74,8 @@ Public Class PurchaseTests
         Dialogs.WhenShown(Of GarvoVia.frmPurchaseAdd)(
             Sub(f)
                 offered.Add(f.txtSalesNo.Text & " " & f.txtDate.Text)
-                Raise(f.txtVendorNo, "Click")
-                Pick(f.dgrd, 1, "Click")
+                Raise(f.txtVendorNo, "OnClick")
+                ClickRow(f.dgrd, 1)
                 AddItem(f, "Aspirin", "30")
                 AddItem(f, "Cough", "10")
                 taxLabel = f.lblTax.Text
@@ -101,13 +86,13 @@ Public Class PurchaseTests
         Dialogs.WhenShown(Of GarvoVia.frmPurchaseAdd)(
             Sub(f)
                 offered.Add(f.txtSalesNo.Text)
-                Raise(f.txtVendorNo, "Click")
-                Pick(f.dgrd, 0, "Click")
+                Raise(f.txtVendorNo, "OnClick")
+                ClickRow(f.dgrd, 0)
                 AddItem(f, "Aspirin", "100")
                 f.txtDiscount.Text = "12"
                 f.btnSave.PerformClick()
             End Sub)
-        Raise(list, "KeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
+        Raise(list, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
 
         Dim today As String = Format(Now, "yyyy/MM/dd")
         Assert.Equal({"10001 " & today, "100 5 1 106", "10002"}, offered)
@@ -115,10 +100,8 @@ Public Class PurchaseTests
         Dim purchases = TestDb.Query("select PurchaseNo, PurchaseDate, Vendor, VendorName, Address, Amount, Tax, AdditionalTax, Discount, TotalAmount from Purchase")
         Assert.Equal({"10001", today, "2", "Medline", "Road 3, Shelbyville", "100", "5", "1", "0", "106"}, purchases.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)))
         Assert.Equal({"10002", today, "1", "Acme", "Road 2, Springfield", "200", "10", "2", "12", "200"}, purchases.Rows(1).ItemArray.Select(Function(v) Convert.ToString(v)))
-        Dim items = TestDb.Query("select ItemPurchaseNo || ' ' || ItemNo || ' ' || Qty || ' ' || Price || ' ' || ItemAmount from PurchaseItem")
-        Assert.Equal({"10001 1 30 2.0 60.0", "10001 2 10 4.0 40.0", "10002 1 100 2.0 200.0"}, items.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
-        Dim stock = TestDb.Query("select QtyAvailable || ' ' || StockValue from Items order by ItemNo")
-        Assert.Equal({"140 280.0", "15 60.0"}, stock.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal({"10001 1 30 2.0 60.0", "10001 2 10 4.0 40.0", "10002 1 100 2.0 200.0"}, Rows("select ItemPurchaseNo || ' ' || ItemNo || ' ' || Qty || ' ' || Price || ' ' || ItemAmount from PurchaseItem"))
+        Assert.Equal({"140 280.0", "15 60.0"}, Rows("select QtyAvailable || ' ' || StockValue from Items order by ItemNo"))
         Assert.Equal({"10001", "10002"}, Column(list.dgrdItems, 0))
     End Sub
 
@@ -131,17 +114,13 @@ Public Class PurchaseTests
         Dim list = MyProject.Forms.frmPurchase
         list.Show()
         Dim opened As New List(Of String)
-        Dim note As Action(Of Form) = Sub(f)
-                                          opened.Add(f.Name)
-                                          f.Close()
-                                      End Sub
         For i = 1 To 2
-            Dialogs.WhenShown(Of GarvoVia.frmTrial)(note)
-            Dialogs.WhenShown(Of GarvoVia.frmActivate)(note)
-            Dialogs.WhenShown(Of GarvoVia.frmPurchaseAdd)(note)
+            CloseWhenShown(Of GarvoVia.frmTrial)(opened)
+            CloseWhenShown(Of GarvoVia.frmActivate)(opened)
+            CloseWhenShown(Of GarvoVia.frmPurchaseAdd)(opened)
         Next
         list.btnAddNew.PerformClick()
-        Raise(list, "KeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
+        Raise(list, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
         Assert.Equal({"frmTrial", "frmActivate", "frmTrial", "frmActivate"}, opened)
     End Sub
 
@@ -156,11 +135,11 @@ Public Class PurchaseTests
             Dialogs.WhenShown(Of GarvoVia.frmPurchaseOrderAdd)(
                 Sub(f)
                     seen.Add(f.txtSalesNo.Text & " " & f.txtDate.Text)
-                    Raise(f.txtVendorNo, "Click")
-                    Pick(f.dgrd, o(0), "Click")
+                    Raise(f.txtVendorNo, "OnClick")
+                    ClickRow(f.dgrd, o(0))
                     For i = 1 To o.Length - 1 Step 2
-                        Raise(f.txtItemNo, "Click")
-                        Pick(f.dgrdSelectItems, o(i), "Click")
+                        Raise(f.txtItemNo, "OnClick")
+                        ClickRow(f.dgrdSelectItems, o(i))
                         seen.Add(f.txtMedicineName.Text & " " & f.txtQtyInStock.Text)
                         f.txtSaleQty.Text = o(i + 1)
                         f.btnAdd.PerformClick()
@@ -173,10 +152,8 @@ Public Class PurchaseTests
 
         Dim today As String = Format(Now, "yyyy/MM/dd")
         Assert.Equal({"10001 " & today, "Aspirin 10", "Cough 5", "10002 " & today, "Cough 5"}, seen)
-        Dim orders = TestDb.Query("select OrderNo || ' ' || Date || ' ' || VendorNo || ' ' || VendorName || ' ' || Address || ' ' || Description from PurchaseOrder")
-        Assert.Equal({"10001 " & today & " 2 Medline Road 3, Shelbyville Monthly", "10002 " & today & " 1 Acme Road 2, Springfield -"}, orders.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
-        Dim items = TestDb.Query("select ItemOrderNo || ' ' || ItemNo || ' ' || ItemName || ' ' || Qty from PurchaseOrderItem")
-        Assert.Equal({"10001 1 Aspirin 50", "10001 2 Cough 20", "10002 2 Cough 5"}, items.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal({"10001 " & today & " 2 Medline Road 3, Shelbyville Monthly", "10002 " & today & " 1 Acme Road 2, Springfield -"}, Rows("select OrderNo || ' ' || Date || ' ' || VendorNo || ' ' || VendorName || ' ' || Address || ' ' || Description from PurchaseOrder"))
+        Assert.Equal({"10001 1 Aspirin 50", "10001 2 Cough 20", "10002 2 Cough 5"}, Rows("select ItemOrderNo || ' ' || ItemNo || ' ' || ItemName || ' ' || Qty from PurchaseOrderItem"))
         Assert.Equal({"10001", "10002"}, Column(list.dgrdItems, 0))
     End Sub
 
@@ -197,7 +174,7 @@ Public Class PurchaseTests
                 f.txtTotalAmount.Text = "200"
                 f.btnSave.PerformClick()
             End Sub)
-        Pick(list.dgrdItems, 1, "DoubleClick")
+        ClickRow(list.dgrdItems, 1, "OnDoubleClick")
         Assert.Equal("10002 2026/12/02 2 Medline Road 3 200 10 2 0 212", fields)
         Assert.Equal("12.0 200.0", CStr(TestDb.Query("select Discount || ' ' || TotalAmount from Purchase where PurchaseNo=10002").Rows(0)(0)))
         Assert.Equal("200", Convert.ToString(list.dgrdItems.Item(9, 1).Value))
@@ -223,7 +200,7 @@ Public Class PurchaseTests
                 f.txtDescription.Text = "Urgent"
                 f.btnSave.PerformClick()
             End Sub)
-        Pick(list.dgrdItems, 1, "DoubleClick")
+        ClickRow(list.dgrdItems, 1, "OnDoubleClick")
         Assert.Equal("10002 2026/12/02 2 Medline Road 3 Weekly", fields)
         Assert.Equal("Urgent", CStr(TestDb.Query("select Description from PurchaseOrder where OrderNo=10002").Rows(0)(0)))
         Assert.Equal("Urgent", Convert.ToString(list.dgrdItems.Item(5, 1).Value))

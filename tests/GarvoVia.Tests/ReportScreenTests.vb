@@ -17,22 +17,17 @@ Public Class ReportScreenTests
                     "insert into Items values (1,'Tablet','Acme','Aspirin','B1',2,3,10,20,'','2027/01/01'),(2,'Syrup','Zeta','Cough','B2',4,6,5,20,'','2027/01/01'),(3,'Tablet','Acme','Antacid','B3',1,2,50,50,'','2027/01/01');" &
                     "insert into DamageStock values (1,'2026/12/01','Broken','admin'),(2,'2026/12/05','Expired','admin');" &
                     "insert into DamageStockItem values (1,1,'Aspirin',1,'Broken'),(2,2,'Cough',2,'Expired')")
-        Dim login = MyProject.Forms.frmLogin
-        login.Show()
-        login.txtUserName.Text = "admin"
-        login.txtPassword.Text = "admin"
-        login.btnLogin.PerformClick()
-        Ui.Pump(200)
+        LogIn()
     End Sub
 
     ''' <summary>The column's values in the viewer's grid of the table, after checking the store header.</summary>
-    Private Shared Function Shown(ByVal viewer As Form, ByVal table As String, ByVal column As String) As String
+    Private Shared Function Shown(ByVal viewer As Form, ByVal table As String, ByVal columnName As String) As String
         Assert.True(viewer.Visible)
         Assert.Same(MyProject.Forms.frmMain, viewer.MdiParent)
         Dim report = viewer.Controls.OfType(Of CrystalReportViewer)().Single()
         Assert.StartsWith("My Pharmacy", report.Controls.OfType(Of Label)().First().Text)
         Dim grid = report.Controls.OfType(Of DataGridView)().Single(Function(g) DirectCast(g.DataSource, DataTable).TableName = table)
-        Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(column).Value.ToString()))
+        Return String.Join(",", Column(grid, columnName))
     End Function
 
     Private Shared Sub Dates(ByVal one As DateTimePicker, ByVal from As DateTimePicker, ByVal [to] As DateTimePicker)

@@ -23,6 +23,6 @@ Public Class ReportViewerTests
         Assert.StartsWith("My Pharmacy" & vbCrLf & "1 Main Street, Springfield", shown.OfType(Of Label)().First().Text)
         Dim grid = shown.OfType(Of DataGridView)().Single()
         Assert.True(grid.Visible)
-        Assert.Equal({"Ann", "Bob"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("CustomerName").Value)))
+        Assert.Equal({"Ann", "Bob"}, Column(grid, "CustomerName"))
     End Sub
 End Class

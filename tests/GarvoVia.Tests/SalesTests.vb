@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports GarvoVia
 Imports Microsoft.Win32
 
@@ -7,21 +6,10 @@ Public Class SalesTests
     Inherits FormsTest
 
     Public Sub New()
-        Dim login = MyProject.Forms.frmLogin
-        login.Show()
-        login.txtUserName.Text = "admin"
-        login.txtPassword.Text = "admin"
-        login.btnLogin.PerformClick()
-        Ui.Pump(200)
+        LogIn()
         TestDb.Exec("insert into CustomerTypes values ('Retail','')")
         TestDb.Exec("insert into Items values (1,'Tablet','Acme','Aspirin','B1',2,3,50,100,'','2099/01/01')")
         TestDb.Exec("insert into Items values (2,'Syrup','Acme','Cough','B2',4,10,5,20,'','2099/01/01')")
-    End Sub
-
-    ''' <summary>Raises a control's event as a user's click, double-click or key would (OnClick, OnKeyPress, ...).</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing) _
-            .Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
     Private Shared Sub Choose(ByVal grid As DataGridView, ByVal column As Integer, ByVal value As String, ByVal handler As String)
@@ -29,28 +17,12 @@ Public Class SalesTests
         Raise(grid, handler)
     End Sub
 
-    Private Shared Function Column(ByVal table As DataTable, ByVal name As String) As String()
-        Return table.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(name))).ToArray()
-    End Function
-
-    Private Shared Function Cells(ByVal grid As DataGridView, ByVal column As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(column).Value)).ToArray()
-    End Function
-
     ''' <summary>Picks an item through the picker on the open add form and adds qty of it.</summary>
     Private Sub AddItem(ByVal f As frmSalesAdd, ByVal itemNo As String, ByVal qty As String)
         Dialogs.WhenShown(Of frmSalesAddSelectItem)(Sub(p) Choose(p.dgrdItems, 0, itemNo, "OnDoubleClick"))
         Raise(f.txtItemNo, "OnClick")
         f.txtSaleQty.Text = qty
         f.btnAdd.PerformClick()
-    End Sub
-
-    Private Sub CloseWhenShown(Of T As Form)(ByVal opened As List(Of String))
-        Dialogs.WhenShown(Of T)(
-            Sub(f)
-                opened.Add(f.Name)
-                f.Close()
-            End Sub)
     End Sub
 
     <Fact>
@@ -70,7 +42,7 @@ Public Class SalesTests
                 f.txtSaleQty.Text = "10"
                 f.btnAdd.PerformClick()
                 AddItem(f, "2", "2")
-                shown.AddRange(Cells(f.dgrdItems, 1))
+                shown.AddRange(Column(f.dgrdItems, 1))
                 shown.Add(f.txtAmount.Text & " " & f.txtTax.Text & " " & f.txtAdditionalTax.Text & " " & f.txtTotalAmount.Text)
                 f.txtDiscount.Text = "2"
                 f.btnSave.PerformClick()
@@ -89,11 +61,11 @@ Public Class SalesTests
         Assert.Contains("Sale Qty Cannot Be More Than Current Stock Level", Dialogs.Messages)
         Assert.Equal("", refused)
         Assert.Equal({"Aspirin", "Cough", "50 2.5 0.5 53"}, shown)
-        Assert.Equal({"35", "3"}, Column(TestDb.Query("select QtyAvailable from Items order by ItemNo"), "QtyAvailable"))
-        Assert.Equal({"70", "12"}, Column(TestDb.Query("select StockValue from Items order by ItemNo"), "StockValue"))
+        Assert.Equal({"35", "3"}, Rows("select QtyAvailable from Items order by ItemNo"))
+        Assert.Equal({"70", "12"}, Rows("select StockValue from Items order by ItemNo"))
         Assert.Equal({"10001 1 10", "10001 2 2", "10002 1 5"}, TestDb.Query("select * from SalesItem").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(4)))
         Assert.Equal({"10001 Retail 7 Ann 50 2.5 0.5 2 51", "10002 Retail 8  15 0.75 0.15 0 16"}, TestDb.Query("select * from Sales order by SalesNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r(0), r(2), r(3), r(4), r(7), r(8), r(9), r(10), r(11))))
-        Assert.Equal({"10001", "10002"}, Cells(sales.dgrdItems, 0))
+        Assert.Equal({"10001", "10002"}, Column(sales.dgrdItems, 0))
     End Sub
 
     <Fact>
@@ -120,7 +92,7 @@ Public Class SalesTests
 
     Private Shared Function Report(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal table As String, ByVal name As String) As String()
         Assert.True(viewer.Visible)
-        Return Column(viewer.Controls.OfType(Of DataGridView)().Select(Function(g) DirectCast(g.DataSource, DataTable)).Single(Function(d) d.TableName = table), name)
+        Return Column(viewer.Controls.OfType(Of DataGridView)().Single(Function(g) DirectCast(g.DataSource, DataTable).TableName = table), name)
     End Function
 
     <Fact>
@@ -142,18 +114,17 @@ Public Class SalesTests
         Choose(grid, 0, "10001", "OnDoubleClick")
         Assert.Equal("10001 Ann 31", editing)
         Assert.Equal("10001 Anne 1 30", String.Join(" ", TestDb.Query("select SalesNo, CustomerName, Discount, TotalAmount from Sales where SalesNo=10001").Rows(0).ItemArray))
-        Assert.Equal({"Anne", "Bob"}, Cells(grid, 3))
+        Assert.Equal({"Anne", "Bob"}, Column(grid, 3))
 
         Dim found As New List(Of String)
-        For Each search In {sales.txtItemNo, sales.txtSalesDate, sales.ToolStripTextBox2, sales.ToolStripTextBox3, sales.ToolStripTextBox4}.Zip({"10002", "2026/12/02", "8", "Bob", "Road 2"}, Function(box, text) Tuple.Create(box, text))
-            search.Item1.Text = search.Item2
-            found.Add(String.Join(",", Cells(grid, 0)))
+        For Each typed In {sales.txtItemNo, sales.txtSalesDate, sales.ToolStripTextBox2, sales.ToolStripTextBox3, sales.ToolStripTextBox4}.Zip({"10002", "2026/12/02", "8", "Bob", "Road 2"}, Function(box, text) Tuple.Create(box, text))
+            typed.Item1.Text = typed.Item2
+            found.Add(String.Join(",", Column(grid, 0)))
         Next
-        sales.txtItemNo.Text = "10001"
-        Raise(sales.txtItemNo, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-        found.Add(String.Join(",", Cells(grid, 0)))
+        Search(sales.txtItemNo, "10001")
+        found.Add(String.Join(",", Column(grid, 0)))
         sales.btnShowAll.PerformClick()
-        found.Add(String.Join(",", Cells(grid, 0)))
+        found.Add(String.Join(",", Column(grid, 0)))
         Assert.Equal({"10002", "10002", "10002", "10002", "10002", "10001", "10001,10002"}, found)
 
         sales.PrintAllToolStripMenuItem.PerformClick()
@@ -169,8 +140,8 @@ Public Class SalesTests
         Dialogs.Answer = DialogResult.Yes
         sales.btnDelete.PerformClick()
         Assert.Contains(Dialogs.Messages, Function(m) m.StartsWith("Store Manager, Are You Sure To Delete"))
-        Assert.Equal({"10001"}, Column(TestDb.Query("select SalesNo from Sales"), "SalesNo"))
-        Assert.Equal({"10001"}, Column(TestDb.Query("select ItemSalesNo from SalesItem"), "ItemSalesNo"))
+        Assert.Equal({"10001"}, Rows("select SalesNo from Sales"))
+        Assert.Equal({"10001"}, Rows("select ItemSalesNo from SalesItem"))
     End Sub
 
     Private Shared Sub SeedSales()
@@ -204,7 +175,7 @@ Public Class SalesTests
                         f.txtReturnQty.Text = "11"
                         f.txtReturnQty.Text = qty
                         f.btnAdd.PerformClick()
-                        shown.Add(String.Join(" ", Cells(f.dgrdItems, 1).Concat({f.txtAmount.Text, f.txtTax.Text, f.txtAdditionalTax.Text, f.txtTotalAmount.Text})))
+                        shown.Add(String.Join(" ", Column(f.dgrdItems, 1).Concat({f.txtAmount.Text, f.txtTax.Text, f.txtAdditionalTax.Text, f.txtTotalAmount.Text})))
                         f.btnSave.PerformClick()
                     End Sub)
                 returns.btnAddNew.PerformClick()
@@ -220,7 +191,7 @@ Public Class SalesTests
         Assert.Equal({"53 159", "6 60"}, TestDb.Query("select QtyAvailable, StockValue from Items order by ItemNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
         Assert.Equal({"10001 1 3", "10002 2 1"}, TestDb.Query("select * from SalesReturnItem").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(4)))
         Assert.Equal({"10001 10001 7 Ann 9 0.45 0.09 9.54 -", "10002 10002 8 Bob 10 0.5 0.1 10.6 -"}, TestDb.Query("select * from SalesReturn order by SalesReturnNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r(0), r(2), r(4), r(5), r(8), r(9), r(10), r(11), r(12))))
-        Assert.Equal({"10001", "10002"}, Cells(returns.dgrdItems, 0))
+        Assert.Equal({"10001", "10002"}, Column(returns.dgrdItems, 0))
     End Sub
 
     <Fact>
@@ -242,17 +213,16 @@ Public Class SalesTests
             End Sub)
         Choose(grid, 0, "10001", "OnDoubleClick")
         Assert.Equal("10001 10001 Ann 9 -", editing)
-        Assert.Equal({"Damaged", "-"}, Column(TestDb.Query("select Notes from SalesReturn order by SalesReturnNo"), "Notes"))
-        Assert.Equal({"Damaged", "-"}, Cells(grid, 12))
+        Assert.Equal({"Damaged", "-"}, Rows("select Notes from SalesReturn order by SalesReturnNo"))
+        Assert.Equal({"Damaged", "-"}, Column(grid, 12))
 
         Dim found As New List(Of String)
-        For Each search In {returns.txtItemNo, returns.txtName}.Zip({"10002", "10001"}, Function(box, text) Tuple.Create(box, text))
-            search.Item1.Text = search.Item2
-            Raise(search.Item1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-            found.Add(String.Join(",", Cells(grid, 0)))
+        For Each typed In {returns.txtItemNo, returns.txtName}.Zip({"10002", "10001"}, Function(box, text) Tuple.Create(box, text))
+            Search(typed.Item1, typed.Item2)
+            found.Add(String.Join(",", Column(grid, 0)))
         Next
         returns.btnShowAll.PerformClick()
-        found.Add(String.Join(",", Cells(grid, 0)))
+        found.Add(String.Join(",", Column(grid, 0)))
         Assert.Equal({"10002", "10001", "10001,10002"}, found)
 
         returns.PrintAllToolStripMenuItem.PerformClick()
@@ -268,7 +238,7 @@ Public Class SalesTests
         Dialogs.Answer = DialogResult.Yes
         returns.btnDelete.PerformClick()
         Assert.Contains("Store Manager, Are You Sure To Delete 10002 Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", Dialogs.Messages)
-        Assert.Equal({"10001"}, Column(TestDb.Query("select SalesReturnNo from SalesReturn"), "SalesReturnNo"))
-        Assert.Equal({"10001"}, Column(TestDb.Query("select ItemReturnNo from SalesReturnItem"), "ItemReturnNo"))
+        Assert.Equal({"10001"}, Rows("select SalesReturnNo from SalesReturn"))
+        Assert.Equal({"10001"}, Rows("select ItemReturnNo from SalesReturnItem"))
     End Sub
 End Class

@@ -6,15 +6,6 @@ Public Class StartTests
         Return MyProject.Forms
     End Function
 
-    Private Shared Sub LogIn(ByVal userName As String, ByVal password As String)
-        Dim loginForm = Forms.frmLogin
-        loginForm.Show()
-        loginForm.txtUserName.Text = userName
-        loginForm.txtPassword.Text = password
-        loginForm.btnLogin.PerformClick()
-        Ui.Pump(200)
-    End Sub
-
     <Fact>
     Public Sub WrongPasswordOrEmptyUserNameShowsTheErrorAndStaysOnTheLogin()
         LogIn("admin", "wrong")
@@ -30,7 +21,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub TheShippedUserOpensTheMainWindowWithTheDashboardInside()
-        LogIn("admin", "admin")
+        LogIn()
         Assert.False(Forms.frmLogin.Visible)
         Assert.True(Forms.frmMain.Visible)
         Assert.Equal("Store Manager", Forms.frmMain.txtName.Text)
@@ -52,7 +43,7 @@ Public Class StartTests
         TestDb.Exec("insert into Purchase values (1,'2026/12/01',1,'Acme','Road 2',300,15,3,0,330)")
         TestDb.Exec("insert into Items values (1,'Tablet','Acme','Aspirin','B1',2,3,10,20,'','2027/01/01')")
         TestDb.Exec("insert into Items values (2,'Syrup','Acme','Cough','B2',4,6,5,20.5,'','2027/01/01')")
-        LogIn("admin", "admin")
+        LogIn()
         Ui.Pump(500)
         Dim dashboard = Forms.frmQuickLaunch
         Assert.Equal("318", dashboard.lblSaleValue.Text)
@@ -64,7 +55,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub ActivationWithAKeyIsRefusedAndTheCopyStaysUnregistered()
-        LogIn("admin", "admin")
+        LogIn()
         Dim reference As String = ""
         Dialogs.WhenShown(Of GarvoVia.frmActivate)(
                 Sub(activate)
@@ -92,7 +83,7 @@ Public Class StartTests
         loginForm.btnExit.PerformClick()
         Assert.True(loginForm.IsDisposed)
 
-        LogIn("admin", "admin")
+        LogIn()
         loginForm = Forms.frmLogin
         Forms.frmMain.Close()
         Assert.True(loginForm.IsDisposed)
@@ -100,7 +91,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub TheMenuOpensEachScreenInsideTheMainWindowWithItsSearchBoxesInSight()
-        LogIn("admin", "admin")
+        LogIn()
         Dim main = Forms.frmMain
         ' Mono adds a maximized child's window menu to the menu bar: those items have no name.
         Dim entries = main.MenuStrip1.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)()) _

@@ -134,6 +134,65 @@ Public MustInherit Class FormsTest
         Dialogs = New Ui()
     End Sub
 
+    ''' <summary>Logs in through frmLogin, as admin unless told otherwise.</summary>
+    Protected Shared Sub LogIn(Optional ByVal userName As String = "admin", Optional ByVal password As String = "admin")
+        Dim loginForm = MyProject.Forms.frmLogin
+        loginForm.Show()
+        loginForm.txtUserName.Text = userName
+        loginForm.txtPassword.Text = password
+        loginForm.btnLogin.PerformClick()
+        Ui.Pump(200)
+    End Sub
+
+    ''' <summary>Logs in as admin and opens the screen inside the main window, as its menu entry does.</summary>
+    Protected Shared Sub Open(ByVal screen As Form)
+        LogIn()
+        screen.MdiParent = MyProject.Forms.frmMain
+        screen.Show()
+        Ui.Pump(200)
+    End Sub
+
+    ''' <summary>Raises a control's protected On... method (OnClick, OnDoubleClick, OnKeyPress, OnKeyDown) as the mouse or keyboard would.</summary>
+    Protected Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
+        e = If(e, EventArgs.Empty)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Makes the grid's row current and clicks it (or double-clicks it, given "OnDoubleClick").</summary>
+    Protected Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal method As String = "OnClick")
+        grid.CurrentCell = grid(0, row)
+        Raise(grid, method)
+    End Sub
+
+    ''' <summary>Types the text into a search box and presses Enter in it.</summary>
+    Protected Shared Sub Search(ByVal box As ToolStripTextBox, ByVal text As String)
+        box.Text = text
+        Raise(box.TextBox, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    ''' <summary>The values a grid's column shows, without the empty row for a new entry.</summary>
+    Protected Shared Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+
+    Protected Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As String()
+        Return Column(grid, grid.Columns(name).Index)
+    End Function
+
+    ''' <summary>The rows the query gives, each as its values joined by commas.</summary>
+    Protected Shared Function Rows(ByVal sql As String) As String()
+        Return TestDb.Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join(",", r.ItemArray)).ToArray()
+    End Function
+
+    ''' <summary>Once a form of type T shows: notes its name in opened and closes it.</summary>
+    Protected Sub CloseWhenShown(Of T As Form)(ByVal opened As List(Of String))
+        Dialogs.WhenShown(Of T)(
+            Sub(f)
+                opened.Add(f.Name)
+                f.Close()
+            End Sub)
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Dialogs.Dispose()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
