@@ -42,7 +42,7 @@ New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
             MsgBox(ex.Message)
         End Try
 
-        If Me.lblDaysLeft.Text <= 0 Then
+        If Val(Me.lblDaysLeft.Text) <= 0 Then
             MsgBox("You Have Not Validated with Given Period, " & vbCr & "The Application Will Now Exit", MsgBoxStyle.Critical)
             End
         End If

@@ -80,6 +80,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ValidateShowsTheActivationAndTheDaysLeftInsideTheMainWindow()
+        TestDb.Exec("insert into Validation values (7,'Ann','REF123','KEY-42','Activated','" & Format(Now.AddDays(-5), "yyyy/MM/dd") & "')")
+        LogIn()
+        Forms.frmMain.ValidateToolStripMenuItem.PerformClick()
+        Ui.Pump(200)
+        Dim validate = Forms.frmValidate
+        Assert.Same(Forms.frmMain, validate.MdiParent)
+        Assert.Equal({"7", "REF123", "KEY-42", "Activated", "10"},
+                     {validate.lblActivationId.Text, validate.lblCustomerRef.Text, validate.lblActivationKey.Text, validate.lblValidationStatus.Text, validate.lblDaysLeft.Text})
+        Assert.Empty(Dialogs.Messages)
+    End Sub
+
+    <Fact>
     Public Sub ExitOnTheLoginAndClosingTheMainWindowEndTheProgram()
         Dim loginForm = Forms.frmLogin
         loginForm.Show()
