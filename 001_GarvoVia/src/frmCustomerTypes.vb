@@ -61,7 +61,7 @@ Public Class frmCustomerTypes
         frmCustomerTypesEdit.txtName.Text = dgrdCustomerTypes.Item(0, n).Value
         ' Column 0 is CustomerTypes and column 1 is AdditionalNotes, in the order the columns are
         ' added to the grid.
-        frmCustomerTypesEdit.txtAdditionalNotes.Text = dgrdCustomerTypes.Item(1, n).Value
+        frmCustomerTypesEdit.txtAdditionalNotes.Text = "" & dgrdCustomerTypes.Item(1, n).Value
 
         ' The text boxes are filled before ShowDialog so the edit form opens already showing the
         ' chosen row.
@@ -118,6 +118,8 @@ Public Class frmCustomerTypes
         Catch ex As Exception
             ' Catching Any Error And Showing A Msgbox For It.
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
