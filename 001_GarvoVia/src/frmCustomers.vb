@@ -170,6 +170,7 @@ Public Class frmCustomers
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
                     ' This reloads the typed dataset so the deleted row leaves the bound table.
                     Me.CustomerTableAdapter.Fill(Me.PharmacyDataSet.Customer)
+                    dgrdCustomers.DataSource = CustomerBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If
@@ -183,7 +184,6 @@ Public Class frmCustomers
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim i As Integer = dgrdCustomers.CurrentRow.Index
             Dim mystring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Dim myconnection As New OleDbConnection(mystring)
             ' The report uses its own connection, which is opened and closed within this handler.
