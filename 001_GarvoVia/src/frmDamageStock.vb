@@ -64,8 +64,8 @@ Public Class frmDamageStock
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            ' With no current row this throws, the empty Catch swallows it, and the edit form does
-            ' not open.
+            ' With no current row this throws, the Catch shows the error message, and the edit form
+            ' does not open.
             Dim i As Integer = dgrdItems.CurrentRow.Index
             ' Cell indexes 0 to 3 follow the grid column order: AdjustmentId, AdjustmentDate,
             ' Description, EnteredBy.
@@ -75,6 +75,7 @@ Public Class frmDamageStock
             frmDamageStockEdit.txtEnteredBy.Text = dgrdItems.Item(3, i).Value
             frmDamageStockEdit.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -118,7 +119,6 @@ Public Class frmDamageStock
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim i As Integer = dgrdItems.CurrentRow.Index
             Dim myConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|" & "\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             ' This local connection shadows the form's shared conn and is opened and closed within
             ' this handler.
