@@ -32,12 +32,13 @@ Public Class frmDamageStockAdd
     Private Sub txtItemNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemNo.Click
         dgrdSelectItems.Visible = True
         Me.ItemsTableAdapter1.Fill(Me.PharmacyDataSet.Items)
+        dgrdSelectItems.DataSource = Me.ItemsBindingSource1
 
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        ' KeyPress fires before the typed character reaches the box, so the lookup uses the text
-        ' as it was before this key.
+        ' KeyPress fires before the typed character reaches the box, so the lookup builds the
+        ' text as it will be after this key.
         If Asc(e.KeyChar) Then
             Try
                 If conn.State = ConnectionState.Closed Then
@@ -47,7 +48,7 @@ Public Class frmDamageStockAdd
 
 
                 Dim adapter As New OleDbDataAdapter("Select * from Items where ItemNo=?", conn)
-                adapter.SelectCommand.Parameters.AddWithValue("?", Me.txtItemNo.Text)
+                adapter.SelectCommand.Parameters.AddWithValue("?", TextAfterKey(Me.txtItemNo, e.KeyChar))
                 Dim ds As New DataSet
                 adapter.Fill(ds, "Items")
                 ' This replaces the designer binding with a one-item result table. The columns
@@ -89,6 +90,7 @@ Public Class frmDamageStockAdd
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        Dim tx As OleDbTransaction = Nothing
         Try
             If txtItemNo.Text = "" Then
                 MsgBox("Please Enter Item No.", MsgBoxStyle.Critical, "GarvoVia")
@@ -97,6 +99,10 @@ Public Class frmDamageStockAdd
             End If
             If txtQtyDamage.Text = "" Then
                 MsgBox("Please Enter Damage Qty.", MsgBoxStyle.Critical, "GarvoVia")
+                Exit Sub
+            End If
+            If Not IsNumeric(txtQtyLeft.Text) OrElse Val(txtQtyLeft.Text) < 0 Then
+                MsgBox("Damage Qty. Is Not Valid For The Stock In Hand.", MsgBoxStyle.Critical, "GarvoVia")
                 Exit Sub
             End If
             If txtItemDescription.Text = "" Then
@@ -112,27 +118,30 @@ Public Class frmDamageStockAdd
                 End If
                 ' OleDb binds ? placeholders by position, so the AddWithValue calls must follow
                 ' the placeholder order.
+                tx = conn.BeginTransaction()
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=(?)"
-                Dim cmd As OleDbCommand = New OleDbCommand(str, conn)
+                Dim cmd As OleDbCommand = New OleDbCommand(str, conn, tx)
                 ' These values come only from the hidden fields filled above. The item must be
                 ' picked from the grid before the damage quantity is typed, or cost and stock are
                 ' blank.
                 cmd.Parameters.AddWithValue("?", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("?", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                ' The update and the insert are separate statements. If the insert throws, the
-                ' reduced stock stays written and no grid row is added.
-                cmd.ExecuteReader()
+                ' The update and the insert share one transaction. If the insert throws, the
+                ' stock change is rolled back and no grid row is added.
+                cmd.ExecuteNonQuery()
 
                 ' With no column list, the five values map to the table's column order.
                 str = "Insert into DamageStockItem values(?,?,?,?,?)"
-                Dim cmd1 As OleDbCommand = New OleDbCommand(str, conn)
+                Dim cmd1 As OleDbCommand = New OleDbCommand(str, conn, tx)
                 cmd1.Parameters.AddWithValue("?", txtAdjustmentId.Text)
                 cmd1.Parameters.AddWithValue("?", txtItemNo.Text)
                 cmd1.Parameters.AddWithValue("?", txtMedicineName.Text)
                 cmd1.Parameters.AddWithValue("?", txtQtyDamage.Text)
                 cmd1.Parameters.AddWithValue("?", txtItemDescription.Text)
                 cmd1.ExecuteNonQuery()
+                tx.Commit()
+                tx = Nothing
                 Dim r As Integer
                 r = Me.dgrdItems.Rows.Add
                 ' Rows.Add returns the new row's index. The columns are ItemNo, MedicineName, Qty
@@ -156,6 +165,7 @@ Public Class frmDamageStockAdd
                 txtItemDescription.Clear()
             End If
         Catch ex As Exception
+            If tx IsNot Nothing Then tx.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
     End Sub
@@ -165,11 +175,12 @@ Public Class frmDamageStockAdd
 
             ' Recomputes the hidden quantity and value on every keystroke. For example, 50 in
             ' stock, 5 damaged and a cost of 2.5 give 45 left and a stock value of 112.5. Empty or
-            ' non-numeric text throws, and the empty Catch leaves the previous results in place.
+            ' non-numeric text throws, and the Catch clears both results.
             txtQtyLeft.Text = Val(txtQtyInStock.Text - txtQtyDamage.Text)
             txtStockValue.Text = Val(txtQtyLeft.Text * txtCostPrice.Text)
         Catch ex As Exception
-
+            txtQtyLeft.Text = ""
+            txtStockValue.Text = ""
         End Try
     End Sub
 
@@ -271,5 +282,9 @@ Public Class frmDamageStockAdd
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
+    End Sub
+
+    Private Sub frmDamageStockAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class

@@ -90,8 +90,13 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Return Inner.BeginTransaction(isolationLevel)
+            Return New OleDbTransaction(Me, Inner.BeginTransaction())
         End Function
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
 
         Protected Overrides Function CreateDbCommand() As DbCommand
             Return New OleDbCommand("", Me)
@@ -114,6 +119,11 @@ Namespace Global.System.Data.OleDb
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             CommandText = cmdText
             conn = connection
+        End Sub
+
+        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
+            DbTransaction = transaction
         End Sub
 
         Public Overrides Property CommandText As String = ""
@@ -208,6 +218,40 @@ Namespace Global.System.Data.OleDb
             End Using
             Return table.CreateDataReader()
         End Function
+    End Class
+
+    ' A transaction on the connection's SQLite file: the connection's commands run inside it until
+    ' Commit or Rollback.
+    Public Class OleDbTransaction
+        Inherits DbTransaction
+
+        Private ReadOnly conn As OleDbConnection
+        Private ReadOnly inner As SqliteTransaction
+
+        Friend Sub New(ByVal connection As OleDbConnection, ByVal transaction As SqliteTransaction)
+            conn = connection
+            inner = transaction
+        End Sub
+
+        Protected Overrides ReadOnly Property DbConnection As DbConnection
+            Get
+                Return conn
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return inner.IsolationLevel
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            inner.Commit()
+        End Sub
+
+        Public Overrides Sub Rollback()
+            inner.Rollback()
+        End Sub
     End Class
 
     Public Class OleDbParameterCollection
