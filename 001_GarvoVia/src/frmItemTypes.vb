@@ -31,13 +31,17 @@ Public Class frmItemTypes
                 frmItemTypesAdd.ShowDialog()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
 
     Private Sub frmItemTypes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ItemTypesTableAdapter.Fill(Me.PharmacyDataSet.ItemTypes)
+    End Sub
+
+    Private Sub frmItemTypes_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub dgrdItemTypes_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrdItemTypes.CellContentClick
@@ -53,9 +57,9 @@ Public Class frmItemTypes
         row = dgrdItemTypes.CurrentRow.Index
         ' Columns are read by index: 0 is the id, 1 the name and 2 the notes, matching the
         ' designer's column order.
-        frmItemTypesEdit.txtItemTypeId.Text = dgrdItemTypes.Item(0, row).Value
-        frmItemTypesEdit.txtName.Text = dgrdItemTypes.Item(1, row).Value
-        frmItemTypesEdit.txtAdditionalNotes.Text = dgrdItemTypes.Item(2, row).Value
+        frmItemTypesEdit.txtItemTypeId.Text = Convert.ToString(dgrdItemTypes.Item(0, row).Value)
+        frmItemTypesEdit.txtName.Text = Convert.ToString(dgrdItemTypes.Item(1, row).Value)
+        frmItemTypesEdit.txtAdditionalNotes.Text = Convert.ToString(dgrdItemTypes.Item(2, row).Value)
         frmItemTypesEdit.ShowDialog()
     End Sub
 
@@ -93,6 +97,7 @@ Public Class frmItemTypes
                     ' Refill so the deleted row leaves the grid. ClearBeforeFill is True, so rows
                     ' are not doubled.
                     Me.ItemTypesTableAdapter.Fill(Me.PharmacyDataSet.ItemTypes)
+                    dgrdItemTypes.DataSource = ItemTypesBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "Telvonex Business Software")
                     Exit Sub
