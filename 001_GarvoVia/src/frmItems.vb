@@ -75,12 +75,12 @@ Public Class frmItems
                 da.SelectCommand.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 Dim ds As New DataSet()
                 da.Fill(ds, "Items")
-                ' From here the grid shows this new table instead of ItemsBindingSource. Later
-                ' fills of PharmacyDataSet.Items do not change what it shows.
-                dgrdItems.DataSource = ds.Tables(0)
                 ' Clearing the box raises TextChanged, which runs the prefix search again with
                 ' "%".
                 txtItemNo.Text = ""
+                ' From here the grid shows this new table instead of ItemsBindingSource. Later
+                ' fills of PharmacyDataSet.Items do not change what it shows.
+                dgrdItems.DataSource = ds.Tables(0)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -99,8 +99,8 @@ Public Class frmItems
                 da.SelectCommand.Parameters.AddWithValue("@MedicineName", txtName.Text)
                 Dim ds As New DataSet()
                 da.Fill(ds, "Items")
-                dgrdItems.DataSource = ds.Tables(0)
                 txtName.Text = ""
+                dgrdItems.DataSource = ds.Tables(0)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -119,8 +119,8 @@ Public Class frmItems
                 da.SelectCommand.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 Dim ds As New DataSet()
                 da.Fill(ds, "Items")
-                dgrdItems.DataSource = ds.Tables(0)
                 txtBatchNo.Text = ""
+                dgrdItems.DataSource = ds.Tables(0)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -163,17 +163,17 @@ Public Class frmItems
             ' Column indexes follow the designer's column order, from 0 ItemNo to 10 ExpiryDate.
             ' AutoGenerateColumns is False, so the indexes still hold after a search swaps the
             ' DataSource, as long as the columns are not reordered.
-            frmItemsEdit.txtItemNo.Text = dgrdItems.Item(0, selrow).Value
-            frmItemsEdit.txtItemType.Text = dgrdItems.Item(1, selrow).Value
-            frmItemsEdit.cmbCompany.Text = dgrdItems.Item(2, selrow).Value
-            frmItemsEdit.txtName.Text = dgrdItems.Item(3, selrow).Value
-            frmItemsEdit.txtBatchNo.Text = dgrdItems.Item(4, selrow).Value
-            frmItemsEdit.txtCostPrice.Text = dgrdItems.Item(5, selrow).Value
-            frmItemsEdit.txtSellingPrice.Text = dgrdItems.Item(6, selrow).Value
-            frmItemsEdit.txtQtyAvailable.Text = dgrdItems.Item(7, selrow).Value
-            frmItemsEdit.txtExpiryDate.Text = dgrdItems.Item(7, selrow).Value
-            frmItemsEdit.txtAdditionalNotes.Text = dgrdItems.Item(9, selrow).Value
-            frmItemsEdit.txtExpiryDate.Text = dgrdItems.Item(10, selrow).Value
+            frmItemsEdit.txtItemNo.Text = dgrdItems.Item(0, selrow).Value & ""
+            frmItemsEdit.txtItemType.Text = dgrdItems.Item(1, selrow).Value & ""
+            frmItemsEdit.cmbCompany.Text = dgrdItems.Item(2, selrow).Value & ""
+            frmItemsEdit.txtName.Text = dgrdItems.Item(3, selrow).Value & ""
+            frmItemsEdit.txtBatchNo.Text = dgrdItems.Item(4, selrow).Value & ""
+            frmItemsEdit.txtCostPrice.Text = dgrdItems.Item(5, selrow).Value & ""
+            frmItemsEdit.txtSellingPrice.Text = dgrdItems.Item(6, selrow).Value & ""
+            frmItemsEdit.txtQtyAvailable.Text = dgrdItems.Item(7, selrow).Value & ""
+            frmItemsEdit.txtExpiryDate.Text = dgrdItems.Item(7, selrow).Value & ""
+            frmItemsEdit.txtAdditionalNotes.Text = dgrdItems.Item(9, selrow).Value & ""
+            frmItemsEdit.txtExpiryDate.Text = dgrdItems.Item(10, selrow).Value & ""
             frmItemsEdit.ShowDialog()
         Catch ex As Exception
         End Try
@@ -198,6 +198,7 @@ Public Class frmItems
                     ' ClearBeforeFill is True on the adapter, so this replaces the rows instead of
                     ' appending them.
                     ItemsTableAdapter.Fill(PharmacyDataSet.Items)
+                    dgrdItems.DataSource = ItemsBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", vbExclamation, "GarvoVia")
                 End If
