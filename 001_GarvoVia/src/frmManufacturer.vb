@@ -5,7 +5,7 @@ Public Class frmManufacturer
     Dim Flag As Boolean
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
         Try
-            ' The connection is a shared field and may still be open from an earlier click;
+            ' The connection is a shared field and is only opened when closed;
             ' opening it again would throw.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -31,6 +31,8 @@ Public Class frmManufacturer
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
+        Finally
+            conn.Close()
         End Try
 
     End Sub
@@ -59,8 +61,8 @@ Public Class frmManufacturer
             abc = dgrdItems.CurrentRow.Index
             ' Columns 0, 1 and 2 are id, name and city, in the order the grid defines them.
             frmManufacturerEdit.txtCustomerNo.Text = dgrdItems.Item(0, abc).Value
-            frmManufacturerEdit.txtName.Text = dgrdItems.Item(1, abc).Value
-            frmManufacturerEdit.txtCity.Text = dgrdItems.Item(2, abc).Value
+            frmManufacturerEdit.txtName.Text = Convert.ToString(dgrdItems.Item(1, abc).Value)
+            frmManufacturerEdit.txtCity.Text = Convert.ToString(dgrdItems.Item(2, abc).Value)
             frmManufacturerEdit.ShowDialog()
 
         Catch ex As Exception
