@@ -12,7 +12,7 @@ Public Class frmReportsDamageStock
         Try
             'open new file
             Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
-            Dim cnCon As New OleDbConnection(strCon)
+            Using cnCon As New OleDbConnection(strCon)
             cnCon.Open()
             Dim sql As String = "SELECT * FROM DamageStock"
             Dim cmd As New OleDbDataAdapter(sql, cnCon)
@@ -37,6 +37,7 @@ Public Class frmReportsDamageStock
             frmReportsViewerDamageStockAll.Show()
 
             cnCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -50,7 +51,7 @@ Public Class frmReportsDamageStock
         Try
             'open new file
             Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
-            Dim cnCon As New OleDbConnection(strCon)
+            Using cnCon As New OleDbConnection(strCon)
             cnCon.Open()
             Dim sql As String = "SELECT * FROM DamageStock where AdjustmentDate=?"
             Dim cmd As New OleDbDataAdapter(sql, cnCon)
@@ -71,6 +72,7 @@ Public Class frmReportsDamageStock
             frmReportsViewerDamageStockAll.Show()
 
             cnCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -84,7 +86,7 @@ Public Class frmReportsDamageStock
         Try
             'open new file
             Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
-            Dim cnCon As New OleDbConnection(strCon)
+            Using cnCon As New OleDbConnection(strCon)
             cnCon.Open()
             ' BETWEEN includes both ends, so items damaged on the From day and on the To day are
             ' both listed.
@@ -108,6 +110,7 @@ Public Class frmReportsDamageStock
             frmReportsViewerDamageStockAll.Show()
 
             cnCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -121,7 +124,7 @@ Public Class frmReportsDamageStock
         Try
             'open new file
             Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
-            Dim cnCon As New OleDbConnection(strCon)
+            Using cnCon As New OleDbConnection(strCon)
             cnCon.Open()
             Dim sql As String = "SELECT * FROM DamageStockItem where MedicineName LIKE ?"
             Dim cmd As New OleDbDataAdapter(sql, cnCon)
@@ -142,6 +145,7 @@ Public Class frmReportsDamageStock
             frmReportsViewerDamageStockByItem.Show()
 
             cnCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -155,7 +159,7 @@ Public Class frmReportsDamageStock
             Try
                 'open new file
                 Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
-                Dim cnCon As New OleDbConnection(strCon)
+                Using cnCon As New OleDbConnection(strCon)
                 cnCon.Open()
                 Dim sql As String = "SELECT * FROM DamageStockItem where MedicineName LIKE ?"
                 Dim cmd As New OleDbDataAdapter(sql, cnCon)
@@ -176,6 +180,7 @@ Public Class frmReportsDamageStock
                 frmReportsViewerDamageStockByItem.Show()
 
                 cnCon.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.Message)
