@@ -18,7 +18,7 @@ Public Class frmReportsItem
 
             Dim ConnStr As String
             ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim myConnection As New OleDbConnection(ConnStr)
+            Using myConnection As New OleDbConnection(ConnStr)
 
             myConnection.Open()
             Dim strSql As String = "SELECT * FROM Items"
@@ -46,6 +46,7 @@ Public Class frmReportsItem
             frmReportsViewerItemsAll.MdiParent = frmMain
             frmReportsViewerItemsAll.Show()
             myConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -58,7 +59,7 @@ Public Class frmReportsItem
 
             ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim myConnection As New OleDbConnection(ConnStr)
+            Using myConnection As New OleDbConnection(ConnStr)
 
             myConnection.Open()
             ' LIKE with a trailing "%" makes a starts-with match: "Para" becomes "Para%" and
@@ -82,6 +83,7 @@ Public Class frmReportsItem
             frmReportsViewerItemsAll.MdiParent = frmMain
             frmReportsViewerItemsAll.Show()
             myConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -98,7 +100,7 @@ Public Class frmReportsItem
 
                 ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-                Dim myConnection As New OleDbConnection(ConnStr)
+                Using myConnection As New OleDbConnection(ConnStr)
 
                 myConnection.Open()
                 Dim strSql As String = "SELECT * FROM Items where MedicineName LIKE ?"
@@ -118,6 +120,7 @@ Public Class frmReportsItem
                 frmReportsViewerItemsAll.MdiParent = frmMain
                 frmReportsViewerItemsAll.Show()
                 myConnection.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -135,7 +138,7 @@ Public Class frmReportsItem
 
             ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim myConnection As New OleDbConnection(ConnStr)
+            Using myConnection As New OleDbConnection(ConnStr)
 
             myConnection.Open()
             ' Same starts-with rule as the item search, applied to the ManufactruerName column.
@@ -156,6 +159,7 @@ Public Class frmReportsItem
             frmReportsViewerItemsAll.MdiParent = frmMain
             frmReportsViewerItemsAll.Show()
             myConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -170,7 +174,7 @@ Public Class frmReportsItem
 
                 ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-                Dim myConnection As New OleDbConnection(ConnStr)
+                Using myConnection As New OleDbConnection(ConnStr)
 
                 myConnection.Open()
                 Dim strSql As String = "SELECT * FROM Items where ManufactruerName LIKE ?"
@@ -190,6 +194,7 @@ Public Class frmReportsItem
                 frmReportsViewerItemsAll.MdiParent = frmMain
                 frmReportsViewerItemsAll.Show()
                 myConnection.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
