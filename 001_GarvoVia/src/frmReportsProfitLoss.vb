@@ -9,13 +9,13 @@ Public Class frmReportsProfitLoss
 
     ''' <summary>
     ''' Fills the totals in a fixed order: sales, purchase, tax, additional tax, then stock. The
-    ''' first exception skips every later query, and the empty Catch shows nothing, so those boxes
+    ''' first exception skips every later query, and the Catch reports the error, so those boxes
     ''' keep their earlier text.
     ''' </summary>
     Private Sub btnSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales.Click
         Try
-            ' Opened here and never closed, so one connection serves all five Fills and stays open
-            ' after the click.
+            ' Opened here and closed in Finally, so one connection serves all five Fills and is
+            ' released after the click.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
@@ -24,9 +24,8 @@ Public Class frmReportsProfitLoss
             Dim daSales As New OleDbDataAdapter(str, conn)
             Dim dtSales As New DataTable
             daSales.Fill(dtSales)
-            ' SUM over a table with no rows returns Null, and that conversion to text throws,
-            ' ending the sequence at this point.
-            txtTotalSales.Text = dtSales.Rows(0).Item(0)
+            ' SUM over a table with no rows returns Null, which is shown as empty text.
+            txtTotalSales.Text = dtSales.Rows(0).Item(0).ToString()
 
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -36,7 +35,7 @@ Public Class frmReportsProfitLoss
             Dim daPurchase As New OleDbDataAdapter(str, conn)
             Dim dtPurchase As New DataTable
             daPurchase.Fill(dtPurchase)
-            txtTotalPurchase.Text = dtPurchase.Rows(0).Item(0)
+            txtTotalPurchase.Text = dtPurchase.Rows(0).Item(0).ToString()
 
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -46,7 +45,7 @@ Public Class frmReportsProfitLoss
             Dim daTax As New OleDbDataAdapter(str, conn)
             Dim dtTax As New DataTable
             daTax.Fill(dtTax)
-            txtTaxPayable.Text = dtTax.Rows(0).Item(0)
+            txtTaxPayable.Text = dtTax.Rows(0).Item(0).ToString()
 
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -56,7 +55,7 @@ Public Class frmReportsProfitLoss
             Dim daAdditionalTax As New OleDbDataAdapter(str, conn)
             Dim dtAdditionalTax As New DataTable
             daAdditionalTax.Fill(dtAdditionalTax)
-            txtAdditionalTaxPayable.Text = dtAdditionalTax.Rows(0).Item(0)
+            txtAdditionalTaxPayable.Text = dtAdditionalTax.Rows(0).Item(0).ToString()
 
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -66,10 +65,12 @@ Public Class frmReportsProfitLoss
             Dim daStock As New OleDbDataAdapter(str, conn)
             Dim dtStock As New DataTable
             daStock.Fill(dtStock)
-            txtTotalStock.Text = dtStock.Rows(0).Item(0)
+            txtTotalStock.Text = dtStock.Rows(0).Item(0).ToString()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
