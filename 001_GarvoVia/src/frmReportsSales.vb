@@ -14,7 +14,7 @@ Public Class frmReportsSales
                 Dim MyDataAdapter1 As OleDb.OleDbDataAdapter
                 Dim MyDataSet As DataSet
                 Dim myConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-                Dim myConnection As New OleDb.OleDbConnection(myConnectionString)
+                Using myConnection As New OleDb.OleDbConnection(myConnectionString)
                 Dim mysqlstr As String
                 ' One connection is opened up front and shared by every adapter below; Fill leaves
                 ' an already-open connection open, so each adapter reuses it.
@@ -47,6 +47,7 @@ Public Class frmReportsSales
                 ' Closed only after the report has been handed over; the DataSet already holds the
                 ' rows, so the report does not need the connection.
                 myConnection.Close()
+                End Using
             Catch exp As Exception
                 ' Any failure while opening the database or filling a table ends here with the
                 ' error text; a failure before Show leaves the viewer as it was.
@@ -278,7 +279,7 @@ Public Class frmReportsSales
                 Dim MyDataAdapter1 As OleDb.OleDbDataAdapter
                 Dim MyDataSet As DataSet
                 Dim myConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-                Dim myConnection As New OleDb.OleDbConnection(myConnectionString)
+                Using myConnection As New OleDb.OleDbConnection(myConnectionString)
                 Dim mysqlstr As String
                 myConnection.Open()
                 mysqlstr = "SELECT * FROM Sales where CustomerName LIKE ?"
@@ -299,6 +300,7 @@ Public Class frmReportsSales
                 frmReportsViewerSalesAll.MdiParent = frmMain
                 frmReportsViewerSalesAll.Show()
                 myConnection.Close()
+                End Using
             Catch exp As Exception
                 MsgBox(exp.Message)
 
@@ -396,7 +398,7 @@ Public Class frmReportsSales
             Dim MyDataAdapter1 As OleDb.OleDbDataAdapter
             Dim MyDataSet As DataSet
             Dim myConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim myConnection As New OleDb.OleDbConnection(myConnectionString)
+            Using myConnection As New OleDb.OleDbConnection(myConnectionString)
             Dim mysqlstr As String
             myConnection.Open()
             mysqlstr = "SELECT * FROM Sales where Customer LIKE ?"
@@ -416,6 +418,7 @@ Public Class frmReportsSales
             frmReportsViewerSalesAll.MdiParent = frmMain
             frmReportsViewerSalesAll.Show()
             myConnection.Close()
+            End Using
         Catch exp As Exception
             MsgBox(exp.Message)
 
@@ -433,7 +436,7 @@ Public Class frmReportsSales
             Dim MyDataAdapter1 As OleDb.OleDbDataAdapter
             Dim MyDataSet As DataSet
             Dim myConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim myConnection As New OleDb.OleDbConnection(myConnectionString)
+            Using myConnection As New OleDb.OleDbConnection(myConnectionString)
             Dim mysqlstr As String
             myConnection.Open()
             mysqlstr = "SELECT * FROM Sales where Address LIKE ?"
@@ -451,6 +454,7 @@ Public Class frmReportsSales
             frmReportsViewerSalesAll.MdiParent = frmMain
             frmReportsViewerSalesAll.Show()
             myConnection.Close()
+            End Using
         Catch exp As Exception
             MsgBox(exp.Message)
 
