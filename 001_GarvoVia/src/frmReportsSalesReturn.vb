@@ -10,7 +10,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim strcon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
             Dim strsql As String
-            Dim cn As New OleDbConnection(strcon)
+            Using cn As New OleDbConnection(strcon)
             cn.Open()
 
             ' Unfiltered, so every row of SalesReturn reaches the report.
@@ -38,6 +38,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewerSalesReturnAll.Show()
             ' The rows already sit in the DataSet, so closing here leaves the shown report intact.
             cn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.Message)
@@ -48,7 +49,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim strcon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
             Dim strsql As String
-            Dim cn As New OleDbConnection(strcon)
+            Using cn As New OleDbConnection(strcon)
             cn.Open()
 
             strsql = "SELECT * FROM SalesReturn where ReturnDate=?"
@@ -71,6 +72,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewerSalesReturnAll.MdiParent = frmMain
             frmReportsViewerSalesReturnAll.Show()
             cn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.Message)
@@ -81,7 +83,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim strcon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
             Dim strsql As String
-            Dim cn As New OleDbConnection(strcon)
+            Using cn As New OleDbConnection(strcon)
             cn.Open()
 
             ' Both bounds are inclusive. FromDate must be added before ToDate because the markers
@@ -105,6 +107,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewerSalesReturnAll.MdiParent = frmMain
             frmReportsViewerSalesReturnAll.Show()
             cn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.Message)
@@ -115,9 +118,10 @@ Public Class frmReportsSalesReturn
     ''' The item report reads SalesReturnItem, not SalesReturn, and uses its own report and viewer.
     ''' </summary>
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
+        Try
         Dim strcon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
         Dim strsql As String
-        Dim cn As New OleDbConnection(strcon)
+        Using cn As New OleDbConnection(strcon)
         cn.Open()
 
         Dim ds As New DataSet
@@ -140,7 +144,11 @@ Public Class frmReportsSalesReturn
         frmReportsViewerSalesReturnByItem.MdiParent = frmMain
         frmReportsViewerSalesReturnByItem.Show()
         cn.Close()
+        End Using
 
+        Catch myerror As Exception
+            MsgBox(myerror.Message)
+        End Try
     End Sub
 
     Private Sub txtItemName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
@@ -150,7 +158,7 @@ Public Class frmReportsSalesReturn
             Try
                 Dim strcon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
                 Dim strsql As String
-                Dim cn As New OleDbConnection(strcon)
+                Using cn As New OleDbConnection(strcon)
                 cn.Open()
 
                 Dim ds As New DataSet
@@ -171,6 +179,7 @@ Public Class frmReportsSalesReturn
                 frmReportsViewerSalesReturnByItem.MdiParent = frmMain
                 frmReportsViewerSalesReturnByItem.Show()
                 cn.Close()
+                End Using
 
             Catch myerror As Exception
                 MsgBox(myerror.Message)
@@ -187,7 +196,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim strcon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>"
             Dim strsql As String
-            Dim cn As New OleDbConnection(strcon)
+            Using cn As New OleDbConnection(strcon)
             cn.Open()
 
             Dim ds As New DataSet
@@ -209,6 +218,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewerSalesReturnAll.MdiParent = frmMain
             frmReportsViewerSalesReturnAll.Show()
             cn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.Message)
