@@ -21,6 +21,10 @@ Public Class frmSalesAdd
 
     End Sub
 
+    Private Sub frmSalesAdd_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmSalesAdd_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
     End Sub
@@ -64,6 +68,7 @@ Public Class frmSalesAdd
                 MsgBox(ex.Message)
             End Try
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
     End Sub
 
@@ -99,12 +104,11 @@ Public Class frmSalesAdd
                 Exit Sub
             Else
                 txtQtyLeft.Text = Val(txtQtyInStock.Text) - Val(txtSaleQty.Text)
-                ' Multiplying two Text values converts both to Double. With stock 50, sale 5, cost
+                ' Val reads each box as a Double. With stock 50, sale 5, cost
                 ' 2 and price 3, this gives a quantity left of 45, a stock value of 90 and an item
-                ' amount of 15. If a box is empty the conversion throws, and the empty handler
-                ' leaves the earlier values in place.
-                txtStockValue.Text = Val(txtQtyLeft.Text * txtCostPrice.Text)
-                txtItemAmount.Text = Val(txtSaleQty.Text * txtSalePrice.Text)
+                ' amount of 15. An empty box counts as 0.
+                txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtCostPrice.Text)
+                txtItemAmount.Text = Val(txtSaleQty.Text) * Val(txtSalePrice.Text)
 
             End If
 
@@ -124,10 +128,10 @@ Public Class frmSalesAdd
     End Sub
 
     ''' <summary>
-    ''' Total is an Integer, so the fractional part of the sum is rounded away. For example, 15 +
-    ''' 0.75 + 0.3 = 16.05 is stored as 16. Discount is later taken from this rounded value.
+    ''' Total keeps the fractional part of the sum. For example, 15 + 0.75 + 0.3 = 16.05 is
+    ''' stored as 16.05. Discount is later taken from this value.
     ''' </summary>
-    Dim Total As Integer
+    Dim Total As Double
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
             If txtItemNo.Text = "" Then
@@ -192,11 +196,11 @@ Public Class frmSalesAdd
 
                 ' Each rate is a percentage of the running amount. For an amount of 15 at 5%, the
                 ' tax is 0.75.
-                txtTax.Text = Val(txtAmount.Text * txtTaxRate.Text / 100)
-                txtAdditionalTax.Text = Val(txtAmount.Text * txtAdditionalTaxRate.Text / 100)
+                txtTax.Text = Val(txtAmount.Text) * Val(txtTaxRate.Text) / 100
+                txtAdditionalTax.Text = Val(txtAmount.Text) * Val(txtAdditionalTaxRate.Text) / 100
 
                 Total = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
-                txtTotalAmount.Text = Total
+                txtTotalAmount.Text = Total - Val(txtDiscount.Text)
 
                 txtItemNo.Text = ""
                 txtMedicineName.Clear()
@@ -277,7 +281,7 @@ Public Class frmSalesAdd
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
 
         End Try
     End Sub

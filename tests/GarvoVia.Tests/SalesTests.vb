@@ -64,7 +64,7 @@ Public Class SalesTests
         Assert.Equal({"35", "3"}, Rows("select QtyAvailable from Items order by ItemNo"))
         Assert.Equal({"70", "12"}, Rows("select StockValue from Items order by ItemNo"))
         Assert.Equal({"10001 1 10", "10001 2 2", "10002 1 5"}, TestDb.Query("select * from SalesItem").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(4)))
-        Assert.Equal({"10001 Retail 7 Ann 50 2.5 0.5 2 51", "10002 Retail 8  15 0.75 0.15 0 16"}, TestDb.Query("select * from Sales order by SalesNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r(0), r(2), r(3), r(4), r(7), r(8), r(9), r(10), r(11))))
+        Assert.Equal({"10001 Retail 7 Ann 50 2.5 0.5 2 51", "10002 Retail 8  15 0.75 0.15 0 15.9"}, TestDb.Query("select * from Sales order by SalesNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r(0), r(2), r(3), r(4), r(7), r(8), r(9), r(10), r(11))))
         Assert.Equal({"10001", "10002"}, Column(sales.dgrdItems, 0))
     End Sub
 
