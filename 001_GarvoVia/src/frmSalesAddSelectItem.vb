@@ -11,6 +11,10 @@ Public Class frmSalesAddSelectItem
 
     End Sub
 
+    Private Sub frmSalesAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     
     Private Sub txtItemNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemNo.Click
 
@@ -22,7 +26,7 @@ Public Class frmSalesAddSelectItem
 
     Private Sub txtItemName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemName.TextChanged
         Try
-            ' The connection stays open after the first search and is reused by later ones.
+            ' The connection stays open after the first search and is reused by later ones until the form closes.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
