@@ -71,6 +71,9 @@ Public Class frmSalesReturn
     End Sub
 
     Private Sub dgrdItems_DoubleClick(sender As Object, e As System.EventArgs) Handles dgrdItems.DoubleClick
+        If dgrdItems.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         Dim row As Integer = dgrdItems.CurrentRow.Index
         ' Grid column indexes 0 to 12 follow the column order added in the designer. Reordering
         ' columns there changes which edit box gets which value.
@@ -125,9 +128,10 @@ Public Class frmSalesReturn
                     cdm1.ExecuteNonQuery()
 
                     MsgBox("The Record has Been Deleted Successfully", vbInformation, "GarvoVia")
-                    ' The typed table is refilled so the bound grid stops showing the deleted
-                    ' return.
+                    ' The typed table is refilled and the grid bound back to it so it stops showing
+                    ' the deleted return.
                     Me.SalesReturnTableAdapter.Fill(Me.PharmacyDataSet.SalesReturn)
+                    Me.dgrdItems.DataSource = Me.SalesReturnBindingSource
 
                 Else
                     MsgBox("Delete Procedure Was Cancelled", vbExclamation, "GarvoVia")
