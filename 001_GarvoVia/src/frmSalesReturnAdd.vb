@@ -7,7 +7,7 @@ Public Class frmSalesReturnAdd
 
     ''' <summary>
     ''' This one connection is shared by all handlers. Each handler opens it when closed and leaves
-    ''' it open.
+    ''' it open until the form closes.
     ''' </summary>
     Dim conn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
 
@@ -87,7 +87,7 @@ Public Class frmSalesReturnAdd
                 End If
 
                 Dim cmd As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("Select * from Sales where SalesNo=?", conn)
-                cmd.SelectCommand.Parameters.AddWithValue("?", txtSalesNo.Text)
+                cmd.SelectCommand.Parameters.AddWithValue("?", TextAfterKey(txtSalesNo, e.KeyChar))
 
                 Dim dts As DataSet = New DataSet
                 cmd.Fill(dts, "Sales")
@@ -138,6 +138,7 @@ Public Class frmSalesReturnAdd
 
                 Else
 
+                    txtSalesNo.Clear()
                     MsgBox("The Selected Sales No. Exists In Sales Return", MsgBoxStyle.Critical)
 
                 End If
@@ -248,7 +249,7 @@ Public Class frmSalesReturnAdd
 
             ' Val turns empty or non-numeric text into 0, so with no item looked up any positive
             ' quantity is rejected. Clearing the box raises this handler again with 0.
-            If Val(txtReturnQty.Text) > Val(txtQtyInStock.Text) Then
+            If Val(txtReturnQty.Text) + ReturnedQty(txtItemNo.Text) > Val(txtQtyInStock.Text) Then
 
                 MsgBox("Exceeding Sold Qty.", MsgBoxStyle.Critical, "GarvoVia")
                 txtReturnQty.Clear()
@@ -291,18 +292,22 @@ Public Class frmSalesReturnAdd
                 End If
                 ' Stock is written first; the SalesReturnItem row follows as a separate command.
                 ' QtyAvailable takes the already-raised figure from txtQtyLeft.
+                Dim tran As OleDb.OleDbTransaction = conn.BeginTransaction()
+                Try
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=(?)"
                 Dim cmd As New OleDb.OleDbCommand(str, conn)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("?", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("?", CDbl(txtStockValue.Text))
                 cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
 
                 ' The values are positional and must follow the SalesReturnItem column order:
                 ' return no, item no, manufacturer, name, qty, price, amount.
                 str = "Insert into SalesReturnItem values(?,?,?,?,?,?,?)"
 
                 Dim cmd1 As New OleDb.OleDbCommand(str, conn)
+                cmd1.Transaction = tran
                 cmd1.Parameters.AddWithValue("?", txtSalesReturnNo.Text)
                 cmd1.Parameters.AddWithValue("?", txtItemNo.Text)
                 cmd1.Parameters.AddWithValue("?", txtManufacturer.Text)
@@ -311,6 +316,11 @@ Public Class frmSalesReturnAdd
                 cmd1.Parameters.AddWithValue("?", txtSalePrice.Text)
                 cmd1.Parameters.AddWithValue("?", CDbl(txtItemAmount.Text))
                 cmd1.ExecuteNonQuery()
+                tran.Commit()
+                Catch
+                    tran.Rollback()
+                    Throw
+                End Try
                 Dim rowID As Integer
                 ' Rows.Add returns the index of the new row, which the cell writes below use.
                 Dim strRowID As Object = dgrdItems.Rows.Add
@@ -413,7 +423,7 @@ Public Class frmSalesReturnAdd
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
 
     End Sub
@@ -425,4 +435,18 @@ Public Class frmSalesReturnAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmSalesReturnAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
+    Private Function ReturnedQty(ByVal itemNo As String) As Double
+        Dim total As Double = 0
+        For Each row As DataGridViewRow In dgrdItems.Rows
+            If Not row.IsNewRow AndAlso Convert.ToString(row.Cells(0).Value) = itemNo Then
+                total += Val(Convert.ToString(row.Cells(2).Value))
+            End If
+        Next
+        Return total
+    End Function
 End Class
