@@ -125,7 +125,8 @@ Public Class frmStoreInfo
                     ' The row is matched by the name currently shown on frmQuickLaunch, not by the
                     ' new name, so the store can be renamed in the same update.
                     cmd.Parameters.AddWithValue("@OldStoreName", frmQuickLaunch.lblCompanyName.Text)
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
+                    conn.Close()
                     Me.Close()
                 Else
                     MsgBox("No Modifications Have Taken Place!", MsgBoxStyle.Information, "No Modifications!")
@@ -153,10 +154,10 @@ Public Class frmStoreInfo
             da.Fill(dt)
             ' Only the first row is read, and columns are taken by position 0 to 14, so the
             ' StoreInfo column order must match this mapping. An empty table or a null column
-            ' throws here, and any fields not yet filled stay blank.
+            ' in a required field throws here, and any fields not yet filled stay blank.
             txtCompanyName.Text = dt.Rows(0).Item(0)
             txtAddress.Text = dt.Rows(0).Item(1)
-            txtAddress2.Text = dt.Rows(0).Item(2)
+            txtAddress2.Text = dt.Rows(0).Item(2).ToString()
             txtCity.Text = dt.Rows(0).Item(3)
             txtState.Text = dt.Rows(0).Item(4)
             txtZip.Text = dt.Rows(0).Item(5)
@@ -165,10 +166,10 @@ Public Class frmStoreInfo
             txtTinNo.Text = dt.Rows(0).Item(8)
             txtDrugLicenseNo.Text = dt.Rows(0).Item(9)
 
-            txtTax.Text = dt.Rows(0).Item(10)
-            txtTaxRate.Text = dt.Rows(0).Item(11)
-            txtAdditionalTax.Text = dt.Rows(0).Item(12)
-            txtAdditionalTaxRate.Text = dt.Rows(0).Item(13)
+            txtTax.Text = dt.Rows(0).Item(10).ToString()
+            txtTaxRate.Text = dt.Rows(0).Item(11).ToString()
+            txtAdditionalTax.Text = dt.Rows(0).Item(12).ToString()
+            txtAdditionalTaxRate.Text = dt.Rows(0).Item(13).ToString()
 
             txtEmail.Text = dt.Rows(0).Item(14)
         Catch ex As Exception
