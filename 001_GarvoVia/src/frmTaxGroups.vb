@@ -34,6 +34,8 @@ Public Class frmTaxGroups
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -63,17 +65,17 @@ Public Class frmTaxGroups
         Dim SeltdRowIndx As Integer = dgrdTaxGroups.CurrentRow.Index
         ' Cells are read by index in the designer's column order: id, name, rate, description.
         ' Reordering the columns changes what the edit form receives.
-        frmTaxGroupsEdit.txtTaxId.Text = dgrdTaxGroups.Item(0, SeltdRowIndx).Value
-        frmTaxGroupsEdit.txtName.Text = dgrdTaxGroups.Item(1, SeltdRowIndx).Value
-        frmTaxGroupsEdit.txtRate.Text = dgrdTaxGroups.Item(2, SeltdRowIndx).Value
-        frmTaxGroupsEdit.txtAdditionalNotes.Text = dgrdTaxGroups.Item(3, SeltdRowIndx).Value
+        frmTaxGroupsEdit.txtTaxId.Text = Convert.ToString(dgrdTaxGroups.Item(0, SeltdRowIndx).Value)
+        frmTaxGroupsEdit.txtName.Text = Convert.ToString(dgrdTaxGroups.Item(1, SeltdRowIndx).Value)
+        frmTaxGroupsEdit.txtRate.Text = Convert.ToString(dgrdTaxGroups.Item(2, SeltdRowIndx).Value)
+        frmTaxGroupsEdit.txtAdditionalNotes.Text = Convert.ToString(dgrdTaxGroups.Item(3, SeltdRowIndx).Value)
         frmTaxGroupsEdit.ShowDialog()
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim SeltdRowIndx As Integer = dgrdTaxGroups.CurrentRow.Index
-            If Flag = True Then
+            Dim SeltdRowIndx As Integer = If(dgrdTaxGroups.CurrentRow Is Nothing, -1, dgrdTaxGroups.CurrentRow.Index)
+            If Flag = True AndAlso SeltdRowIndx >= 0 Then
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdTaxGroups.Item(1, SeltdRowIndx).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
@@ -96,6 +98,8 @@ Public Class frmTaxGroups
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class
