@@ -9,6 +9,10 @@ Public Class frmUserAccount
 
     End Sub
 
+    Private Sub frmUserAccount_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub btnAddNew_Click(sender As System.Object, e As System.EventArgs) Handles btnAddNew.Click
         frmUserAdd.ShowDialog()
     End Sub
@@ -166,6 +170,7 @@ Public Class frmUserAccount
 
 
                     Me.UserAccountTableAdapter.Fill(Me.PharmacyDataSet.UserAccount)
+                    dgrdUserAccount.DataSource = UserAccountBindingSource
 
 
                 Else
