@@ -87,6 +87,7 @@ Public Class frmManufacturer
                     cmd.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
                     Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)
+                    dgrdItems.DataSource = ManufacturerBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If

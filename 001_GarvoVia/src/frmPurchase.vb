@@ -190,6 +190,7 @@ Public Class frmPurchase
                     ' Refills the designer's dataset. ClearBeforeFill is set, so old rows are
                     ' replaced, not appended.
                     Me.PurchaseTableAdapter.Fill(Me.PharmacyDataSet.Purchase)
+                    dgrdItems.DataSource = PurchaseBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                     Exit Sub

@@ -182,6 +182,7 @@ Public Class frmPurchaseOrder
 
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
                     Me.PurchaseOrderTableAdapter.Fill(Me.PharmacyDataSet.PurchaseOrder)
+                    dgrdItems.DataSource = PurchaseOrderBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If

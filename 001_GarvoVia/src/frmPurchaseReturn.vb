@@ -108,6 +108,7 @@ Public Class frmPurchaseReturn
                     ' The refill drops the deleted row from the grid. ClearBeforeFill empties the
                     ' table first, so rows are not doubled.
                     Me.PurchaseReturnTableAdapter.Fill(Me.PharmacyDataSet.PurchaseReturn)
+                    dgrdItems.DataSource = PurchaseReturnBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If

@@ -181,9 +181,10 @@ Public Class frmSales
                     cmd2.Parameters.AddWithValue("?", Convert.ToString(dgrdItems.Item(0, i).Value))
                     cmd2.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
-                    ' This refill reaches the grid only while it is still bound to
-                    ' SalesBindingSource. After any search it is bound to a separate DataTable.
+                    ' The refill reaches the grid once it is bound to SalesBindingSource again; after
+                    ' a search it shows a separate DataTable.
                     Me.SalesTableAdapter.Fill(Me.PharmacyDataSet.Sales)
+                    dgrdItems.DataSource = SalesBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If

@@ -103,6 +103,7 @@ Public Class frmVendors
                     ' Reloads the designer dataset so the deleted vendor disappears from the bound
                     ' list.
                     Me.VendorTableAdapter.Fill(Me.PharmacyDataSet.Vendor)
+                    dgrdVendors.DataSource = VendorBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
 
