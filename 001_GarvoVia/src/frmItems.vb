@@ -217,7 +217,6 @@ Public Class frmItems
     End Sub
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim selrow As Integer = dgrdItems.CurrentRow.Index
             Dim conStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Dim con As New OleDbConnection(conStr)
             ' Printing uses its own connection rather than the shared one.

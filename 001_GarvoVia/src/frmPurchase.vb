@@ -263,7 +263,6 @@ Public Class frmPurchase
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim s As Integer = dgrdItems.CurrentRow.Index
             Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;" _
 & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             ' The print handlers use their own local connection, opened and closed here, separate

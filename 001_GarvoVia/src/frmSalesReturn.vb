@@ -222,7 +222,6 @@ Public Class frmSalesReturn
 
     Private Sub PrintAllToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim row As Integer = dgrdItems.CurrentRow.Index
             Dim Conn As OleDbConnection
             Dim Provider, SQl As String
             Dim Data As OleDbDataAdapter
