@@ -23,14 +23,14 @@ Public Class frmPurchaseAdd
 
     Private Sub txtItemNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
         ' KeyPress fires before the typed character reaches Text, so the lookup uses the text as
-        ' it was before this key.
+        ' it will be after this key.
         If Asc(e.KeyChar) <> 0 Then
             Try
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
                 Dim adapter5 As New OleDbDataAdapter("Select * from Items where ItemNo=?", conn)
-                adapter5.SelectCommand.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                adapter5.SelectCommand.Parameters.AddWithValue("@ItemNo", TextAfterKey(txtItemNo, e.KeyChar))
                 Dim table5 As New DataSet
                 adapter5.Fill(table5, "Items")
                 dgrdSelectItems.DataSource = table5.Tables(0)
@@ -287,7 +287,7 @@ Public Class frmPurchaseAdd
     End Sub
 
     ''' <summary>
-    ''' As with the item lookup, the query sees the text without the key just pressed.
+    ''' As with the item lookup, the query sees the text with the key just pressed.
     ''' </summary>
     Private Sub txtVendorNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendorNo.KeyPress
         If Asc(e.KeyChar) <> 0 Then
@@ -296,7 +296,7 @@ Public Class frmPurchaseAdd
                     conn.Open()
                 End If
                 Dim adapter10 As New OleDbDataAdapter("Select * from Vendor where VendorNo=?", conn)
-                adapter10.SelectCommand.Parameters.AddWithValue("@VendorNo", txtVendorNo.Text)
+                adapter10.SelectCommand.Parameters.AddWithValue("@VendorNo", TextAfterKey(txtVendorNo, e.KeyChar))
                 Dim dset10 As New DataSet
                 adapter10.Fill(dset10, "Vendor")
                 dgrd.DataSource = dset10.Tables(0)

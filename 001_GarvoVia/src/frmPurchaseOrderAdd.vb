@@ -45,14 +45,14 @@ Public Class frmPurchaseOrderAdd
 
     Private Sub txtVendorNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendorNo.KeyPress
         ' KeyPress fires before the key reaches Text, so the query uses the value typed so far
-        ' without this character.
+        ' with this character.
         If Asc(e.KeyChar) <> 0 Then
             Try
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
                 Dim da As New OleDbDataAdapter("Select * from Vendor where VendorNo=?", conn)
-                da.SelectCommand.Parameters.AddWithValue("@VendorNo", txtVendorNo.Text)
+                da.SelectCommand.Parameters.AddWithValue("@VendorNo", TextAfterKey(txtVendorNo, e.KeyChar))
                 Dim ds As New DataSet
                 da.Fill(ds, "Vendor")
                 ' From here the grid shows this result table rather than the bound Vendor table.
@@ -98,7 +98,7 @@ Public Class frmPurchaseOrderAdd
                     conn.Open()
                 End If
                 Dim da As New OleDbDataAdapter("Select * from Items where ItemNo=?", conn)
-                da.SelectCommand.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                da.SelectCommand.Parameters.AddWithValue("@ItemNo", TextAfterKey(txtItemNo, e.KeyChar))
                 Dim ds As New DataSet
                 da.Fill(ds, "Items")
                 dgrdSelectItems.DataSource = ds.Tables(0)

@@ -197,7 +197,7 @@ Public Class frmStoreInfo
 
     Private Sub txtTax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTax.KeyPress
         ' KeyPress runs before the typed character reaches Text, so the lookup uses the text
-        ' without the key just pressed.
+        ' with the key just pressed.
         If Not Asc(e.KeyChar) = 0 Then
             Try
                 If conn.State = ConnectionState.Closed Then
@@ -206,7 +206,7 @@ Public Class frmStoreInfo
                 ' This is an exact match on TaxName, not a prefix search, so the grid stays empty
                 ' until a full name is typed.
                 Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-                da.SelectCommand.Parameters.AddWithValue("@TaxName", txtTax.Text)
+                da.SelectCommand.Parameters.AddWithValue("@TaxName", TextAfterKey(txtTax, e.KeyChar))
                 Dim ds As New DataSet
                 da.Fill(ds, "TaxGroup")
                 ' The grid columns keep their bindings through DataPropertyName, because
@@ -251,7 +251,7 @@ Public Class frmStoreInfo
                 End If
                 ' Same exact-name lookup as for Tax, but it fills the additional tax grid.
                 Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-                da.SelectCommand.Parameters.AddWithValue("@TaxName", txtAdditionalTax.Text)
+                da.SelectCommand.Parameters.AddWithValue("@TaxName", TextAfterKey(txtAdditionalTax, e.KeyChar))
                 Dim ds As New DataSet
                 da.Fill(ds, "TaxGroup")
                 dgrdAdditionalTax.DataSource = ds.Tables(0)
