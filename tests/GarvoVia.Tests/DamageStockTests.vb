@@ -45,6 +45,33 @@ Public Class DamageStockTests
     End Sub
 
     <Fact>
+    Public Sub TheItemIsFoundAsItsNumberIsTypedAndMoreThanItsStockIsRefused()
+        TestDb.Exec("insert into Items values (2,'Syrup','Acme','Cough','B2',4,6,5,20,'','2027/01/01')")
+        Dialogs.Answer = DialogResult.Yes
+        Dim list = MyProject.Forms.frmDamageStock
+        list.Show()
+        Dim found As String() = Nothing
+        Dialogs.WhenShown(Of GarvoVia.frmDamageStockAdd)(
+            Sub(f)
+                Try
+                    Raise(f.txtItemNo, "OnKeyPress", New KeyPressEventArgs("2"c))
+                    found = Column(f.dgrdSelectItems, 2)
+                    ClickRow(f.dgrdSelectItems, 0)
+                    f.txtQtyDamage.Text = "6"
+                    f.btnAdd.PerformClick()
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+        list.btnAddNew.PerformClick()
+
+        Assert.Equal({"Cough"}, found)
+        Assert.Contains("Damage Qty. Is Not Valid For The Stock In Hand.", Dialogs.Messages)
+        Assert.Equal({"5"}, Rows("select QtyAvailable from Items"))
+        Assert.Empty(Rows("select * from DamageStockItem"))
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickOpensTheAdjustmentAndSaveWritesItBack()
         Dim list = OpenListOfTwo()
         Dim shown As String = Nothing
