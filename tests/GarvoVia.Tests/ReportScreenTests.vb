@@ -186,4 +186,17 @@ Public Class ReportScreenTests
         Assert.Equal("3", f.txtAdditionalTaxPayable.Text)
         Assert.Equal("90", f.txtTotalStock.Text)
     End Sub
+
+    <Fact>
+    Public Sub ProfitAndLossWithNoPurchasesYetLeavesThatTotalEmptyAndShowsTheOthers()
+        SeedAndLogIn()
+        TestDb.Exec("delete from Purchase")
+        Dim f = MyProject.Forms.frmReportsProfitLoss
+        f.Show()
+        f.btnSales.PerformClick()
+        Assert.Equal("", f.txtTotalPurchase.Text)
+        Assert.Equal("15", f.txtTaxPayable.Text)
+        Assert.Equal("90", f.txtTotalStock.Text)
+        Assert.Empty(Dialogs.Messages)
+    End Sub
 End Class

@@ -232,6 +232,7 @@ Public Class SalesTests
         Assert.Equal({"10002"}, Report(MyProject.Forms.frmReportsViewerSalesReturn.CrystalReportViewer1, "SalesReturn", "SalesReturnNo"))
         Assert.Equal({"Cough"}, Report(MyProject.Forms.frmReportsViewerSalesReturn.CrystalReportViewer1, "SalesReturnItem", "MedicineName"))
 
+        Search(returns.txtItemNo, "10002")
         Dialogs.Answer = DialogResult.No
         returns.btnDelete.PerformClick()
         Assert.Equal(2, TestDb.Query("select * from SalesReturn").Rows.Count)
@@ -240,5 +241,6 @@ Public Class SalesTests
         Assert.Contains("Store Manager, Are You Sure To Delete 10002 Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", Dialogs.Messages)
         Assert.Equal({"10001"}, Rows("select SalesReturnNo from SalesReturn"))
         Assert.Equal({"10001"}, Rows("select ItemReturnNo from SalesReturnItem"))
+        Assert.Equal({"10001"}, Column(grid, 0))
     End Sub
 End Class
