@@ -31,4 +31,8 @@ Public Class frmCustomerTypesAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmCustomerTypesAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -245,4 +245,8 @@ Public Class frmCustomers
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    Private Sub frmCustomers_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -42,4 +42,8 @@ Public Class frmCustomersAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmCustomersAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -44,4 +44,8 @@ Public Class frmCustomersEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmCustomersEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -183,4 +183,7 @@ Public Class frmDamageStock
         End Try
     End Sub
 
+    Private Sub frmDamageStock_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -32,4 +32,8 @@ Public Class frmItemTypesAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmItemTypesAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

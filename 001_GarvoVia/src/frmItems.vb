@@ -324,4 +324,7 @@ Public Class frmItems
         End Try
     End Sub
 #End Region
+    Private Sub frmItems_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -61,4 +61,8 @@ Public Class frmItemsAdd
         Me.ItemTypesTableAdapter.Fill(Me.PharmacyDataSet.ItemTypes)
         Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)
     End Sub
+
+    Private Sub frmItemsAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -92,4 +92,8 @@ Public Class frmItemsEdit
     Private Sub frmItemsEdit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)
     End Sub
+
+    Private Sub frmItemsEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -32,4 +32,8 @@ Public Class frmManufacturerAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmManufacturerAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -29,4 +29,8 @@ Public Class frmManufacturerEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmManufacturerEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

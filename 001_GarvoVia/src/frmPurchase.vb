@@ -332,4 +332,8 @@ Public Class frmPurchase
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    Private Sub frmPurchase_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -345,4 +345,8 @@ Public Class frmPurchaseAdd
     Private Sub txtStockValue_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStockValue.TextChanged
 
     End Sub
+
+    Private Sub frmPurchaseAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

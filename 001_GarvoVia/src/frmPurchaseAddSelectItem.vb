@@ -111,4 +111,8 @@ Public Class frmPurchaseAddSelectItem
         End Try
 
     End Sub
+
+    Private Sub frmPurchaseAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -38,4 +38,8 @@ Public Class frmPurchaseEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmPurchaseEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -277,4 +277,7 @@ Public Class frmPurchaseOrder
         End Try
     End Sub
 
+    Private Sub frmPurchaseOrder_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -256,4 +256,8 @@ Public Class frmPurchaseOrderAdd
 
         End Try
     End Sub
+
+    Private Sub frmPurchaseOrderAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -34,4 +34,8 @@ Public Class frmPurchaseOrderEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmPurchaseOrderEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -250,4 +250,8 @@ Public Class frmPurchaseReturn
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    Private Sub frmPurchaseReturn_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

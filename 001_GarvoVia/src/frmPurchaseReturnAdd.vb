@@ -216,4 +216,8 @@ Public Class frmPurchaseReturnAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmPurchaseReturnAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -39,4 +39,8 @@ Public Class frmPurchaseReturnEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmPurchaseReturnEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

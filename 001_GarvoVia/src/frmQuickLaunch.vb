@@ -183,4 +183,8 @@ Public Class frmQuickLaunch
             End If
         End If
     End Sub
+
+    Private Sub frmQuickLaunch_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -462,4 +462,8 @@ Public Class frmSales
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    Private Sub frmSales_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

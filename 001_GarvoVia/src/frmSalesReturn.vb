@@ -299,4 +299,8 @@ Public Class frmSalesReturn
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    Private Sub frmSalesReturn_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -53,4 +53,8 @@ Public Class frmSalesReturnEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmSalesReturnEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

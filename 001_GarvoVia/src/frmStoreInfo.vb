@@ -126,7 +126,6 @@ Public Class frmStoreInfo
                     ' new name, so the store can be renamed in the same update.
                     cmd.Parameters.AddWithValue("@OldStoreName", frmQuickLaunch.lblCompanyName.Text)
                     cmd.ExecuteNonQuery()
-                    conn.Close()
                     Me.Close()
                 Else
                     MsgBox("No Modifications Have Taken Place!", MsgBoxStyle.Information, "No Modifications!")
@@ -278,5 +277,9 @@ Public Class frmStoreInfo
         txtAdditionalTax.Text = dgrdAdditionalTax.Item(1, index).Value
         txtAdditionalTaxRate.Text = dgrdAdditionalTax.Item(2, index).Value
         Me.dgrdAdditionalTax.Visible = False
+    End Sub
+
+    Private Sub frmStoreInfo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class

@@ -33,4 +33,8 @@ Public Class frmTaxGroupsEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmTaxGroupsEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -51,4 +51,8 @@ Public Class frmUserAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmUserAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -40,4 +40,8 @@ Public Class frmUserEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmUserEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

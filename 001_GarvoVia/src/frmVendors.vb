@@ -300,4 +300,7 @@ Public Class frmVendors
         End Try
     End Sub
 
+    Private Sub frmVendors_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -48,4 +48,8 @@ Public Class frmVendorsAdd
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmVendorsAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

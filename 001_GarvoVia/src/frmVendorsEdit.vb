@@ -37,4 +37,8 @@ Public Class frmVendorsEdit
             Me.Close()
         End If
     End Sub
+
+    Private Sub frmVendorsEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class
