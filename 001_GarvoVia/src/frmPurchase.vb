@@ -190,6 +190,7 @@ Public Class frmPurchase
                     ' Refills the designer's dataset. ClearBeforeFill is set, so old rows are
                     ' replaced, not appended.
                     Me.PurchaseTableAdapter.Fill(Me.PharmacyDataSet.Purchase)
+                    dgrdItems.DataSource = PurchaseBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                     Exit Sub
@@ -262,7 +263,6 @@ Public Class frmPurchase
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim s As Integer = dgrdItems.CurrentRow.Index
             Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;" _
 & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             ' The print handlers use their own local connection, opened and closed here, separate
@@ -331,5 +331,9 @@ Public Class frmPurchase
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub frmPurchase_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class

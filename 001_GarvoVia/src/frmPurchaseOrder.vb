@@ -182,6 +182,7 @@ Public Class frmPurchaseOrder
 
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
                     Me.PurchaseOrderTableAdapter.Fill(Me.PharmacyDataSet.PurchaseOrder)
+                    dgrdItems.DataSource = PurchaseOrderBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If
@@ -276,4 +277,7 @@ Public Class frmPurchaseOrder
         End Try
     End Sub
 
+    Private Sub frmPurchaseOrder_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class

@@ -108,6 +108,7 @@ Public Class frmPurchaseReturn
                     ' The refill drops the deleted row from the grid. ClearBeforeFill empties the
                     ' table first, so rows are not doubled.
                     Me.PurchaseReturnTableAdapter.Fill(Me.PharmacyDataSet.PurchaseReturn)
+                    dgrdItems.DataSource = PurchaseReturnBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
                 End If
@@ -248,5 +249,9 @@ Public Class frmPurchaseReturn
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub frmPurchaseReturn_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class

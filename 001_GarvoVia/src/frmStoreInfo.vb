@@ -125,7 +125,7 @@ Public Class frmStoreInfo
                     ' The row is matched by the name currently shown on frmQuickLaunch, not by the
                     ' new name, so the store can be renamed in the same update.
                     cmd.Parameters.AddWithValue("@OldStoreName", frmQuickLaunch.lblCompanyName.Text)
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
                     Me.Close()
                 Else
                     MsgBox("No Modifications Have Taken Place!", MsgBoxStyle.Information, "No Modifications!")
@@ -153,10 +153,10 @@ Public Class frmStoreInfo
             da.Fill(dt)
             ' Only the first row is read, and columns are taken by position 0 to 14, so the
             ' StoreInfo column order must match this mapping. An empty table or a null column
-            ' throws here, and any fields not yet filled stay blank.
+            ' in a required field throws here, and any fields not yet filled stay blank.
             txtCompanyName.Text = dt.Rows(0).Item(0)
             txtAddress.Text = dt.Rows(0).Item(1)
-            txtAddress2.Text = dt.Rows(0).Item(2)
+            txtAddress2.Text = dt.Rows(0).Item(2).ToString()
             txtCity.Text = dt.Rows(0).Item(3)
             txtState.Text = dt.Rows(0).Item(4)
             txtZip.Text = dt.Rows(0).Item(5)
@@ -165,10 +165,10 @@ Public Class frmStoreInfo
             txtTinNo.Text = dt.Rows(0).Item(8)
             txtDrugLicenseNo.Text = dt.Rows(0).Item(9)
 
-            txtTax.Text = dt.Rows(0).Item(10)
-            txtTaxRate.Text = dt.Rows(0).Item(11)
-            txtAdditionalTax.Text = dt.Rows(0).Item(12)
-            txtAdditionalTaxRate.Text = dt.Rows(0).Item(13)
+            txtTax.Text = dt.Rows(0).Item(10).ToString()
+            txtTaxRate.Text = dt.Rows(0).Item(11).ToString()
+            txtAdditionalTax.Text = dt.Rows(0).Item(12).ToString()
+            txtAdditionalTaxRate.Text = dt.Rows(0).Item(13).ToString()
 
             txtEmail.Text = dt.Rows(0).Item(14)
         Catch ex As Exception
@@ -196,7 +196,7 @@ Public Class frmStoreInfo
 
     Private Sub txtTax_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTax.KeyPress
         ' KeyPress runs before the typed character reaches Text, so the lookup uses the text
-        ' without the key just pressed.
+        ' with the key just pressed.
         If Not Asc(e.KeyChar) = 0 Then
             Try
                 If conn.State = ConnectionState.Closed Then
@@ -205,7 +205,7 @@ Public Class frmStoreInfo
                 ' This is an exact match on TaxName, not a prefix search, so the grid stays empty
                 ' until a full name is typed.
                 Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-                da.SelectCommand.Parameters.AddWithValue("@TaxName", txtTax.Text)
+                da.SelectCommand.Parameters.AddWithValue("@TaxName", TextAfterKey(txtTax, e.KeyChar))
                 Dim ds As New DataSet
                 da.Fill(ds, "TaxGroup")
                 ' The grid columns keep their bindings through DataPropertyName, because
@@ -250,7 +250,7 @@ Public Class frmStoreInfo
                 End If
                 ' Same exact-name lookup as for Tax, but it fills the additional tax grid.
                 Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-                da.SelectCommand.Parameters.AddWithValue("@TaxName", txtAdditionalTax.Text)
+                da.SelectCommand.Parameters.AddWithValue("@TaxName", TextAfterKey(txtAdditionalTax, e.KeyChar))
                 Dim ds As New DataSet
                 da.Fill(ds, "TaxGroup")
                 dgrdAdditionalTax.DataSource = ds.Tables(0)
@@ -277,5 +277,9 @@ Public Class frmStoreInfo
         txtAdditionalTax.Text = dgrdAdditionalTax.Item(1, index).Value
         txtAdditionalTaxRate.Text = dgrdAdditionalTax.Item(2, index).Value
         Me.dgrdAdditionalTax.Visible = False
+    End Sub
+
+    Private Sub frmStoreInfo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class

@@ -103,6 +103,7 @@ Public Class frmVendors
                     ' Reloads the designer dataset so the deleted vendor disappears from the bound
                     ' list.
                     Me.VendorTableAdapter.Fill(Me.PharmacyDataSet.Vendor)
+                    dgrdVendors.DataSource = VendorBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation, "GarvoVia")
 
@@ -299,4 +300,7 @@ Public Class frmVendors
         End Try
     End Sub
 
+    Private Sub frmVendors_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class
