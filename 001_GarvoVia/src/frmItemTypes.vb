@@ -116,7 +116,7 @@ Public Class frmItemTypes
 
     Private Sub txtItemTypeId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemTypeId.KeyPress
         ' Character 13 is Enter, so the search runs only when Enter is pressed.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 If conn.State = ConnectionState.Closed Then
@@ -140,7 +140,7 @@ Public Class frmItemTypes
     End Sub
 
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 If conn.State = ConnectionState.Closed Then

@@ -208,7 +208,7 @@ Public Class frmPurchase
     End Sub
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
         ' 13 is Enter, so the search runs only when Enter is pressed.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 ' OleDb binds "?" placeholders by position, so the parameter name is ignored and
@@ -234,7 +234,7 @@ Public Class frmPurchase
     End Sub
 
     Private Sub txtSalesDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSalesDate.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 Dim da As New OleDbDataAdapter("Select * from Purchase where PurchaseDate=?", conn)

@@ -90,7 +90,7 @@ Public Class frmPurchaseOrder
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
         ' Character 13 is Enter. The search runs only when Enter is pressed.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
@@ -119,7 +119,7 @@ Public Class frmPurchaseOrder
     End Sub
 
     Private Sub txtSalesDate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSalesDate.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()

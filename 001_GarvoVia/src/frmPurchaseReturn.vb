@@ -127,7 +127,7 @@ Public Class frmPurchaseReturn
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
 
         ' 13 is the Enter key. The search runs only on Enter, not while typing.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 Dim adp2 As New OleDb.OleDbDataAdapter("Select * from PurchaseReturn where PurchaseReturnNo=?", conn)
@@ -167,7 +167,7 @@ Public Class frmPurchaseReturn
     End Sub
 
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 Dim adp4 As New OleDb.OleDbDataAdapter("Select * from PurchaseReturn where PurchaseNo=?", conn)

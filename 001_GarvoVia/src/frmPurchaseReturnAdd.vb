@@ -76,7 +76,7 @@ Public Class frmPurchaseReturnAdd
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then btnSearch.PerformClick()
+        If Asc(e.KeyChar) = Keys.Enter Then btnSearch.PerformClick()
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click

@@ -93,7 +93,7 @@ Public Class frmReportsItem
     Private Sub txtItemName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
         ' Character 13 is Enter, so pressing Enter in the box runs the same search as the Show
         ' button.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 Dim ConnStr As String
@@ -167,7 +167,7 @@ Public Class frmReportsItem
 
     Private Sub txtManufacturer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtManufacturer.KeyPress
         ' Enter in the manufacturer box repeats the Show button search.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 Dim ConnStr As String

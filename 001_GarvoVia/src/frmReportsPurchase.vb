@@ -156,7 +156,7 @@ Public Class frmReportsPurchase
     Private Sub txtItemName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
         ' Enter (character 13) runs the same query as the Show button next to the box. These two
         ' copies must be kept alike.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim connetionString As String
                 Dim connection As System.Data.OleDb.OleDbConnection
@@ -230,7 +230,7 @@ Public Class frmReportsPurchase
     Private Sub txtCustomerName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCustomerName.KeyPress
         ' Enter in the vendor box repeats the vendor Show button's query. These two copies must be
         ' kept alike.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim connetionString As String
                 Dim connection As System.Data.OleDb.OleDbConnection

@@ -180,7 +180,7 @@ Public Class frmReportsPurchaseReturn
     Private Sub txtCustomerName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCustomerName.KeyPress
         ' Character 13 is Enter. Pressing it in the box runs the same report as the Show button
         ' beside it.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim mydata As OleDbDataAdapter
                 Dim mydata2 As OleDbDataAdapter
@@ -222,7 +222,7 @@ Public Class frmReportsPurchaseReturn
     End Sub
 
     Private Sub txtItemName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim mydata As OleDbDataAdapter
                 Dim mydata2 As OleDbDataAdapter

@@ -7,7 +7,7 @@ Public Class frmReportsSales
     ''' </summary>
     Private Sub txtItemName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemName.KeyPress
         ' 13 is the carriage return sent by the Enter key; other keys type normally.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 Dim MyDataAdapter As OleDb.OleDbDataAdapter
@@ -272,7 +272,7 @@ Public Class frmReportsSales
     ''' button.
     ''' </summary>
     Private Sub txtCustomerName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCustomerName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 Dim MyDataAdapter As OleDb.OleDbDataAdapter
@@ -351,7 +351,7 @@ Public Class frmReportsSales
     ''' Enter in the manufacturer box runs the same prefix search as its Show button.
     ''' </summary>
     Private Sub txtManufacturer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtManufacturer.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
 
                 Dim MyDataAdapter As OleDb.OleDbDataAdapter

@@ -157,7 +157,7 @@ Public Class frmSalesReturnAdd
 
         Try
 
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
@@ -183,7 +183,7 @@ Public Class frmSalesReturnAdd
         ' This runs even when the sale line lookup failed. Column 7 of Items is read as the
         ' current stock level. On failure the previous level stays.
         Try
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Enter Then
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If

@@ -29,7 +29,7 @@ Public Class frmUserAccount
     End Sub
 
     Private Sub txtUserName_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtUserName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then
 
@@ -53,7 +53,7 @@ Public Class frmUserAccount
     End Sub
 
     Private Sub txtFirstName_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtFirstName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then
 
@@ -77,7 +77,7 @@ Public Class frmUserAccount
     End Sub
 
     Private Sub txtLastName_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtLastName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 If conn.State = ConnectionState.Closed Then
 
