@@ -109,7 +109,7 @@ Public Class frmDamageStockAdd
                 ' A dash stands in for an empty reason so the Reason column is never blank.
                 txtItemDescription.Text = "-"
             End If
-            If MsgBox("Are You Sure To Add Items ? " & Chr(13) & "You Cannot Restore the Items Once You Add", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            If MsgBox("Are You Sure To Add Items ? " & vbCr & "You Cannot Restore the Items Once You Add", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
 
                 If conn.State = ConnectionState.Closed Then
@@ -256,7 +256,7 @@ Public Class frmDamageStockAdd
                 conn.Open()
 
             End If
-            If MsgBox("Are You Sure To Save The Records ? You Cannot Make Changes in Items " & Chr(13) & " Once The Record is Added..", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+            If MsgBox("Are You Sure To Save The Records ? You Cannot Make Changes in Items " & vbCr & " Once The Record is Added..", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                 ' Item rows were already inserted by Add. This header row is written last, and
                 ' choosing No closes the form without removing them.
                 str = "Insert Into DamageStock values (?,?,?,?)"

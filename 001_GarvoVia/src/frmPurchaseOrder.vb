@@ -163,7 +163,7 @@ Public Class frmPurchaseOrder
             If Flag = True Then
                 ' Column 2 is VendorNo, so the confirmation names the vendor number.
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(2, I).Value & " Record?. " _
-                       & Chr(13) & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+                       & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If

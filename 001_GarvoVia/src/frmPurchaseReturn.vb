@@ -92,7 +92,7 @@ Public Class frmPurchaseReturn
             If Flag = True Then
                 ' Column 0 is the return number and is shown in the prompt so the user confirms
                 ' which record goes.
-                If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(0, i).Value & " Record?. " & Chr(13) & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+                If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(0, i).Value & " Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     str = "Delete from PurchaseReturn where PurchaseReturnNo=?"
                     Dim cmd1 As New OleDb.OleDbCommand(str, conn)

@@ -131,7 +131,7 @@ Public Class frmPurchaseReturnAdd
         End If
         Try
             ' Stock and the return line are written here, not on Save.
-            If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Add Items For Return ? " & Chr(13) & "You Cannot Restore the Items Once You Added..", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Add Items For Return ? " & vbCr & "You Cannot Restore the Items Once You Added..", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=?"
                 Dim cmd As New OleDbCommand(str, conn)

@@ -285,7 +285,7 @@ Public Class frmSalesReturnAdd
 
             ' Stock and the return line are written here, at once, and not on Save. Answering No
             ' at Save or closing the form later leaves these writes in place.
-            If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Add Items For Return ? " & Chr(13) & "You Cannot Restore the Items Once You Added..", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Add Items For Return ? " & vbCr & "You Cannot Restore the Items Once You Added..", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
