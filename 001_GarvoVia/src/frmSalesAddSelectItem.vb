@@ -78,7 +78,7 @@ Public Class frmSalesAddSelectItem
             frmSalesAdd.txtExpiryDate.Text = dgrdItems.Item(10, idx).Value
             ' An expired item only shows the warning; the sale form is not filled and this dialog
             ' stays open.
-            If frmSalesAdd.txtExpiryDate.Text < frmSalesAdd.txtDate.Text Then
+            If CDate(frmSalesAdd.txtExpiryDate.Text) < CDate(frmSalesAdd.txtDate.Text) Then
                 MsgBox("The Selected Medicine Expired! Please Check Stock", MsgBoxStyle.Critical)
             Else
 

@@ -26,6 +26,33 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub AnItemPastItsExpiryDateIsNotOfferedForSale()
+        TestDb.Exec("insert into Items values (3,'Tablet','Acme','Old','B3',2,3,50,100,'','2026/9/1')")
+        Dialogs.Answer = DialogResult.Yes
+        Dim sales = MyProject.Forms.frmSales
+        sales.Show()
+        Dim picked As String = Nothing
+        Dialogs.WhenShown(Of frmSalesAdd)(
+            Sub(f)
+                Dialogs.WhenShown(Of frmSalesAddSelectItem)(
+                    Sub(p)
+                        Try
+                            Choose(p.dgrdItems, 0, "3", "OnDoubleClick")
+                        Finally
+                            p.Close()
+                        End Try
+                    End Sub)
+                Raise(f.txtItemNo, "OnClick")
+                picked = f.txtItemNo.Text
+                f.Close()
+            End Sub)
+        sales.btnAddNew.PerformClick()
+
+        Assert.Contains("The Selected Medicine Expired! Please Check Stock", Dialogs.Messages)
+        Assert.Equal("", picked)
+    End Sub
+
+    <Fact>
     Public Sub ANewSaleTakesItsItemsFromStockAndSavesWithTheStoresTaxes()
         Dialogs.Answer = DialogResult.Yes
         Dim sales = MyProject.Forms.frmSales
