@@ -54,15 +54,15 @@ Public Class frmManufacturer
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            Dim abc As Integer
+            Dim row As Integer
 
             ' With no rows, CurrentRow is Nothing and the Catch ends the handler without a
             ' message.
-            abc = dgrdItems.CurrentRow.Index
+            row = dgrdItems.CurrentRow.Index
             ' Columns 0, 1 and 2 are id, name and city, in the order the grid defines them.
-            frmManufacturerEdit.txtCustomerNo.Text = dgrdItems.Item(0, abc).Value
-            frmManufacturerEdit.txtName.Text = Convert.ToString(dgrdItems.Item(1, abc).Value)
-            frmManufacturerEdit.txtCity.Text = Convert.ToString(dgrdItems.Item(2, abc).Value)
+            frmManufacturerEdit.txtCustomerNo.Text = dgrdItems.Item(0, row).Value
+            frmManufacturerEdit.txtName.Text = Convert.ToString(dgrdItems.Item(1, row).Value)
+            frmManufacturerEdit.txtCity.Text = Convert.ToString(dgrdItems.Item(2, row).Value)
             frmManufacturerEdit.ShowDialog()
 
         Catch ex As Exception
@@ -77,13 +77,13 @@ Public Class frmManufacturer
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim abc As Integer = dgrdItems.CurrentRow.Index
+            Dim row As Integer = dgrdItems.CurrentRow.Index
             If Flag = True Then
-                If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(1, abc).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
+                If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(1, row).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     str = "Delete from Manufacturer where ManufacturerId=?"
                     Dim cmd As New OleDbCommand(str, conn)
-                    cmd.Parameters.AddWithValue("?", dgrdItems.Item(0, abc).Value)
+                    cmd.Parameters.AddWithValue("?", dgrdItems.Item(0, row).Value)
                     cmd.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
                     Me.ManufacturerTableAdapter.Fill(Me.PharmacyDataSet.Manufacturer)

@@ -170,22 +170,22 @@ Public Class frmPurchase
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim s As Integer = dgrdItems.CurrentRow.Index
-            Dim A6 As OleDbCommand
-            Dim a8 As OleDbCommand
+            Dim cmd As OleDbCommand
+            Dim cmd1 As OleDbCommand
             If Flag Then
                 ' The prompt names the value in column 2, the vendor, not the purchase number.
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(2, s).Value & " Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     str = "Delete from Purchase where PurchaseNo=?"
-                    A6 = New OleDbCommand(str, conn)
-                    A6.Parameters.AddWithValue("@PurchaseNo", Convert.ToString(dgrdItems.Item(0, s).Value))
-                    A6.ExecuteNonQuery()
+                    cmd = New OleDbCommand(str, conn)
+                    cmd.Parameters.AddWithValue("@PurchaseNo", Convert.ToString(dgrdItems.Item(0, s).Value))
+                    cmd.ExecuteNonQuery()
                     ' Items are matched on ItemPurchaseNo, using the same PurchaseNo value as the
                     ' header delete above.
                     str = "Delete from PurchaseItem where ItemPurchaseNo=?"
-                    a8 = New OleDbCommand(str, conn)
-                    a8.Parameters.AddWithValue("@ItemPurchaseNo", Convert.ToString(dgrdItems.Item(0, s).Value))
-                    a8.ExecuteNonQuery()
+                    cmd1 = New OleDbCommand(str, conn)
+                    cmd1.Parameters.AddWithValue("@ItemPurchaseNo", Convert.ToString(dgrdItems.Item(0, s).Value))
+                    cmd1.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information, "GarvoVia")
                     ' Refills the designer's dataset. ClearBeforeFill is set, so old rows are
                     ' replaced, not appended.

@@ -85,10 +85,10 @@ Public Class frmSalesAddSelectItem
             
                 Dim DaysLeft As Integer
 
-                Dim Then1 As System.DateTime = frmSalesAdd.txtExpiryDate.Text
+                Dim expiry As System.DateTime = frmSalesAdd.txtExpiryDate.Text
                 Dim today As System.DateTime = frmSalesAdd.txtDate.Text
 
-                Dim span1 As System.TimeSpan = Then1.Subtract(today)
+                Dim span1 As System.TimeSpan = expiry.Subtract(today)
 
                 ' Days is the whole-day part of the span, so an expiry 3 days 12 hours after the
                 ' sale date gives 3.
