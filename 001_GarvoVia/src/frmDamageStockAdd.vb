@@ -142,11 +142,9 @@ Public Class frmDamageStockAdd
                 cmd1.ExecuteNonQuery()
                 tx.Commit()
                 tx = Nothing
-                Dim r As Integer
-                r = Me.dgrdItems.Rows.Add
                 ' Rows.Add returns the new row's index. The columns are ItemNo, MedicineName, Qty
                 ' and Reason.
-                Dim rowIndex As Integer = CInt(r.ToString)
+                Dim rowIndex As Integer = Me.dgrdItems.Rows.Add
                 dgrdItems.Item(0, rowIndex).Value = txtItemNo.Text
                 dgrdItems.Item(1, rowIndex).Value = txtMedicineName.Text
                 dgrdItems.Item(2, rowIndex).Value = txtQtyDamage.Text

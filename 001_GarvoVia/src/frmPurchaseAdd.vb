@@ -182,16 +182,13 @@ Public Class frmPurchaseAdd
                 adapter3.Parameters.AddWithValue("@Amount", CDbl(txtItemAmount.Text))
                 adapter3.ExecuteNonQuery()
                 '-------------  Print Items UNDER ADD ITEMS BUTTON -------------
-                Dim rowCount As Integer
-                Dim cnt As New Integer
                 ' Rows.Add returns the index of the new row.
-                cnt = dgrdItems.Rows.Add
-                rowCount = cnt.ToString
-                dgrdItems.Item(0, rowCount).Value = txtItemNo.Text 'Stock No.
-                dgrdItems.Item(1, rowCount).Value = txtMedicineName.Text 'Item Name(Category)
-                dgrdItems.Item(2, rowCount).Value = txtSaleQty.Text 'Qty.
-                dgrdItems.Item(3, rowCount).Value = txtSalePrice.Text 'Price
-                dgrdItems.Item(4, rowCount).Value = txtItemAmount.Text 'Amount
+                Dim rowIndex As Integer = dgrdItems.Rows.Add
+                dgrdItems.Item(0, rowIndex).Value = txtItemNo.Text 'Stock No.
+                dgrdItems.Item(1, rowIndex).Value = txtMedicineName.Text 'Item Name(Category)
+                dgrdItems.Item(2, rowIndex).Value = txtSaleQty.Text 'Qty.
+                dgrdItems.Item(3, rowIndex).Value = txtSalePrice.Text 'Price
+                dgrdItems.Item(4, rowIndex).Value = txtItemAmount.Text 'Amount
 
                 '-----------------------Calculations--------------------
                 lblTax.Text = "Tax @ " & txtTaxRate.Text & "%"

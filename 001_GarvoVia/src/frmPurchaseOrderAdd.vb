@@ -163,14 +163,12 @@ Public Class frmPurchaseOrderAdd
                 ' path removes it.
                 cmd.ExecuteNonQuery()
 
-                Dim r As Integer
                 ' Rows.Add returns the index of the new row.
-                r = dgrdItems.Rows.Add()
-                Dim ro As Integer = r.ToString
+                Dim r As Integer = dgrdItems.Rows.Add()
 
-                dgrdItems.Item(0, ro).Value = txtItemNo.Text
-                dgrdItems.Item(1, ro).Value = txtMedicineName.Text
-                dgrdItems.Item(2, ro).Value = txtSaleQty.Text
+                dgrdItems.Item(0, r).Value = txtItemNo.Text
+                dgrdItems.Item(1, r).Value = txtMedicineName.Text
+                dgrdItems.Item(2, r).Value = txtSaleQty.Text
 
                 ' Only the item inputs are cleared; order number and vendor stay for the next
                 ' line.

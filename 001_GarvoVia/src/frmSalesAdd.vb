@@ -182,7 +182,6 @@ Public Class frmSalesAdd
 
                 Dim i As Integer
                 i = dgrdItems.Rows.Add()
-                i = i.ToString
                 dgrdItems.Item(0, i).Value = txtItemNo.Text
                 dgrdItems.Item(1, i).Value = txtMedicineName.Text
                 dgrdItems.Item(2, i).Value = txtSaleQty.Text

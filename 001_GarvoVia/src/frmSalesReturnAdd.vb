@@ -321,10 +321,8 @@ Public Class frmSalesReturnAdd
                     tran.Rollback()
                     Throw
                 End Try
-                Dim rowID As Integer
                 ' Rows.Add returns the index of the new row, which the cell writes below use.
-                Dim strRowID As Object = dgrdItems.Rows.Add
-                rowID = strRowID.ToString()
+                Dim rowID As Integer = dgrdItems.Rows.Add
                 dgrdItems.Item(0, rowID).Value = txtItemNo.Text
                 dgrdItems.Item(1, rowID).Value = txtMedicineName.Text
                 dgrdItems.Item(2, rowID).Value = txtReturnQty.Text
