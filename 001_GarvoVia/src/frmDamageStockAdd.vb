@@ -3,7 +3,7 @@ Public Class frmDamageStockAdd
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' This one connection is shared by every handler. Each handler opens it if closed, and it
-    ''' stays open afterward.
+    ''' stays open until the form closes.
     ''' </summary>
     Dim conn As OleDbConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
     Dim str As String
