@@ -199,7 +199,7 @@ Public Class frmDamageStockAdd
                 ' here.
                 cmd.Parameters.AddWithValue("?", txtQtyInStock.Text)
                 cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
 
                 ' Rows are matched by adjustment id together with item number.
                 str = "Delete from DamageStockItem where ItemAdjustmentId=(?)and ItemNo=?"

@@ -62,7 +62,7 @@ Public Class frmItemsEdit
                 cmd.Parameters.AddWithValue("@AdditionalNotes", txtAdditionalNotes.Text)
                 cmd.Parameters.AddWithValue("@ExpiryDate", txtExpiryDate.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
                 MsgBox("Records Updated Successfully", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "GarvoVia")
                 ' Refills the item list so it shows the updated row before this form closes.
                 frmItems.ItemsTableAdapter.Fill(frmItems.PharmacyDataSet.Items)

@@ -167,7 +167,7 @@ Public Class frmPurchaseAdd
                 ' message.
                 Adapter2.Parameters.AddWithValue("@StockValue", CDbl(txtStockValue.Text))
                 Adapter2.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                Adapter2.ExecuteReader()
+                Adapter2.ExecuteNonQuery()
 
                 ' OLE DB binds ? placeholders by position and ignores the names, so the order must
                 ' match the PurchaseItem column order.

@@ -163,7 +163,7 @@ Public Class frmSalesAdd
                 command1.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 command1.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 command1.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                command1.ExecuteReader()
+                command1.ExecuteNonQuery()
 
                 'Insert Sales Information into Sales Items For Report Purposes
 
