@@ -268,7 +268,7 @@ Public Class frmPurchaseAdd
             End If
             
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
     End Sub
 

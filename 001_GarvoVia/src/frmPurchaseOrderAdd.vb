@@ -251,7 +251,7 @@ Public Class frmPurchaseOrderAdd
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
     End Sub
 
