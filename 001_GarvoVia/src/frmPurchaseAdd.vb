@@ -118,18 +118,17 @@ Public Class frmPurchaseAdd
             ' 30 = 50. Stock value is then 50 × 2.5 = 125 at a purchase price of 2.5.
             txtQtyLeft.Text = Val(txtQtyInStock.Text) + Val(txtSaleQty.Text)
 
-            ' Multiplying the two texts converts them to numbers. Empty or non-numeric text
-            ' throws, and the catch leaves both hidden fields as they were.
-            txtStockValue.Text = Val(txtQtyLeft.Text * txtSalePrice.Text)
+            ' Val reads each box as a number. An empty box counts as 0.
+            txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtSalePrice.Text)
 
-            txtItemAmount.Text = Val(txtSaleQty.Text * txtSalePrice.Text)
+            txtItemAmount.Text = Val(txtSaleQty.Text) * Val(txtSalePrice.Text)
         Catch ex As Exception
 
         End Try
     End Sub
     Private Sub txtSalePrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSalePrice.TextChanged
         Try
-            txtItemAmount.Text = Val(txtSaleQty.Text * txtSalePrice.Text)
+            txtItemAmount.Text = Val(txtSaleQty.Text) * Val(txtSalePrice.Text)
         Catch ex As Exception
 
         End Try

@@ -260,8 +260,8 @@ Public Class frmSalesReturnAdd
                 ' example, level 40 with 3 returned gives 43; stock value at sale price 12.5 is 43
                 ' × 12.5 = 537.5; the line amount is 12.5 × 3 = 37.5.
                 txtQtyLeft.Text = Val(txtStockLevel.Text) + Val(txtReturnQty.Text)
-                txtStockValue.Text = Val(txtQtyLeft.Text * txtSalePrice.Text)
-                txtItemAmount.Text = Val(txtSalePrice.Text * txtReturnQty.Text)
+                txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtSalePrice.Text)
+                txtItemAmount.Text = Val(txtSalePrice.Text) * Val(txtReturnQty.Text)
             End If
         Catch ex As Exception
 
