@@ -7,13 +7,12 @@ Public Class frmReportsPurchase
     Private Sub btnSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales.Click
         Try
             Dim connetionString As String
-            Dim connection As System.Data.OleDb.OleDbConnection
             Dim adapter As System.Data.OleDb.OleDbDataAdapter
             ' Each handler builds its own copy of this connection string, so a change to the
             ' database file or its options must be made in all six. |DataDirectory| is replaced
             ' with the application's data directory, so Pharmacy.mdb is expected there.
             connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            connection = New System.Data.OleDb.OleDbConnection(connetionString)
+            Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
             Dim sql As String
             connection.Open()
             ' No filter is applied, so the report lists every purchase.
@@ -41,6 +40,7 @@ Public Class frmReportsPurchase
             frmReportsViewerPurchaseAll.Show()
 
             connection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -49,10 +49,9 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
             Dim connetionString As String
-            Dim connection As System.Data.OleDb.OleDbConnection
             Dim adapter As System.Data.OleDb.OleDbDataAdapter
             connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            connection = New System.Data.OleDb.OleDbConnection(connetionString)
+            Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
             Dim sql As String
             connection.Open()
             sql = "SELECT * FROM Purchase where PurchaseDate=?"
@@ -75,6 +74,7 @@ Public Class frmReportsPurchase
             frmReportsViewerPurchaseAll.Show()
 
             connection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -83,10 +83,9 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
             Dim connetionString As String
-            Dim connection As System.Data.OleDb.OleDbConnection
             Dim adapter As System.Data.OleDb.OleDbDataAdapter
             connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            connection = New System.Data.OleDb.OleDbConnection(connetionString)
+            Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
             Dim sql As String
             connection.Open()
             sql = "SELECT * FROM Purchase where PurchaseDate BETWEEN ? AND ?"
@@ -111,6 +110,7 @@ Public Class frmReportsPurchase
             frmReportsViewerPurchaseAll.Show()
 
             connection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -120,10 +120,9 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim connetionString As String
-            Dim connection As System.Data.OleDb.OleDbConnection
             Dim adapter As System.Data.OleDb.OleDbDataAdapter
             connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            connection = New System.Data.OleDb.OleDbConnection(connetionString)
+            Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
             Dim sql As String
             connection.Open()
             sql = "SELECT * FROM PurchaseItem where MedicineName LIKE ?"
@@ -148,6 +147,7 @@ Public Class frmReportsPurchase
             frmReportsViewerPurchaseByItem.Show()
 
             connection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -159,10 +159,9 @@ Public Class frmReportsPurchase
         If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim connetionString As String
-                Dim connection As System.Data.OleDb.OleDbConnection
                 Dim adapter As System.Data.OleDb.OleDbDataAdapter
                 connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-                connection = New System.Data.OleDb.OleDbConnection(connetionString)
+                Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
                 Dim sql As String
                 connection.Open()
                 sql = "SELECT * FROM PurchaseItem where MedicineName LIKE ?"
@@ -183,6 +182,7 @@ Public Class frmReportsPurchase
                 frmReportsViewerPurchaseByItem.Show()
 
                 connection.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -196,10 +196,9 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
         Try
             Dim connetionString As String
-            Dim connection As System.Data.OleDb.OleDbConnection
             Dim adapter As System.Data.OleDb.OleDbDataAdapter
             connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            connection = New System.Data.OleDb.OleDbConnection(connetionString)
+            Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
             Dim sql As String
             connection.Open()
             sql = "SELECT * FROM Purchase where VendorName LIKE ? "
@@ -222,6 +221,7 @@ Public Class frmReportsPurchase
             frmReportsViewerPurchaseAll.Show()
 
             connection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -233,10 +233,9 @@ Public Class frmReportsPurchase
         If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim connetionString As String
-                Dim connection As System.Data.OleDb.OleDbConnection
                 Dim adapter As System.Data.OleDb.OleDbDataAdapter
                 connetionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" + "Pharmacy.mdb" + ";Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-                connection = New System.Data.OleDb.OleDbConnection(connetionString)
+                Using connection As New System.Data.OleDb.OleDbConnection(connetionString)
                 Dim sql As String
                 connection.Open()
                 sql = "SELECT * FROM Purchase where VendorName LIKE ? "
@@ -257,6 +256,7 @@ Public Class frmReportsPurchase
                 frmReportsViewerPurchaseAll.Show()
 
                 connection.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -14,14 +14,13 @@ Public Class frmReportsPurchaseReturn
             Dim mydata As OleDbDataAdapter
             Dim mydata2 As OleDbDataAdapter
             Dim myds As DataSet
-            Dim myconn As OleDbConnection
             Dim StrConnection As String
             ' The same connection string is written out in every handler, so moving or renaming
             ' the database means changing each copy. |DataDirectory| is resolved at run time, not
             ' taken literally.
             StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-            myconn = New OleDbConnection(StrConnection)
+            Using myconn As New OleDbConnection(StrConnection)
             myconn.Open()
 
             Dim SQLQuery As String
@@ -51,6 +50,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewerPurchaseReturnAll.MdiParent = frmMain
             frmReportsViewerPurchaseReturnAll.Show()
             myconn.Close()
+            End Using
 
         Catch ex As Exception
             ' Any failure (open, query or report) is only shown as a message, and no viewer is
@@ -64,11 +64,10 @@ Public Class frmReportsPurchaseReturn
             Dim mydata As OleDbDataAdapter
             Dim mydata2 As OleDbDataAdapter
             Dim myds As DataSet
-            Dim myconn As OleDbConnection
             Dim StrConnection As String
             StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-            myconn = New OleDbConnection(StrConnection)
+            Using myconn As New OleDbConnection(StrConnection)
             myconn.Open()
 
             Dim SQLQuery As String
@@ -91,6 +90,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewerPurchaseReturnAll.MdiParent = frmMain
             frmReportsViewerPurchaseReturnAll.Show()
             myconn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -102,11 +102,10 @@ Public Class frmReportsPurchaseReturn
             Dim mydata As OleDbDataAdapter
             Dim mydata2 As OleDbDataAdapter
             Dim myds As DataSet
-            Dim myconn As OleDbConnection
             Dim StrConnection As String
             StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-            myconn = New OleDbConnection(StrConnection)
+            Using myconn As New OleDbConnection(StrConnection)
             myconn.Open()
 
             Dim SQLQuery As String
@@ -131,6 +130,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewerPurchaseReturnAll.MdiParent = frmMain
             frmReportsViewerPurchaseReturnAll.Show()
             myconn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -142,11 +142,10 @@ Public Class frmReportsPurchaseReturn
             Dim mydata As OleDbDataAdapter
             Dim mydata2 As OleDbDataAdapter
             Dim myds As DataSet
-            Dim myconn As OleDbConnection
             Dim StrConnection As String
             StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-            myconn = New OleDbConnection(StrConnection)
+            Using myconn As New OleDbConnection(StrConnection)
             myconn.Open()
 
             Dim SQLQuery As String
@@ -171,6 +170,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewerPurchaseReturnAll.MdiParent = frmMain
             frmReportsViewerPurchaseReturnAll.Show()
             myconn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -185,11 +185,10 @@ Public Class frmReportsPurchaseReturn
                 Dim mydata As OleDbDataAdapter
                 Dim mydata2 As OleDbDataAdapter
                 Dim myds As DataSet
-                Dim myconn As OleDbConnection
                 Dim StrConnection As String
                 StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-                myconn = New OleDbConnection(StrConnection)
+                Using myconn As New OleDbConnection(StrConnection)
                 myconn.Open()
 
                 Dim SQLQuery As String
@@ -210,6 +209,7 @@ Public Class frmReportsPurchaseReturn
                 frmReportsViewerPurchaseReturnAll.MdiParent = frmMain
                 frmReportsViewerPurchaseReturnAll.Show()
                 myconn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -227,11 +227,10 @@ Public Class frmReportsPurchaseReturn
                 Dim mydata As OleDbDataAdapter
                 Dim mydata2 As OleDbDataAdapter
                 Dim myds As DataSet
-                Dim myconn As OleDbConnection
                 Dim StrConnection As String
                 StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-                myconn = New OleDbConnection(StrConnection)
+                Using myconn As New OleDbConnection(StrConnection)
                 myconn.Open()
 
                 Dim SQLQuery As String
@@ -255,6 +254,7 @@ Public Class frmReportsPurchaseReturn
                 frmReportsViewerPurchaseReturnByItem.MdiParent = frmMain
                 frmReportsViewerPurchaseReturnByItem.Show()
                 myconn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -283,11 +283,10 @@ Public Class frmReportsPurchaseReturn
             Dim mydata As OleDbDataAdapter
             Dim mydata2 As OleDbDataAdapter
             Dim myds As DataSet
-            Dim myconn As OleDbConnection
             Dim StrConnection As String
             StrConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Pharmacy.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
 
-            myconn = New OleDbConnection(StrConnection)
+            Using myconn As New OleDbConnection(StrConnection)
             myconn.Open()
 
             Dim SQLQuery As String
@@ -308,6 +307,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewerPurchaseReturnByItem.MdiParent = frmMain
             frmReportsViewerPurchaseReturnByItem.Show()
             myconn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
