@@ -76,10 +76,10 @@ Public Class frmCustomerTypes
         Try
 
             ' Creating An Integer Variable "n" And Put The Value Of The DataGridView Current Row Index In It.
-            Dim n As Integer = dgrdCustomerTypes.CurrentRow.Index
+            Dim n As Integer = If(dgrdCustomerTypes.CurrentRow Is Nothing, -1, dgrdCustomerTypes.CurrentRow.Index)
 
             ' Now I Have To Check If The Cell Already Clicked Or No:
-            If Flag = True Then
+            If Flag = True AndAlso n >= 0 Then
 
                 ' Before And Single Delete Procedure I Put A Dialoge To Confirm Or Cancel The Operation:
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete Customer Types " & dgrdCustomerTypes.Item(0, n).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then

@@ -157,8 +157,8 @@ Public Class frmCustomers
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim i As Integer = dgrdCustomers.CurrentRow.Index
-            If Flag = True Then
+            Dim i As Integer = If(dgrdCustomers.CurrentRow Is Nothing, -1, dgrdCustomers.CurrentRow.Index)
+            If Flag = True AndAlso i >= 0 Then
                 ' Column 2 is CustomerName, shown so the user confirms the right record.
                 If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdCustomers.Item(2, i).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()

@@ -81,10 +81,10 @@ Public Class frmDamageStock
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim i As Integer = dgrdItems.CurrentRow.Index
+            Dim i As Integer = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
             ' Flag becomes True on any click in the grid, so delete and print-selected refuse to
             ' act until the user has clicked the grid at least once.
-            If Flag = True Then
+            If Flag = True AndAlso i >= 0 Then
                 If MsgBox(frmQuickLaunch.lblFullName.Text &
                    ", Are You Sure To Delete " &
                    dgrdItems.Item(2, i).Value & " Record?. " & vbCr &

@@ -77,10 +77,10 @@ Public Class frmItemTypes
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim row As Integer
-            row = dgrdItemTypes.CurrentRow.Index
+            row = If(dgrdItemTypes.CurrentRow Is Nothing, -1, dgrdItemTypes.CurrentRow.Index)
             ' Flag is set only by a click on the grid, so Delete asks the user to pick a row until
             ' then.
-            If Flag = True Then
+            If Flag = True AndAlso row >= 0 Then
                 Dim response As Integer
                 response = MsgBox(frmMain.txtName.Text + ", Are You Sure To Delete Item Types " & dgrdItemTypes.Item(1, row).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia")
                 If response = vbYes Then

@@ -182,9 +182,9 @@ Public Class frmItems
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim selrow As Integer = dgrdItems.CurrentRow.Index
-            ' A grid with no current row throws above this check, and the Catch shows the message.
-            If Flag = True Then
+            Dim selrow As Integer = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
+            ' A grid with no current row gets the prompt to select a record.
+            If Flag = True AndAlso selrow >= 0 Then
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete Item Types " & dgrdItems.Item(2, selrow).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()

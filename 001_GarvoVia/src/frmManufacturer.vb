@@ -77,8 +77,8 @@ Public Class frmManufacturer
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim row As Integer = dgrdItems.CurrentRow.Index
-            If Flag = True Then
+            Dim row As Integer = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
+            If Flag = True AndAlso row >= 0 Then
                 If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(1, row).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     str = "Delete from Manufacturer where ManufacturerId=?"

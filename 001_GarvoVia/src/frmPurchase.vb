@@ -169,10 +169,10 @@ Public Class frmPurchase
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim s As Integer = dgrdItems.CurrentRow.Index
+            Dim s As Integer = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
             Dim cmd As OleDbCommand
             Dim cmd1 As OleDbCommand
-            If Flag Then
+            If Flag AndAlso s >= 0 Then
                 ' The prompt names the value in column 2, the vendor, not the purchase number.
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(2, s).Value & " Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()

@@ -157,10 +157,10 @@ Public Class frmPurchaseOrder
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim I As Integer
-            I = dgrdItems.CurrentRow.Index
+            I = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
             ' Flag is set by any click on the grid and is never cleared. After the first click,
             ' this check passes for every later delete.
-            If Flag = True Then
+            If Flag = True AndAlso I >= 0 Then
                 ' Column 2 is VendorNo, so the confirmation names the vendor number.
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(2, I).Value & " Record?. " _
                        & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then

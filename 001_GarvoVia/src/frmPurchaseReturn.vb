@@ -86,10 +86,9 @@ Public Class frmPurchaseReturn
         Try
 
             Dim i As Integer
-            ' With an empty grid CurrentRow is Nothing. The resulting exception is caught below
-            ' and shown as a message.
-            i = dgrdItems.CurrentRow.Index
-            If Flag = True Then
+            ' With an empty grid CurrentRow is Nothing, and the prompt to select a record is shown.
+            i = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
+            If Flag = True AndAlso i >= 0 Then
                 ' Column 0 is the return number and is shown in the prompt so the user confirms
                 ' which record goes.
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(0, i).Value & " Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then

@@ -158,13 +158,13 @@ Public Class frmSales
     ''' <summary>
     ''' Deletes the sale in the current row, then all of its item lines. It needs Flag, which is set
     ''' only by a click on the grid, so a row that was merely keyboard-focused cannot be deleted. A
-    ''' grid with no current row throws here, and the Catch shows the message.
+    ''' grid with no current row gets the prompt to select a record.
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim i As Integer
-            i = dgrdItems.CurrentRow.Index
-            If Flag = True Then
+            i = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
+            If Flag = True AndAlso i >= 0 Then
                 If MsgBox("" & frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(2, i).Value & " Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()

@@ -98,9 +98,9 @@ Public Class frmSalesReturn
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
 
         Try
-            Dim row As Integer = dgrdItems.CurrentRow.Index
+            Dim row As Integer = If(dgrdItems.CurrentRow Is Nothing, -1, dgrdItems.CurrentRow.Index)
 
-            If (Flag = True) Then
+            If (Flag = True) AndAlso row >= 0 Then
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdItems.Item(0, row).Value & " Record?. " & vbCr & " You Will Not Be Able To Restore It Once The Record is Deleted.", vbYesNo, "GarvoVia") = vbYes Then
 
                     If (conn.State = ConnectionState.Closed) Then

@@ -140,8 +140,8 @@ Public Class frmUserAccount
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim num As Integer
-            num = dgrdUserAccount.CurrentRow.Index
-            If Flag = True Then
+            num = If(dgrdUserAccount.CurrentRow Is Nothing, -1, dgrdUserAccount.CurrentRow.Index)
+            If Flag = True AndAlso num >= 0 Then
 
 
                 If MsgBox(frmMain.txtName.Text + ", Are You Sure To Delete User Name " & dgrdUserAccount.Item(0, num).Value & " Record?", MsgBoxStyle.YesNo, "Telvonex Business Software") = MsgBoxResult.Yes Then

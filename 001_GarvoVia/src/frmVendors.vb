@@ -85,8 +85,8 @@ Public Class frmVendors
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim x As Integer
         Try
-            x = dgrdVendors.CurrentRow.Index
-            If Flag = True Then
+            x = If(dgrdVendors.CurrentRow Is Nothing, -1, dgrdVendors.CurrentRow.Index)
+            If Flag = True AndAlso x >= 0 Then
                 ' Column 1 is shown to the user for confirmation, while column 0 is the key used
                 ' in the delete.
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Delete " & dgrdVendors(1, x).Value & " Record?", MsgBoxStyle.YesNo, "GarvoVia") = MsgBoxResult.Yes Then
