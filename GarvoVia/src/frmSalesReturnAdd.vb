@@ -269,7 +269,7 @@ Public Class frmSalesReturnAdd
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-
+        Dim tran As OleDb.OleDbTransaction = Nothing
         Try
             If txtItemNo.Text = "" Then
 
@@ -290,13 +290,11 @@ Public Class frmSalesReturnAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                ' Stock is written first; the SalesReturnItem row follows as a separate command.
+                ' Stock is written first; the SalesReturnItem row follows in the same transaction.
                 ' QtyAvailable takes the already-raised figure from txtQtyLeft.
-                Dim tran As OleDb.OleDbTransaction = conn.BeginTransaction()
-                Try
+                tran = conn.BeginTransaction()
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=(?)"
-                Dim cmd As New OleDb.OleDbCommand(str, conn)
-                cmd.Transaction = tran
+                Dim cmd As New OleDb.OleDbCommand(str, conn, tran)
                 cmd.Parameters.AddWithValue("?", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("?", CDbl(txtStockValue.Text))
                 cmd.Parameters.AddWithValue("?", txtItemNo.Text)
@@ -306,8 +304,7 @@ Public Class frmSalesReturnAdd
                 ' return no, item no, manufacturer, name, qty, price, amount.
                 str = "Insert into SalesReturnItem values(?,?,?,?,?,?,?)"
 
-                Dim cmd1 As New OleDb.OleDbCommand(str, conn)
-                cmd1.Transaction = tran
+                Dim cmd1 As New OleDb.OleDbCommand(str, conn, tran)
                 cmd1.Parameters.AddWithValue("?", txtSalesReturnNo.Text)
                 cmd1.Parameters.AddWithValue("?", txtItemNo.Text)
                 cmd1.Parameters.AddWithValue("?", txtManufacturer.Text)
@@ -317,10 +314,7 @@ Public Class frmSalesReturnAdd
                 cmd1.Parameters.AddWithValue("?", CDbl(txtItemAmount.Text))
                 cmd1.ExecuteNonQuery()
                 tran.Commit()
-                Catch
-                    tran.Rollback()
-                    Throw
-                End Try
+                tran = Nothing
                 ' Rows.Add returns the index of the new row, which the cell writes below use.
                 Dim rowID As Integer = dgrdItems.Rows.Add
                 dgrdItems.Item(0, rowID).Value = txtItemNo.Text
@@ -360,6 +354,7 @@ Public Class frmSalesReturnAdd
             End If
 
         Catch ex As Exception
+            If tran IsNot Nothing Then tran.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "GarvoVia")
         End Try
 
